@@ -1,0 +1,4 @@
+Partial Public Class AddPrescription
+    Inherits System.Windows.Forms.Form
+
+End Class

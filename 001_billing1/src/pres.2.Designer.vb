@@ -1,0 +1,509 @@
+Partial Public Class pres
+    Inherits Global.System.Data.DataSet
+    
+    Partial Public Class DataTable1DataTable
+        Inherits Global.System.Data.TypedTableBase(Of DataTable1Row)
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Friend Sub InitVars()
+            Me.columnid = MyBase.Columns("id")
+            Me.columnpatient_id = MyBase.Columns("patient_id")
+            Me.columnadate = MyBase.Columns("adate")
+            Me.columnatime = MyBase.Columns("atime")
+            Me.columnnotes = MyBase.Columns("notes")
+            Me.columnclinical_notes = MyBase.Columns("clinical_notes")
+            Me.columnbstatus = MyBase.Columns("bstatus")
+            Me.columnPstatus = MyBase.Columns("Pstatus")
+            Me.columnamount = MyBase.Columns("amount")
+            Me.columnmode = MyBase.Columns("mode")
+            Me.columnd_status = MyBase.Columns("d_status")
+            Me.columnbp = MyBase.Columns("bp")
+            Me.columndiabetes = MyBase.Columns("diabetes")
+            Me.columnarthritis = MyBase.Columns("arthritis")
+            Me.columnExpr1 = MyBase.Columns("Expr1")
+            Me.columnheaderid = MyBase.Columns("headerid")
+            Me.columnmedicine = MyBase.Columns("medicine")
+            Me.columndosage = MyBase.Columns("dosage")
+            Me.columnfrequency = MyBase.Columns("frequency")
+            Me.columnintake = MyBase.Columns("intake")
+            Me.columnduration = MyBase.Columns("duration")
+            Me.columnExpr2 = MyBase.Columns("Expr2")
+            Me.columnedate = MyBase.Columns("edate")
+            Me.columnpid = MyBase.Columns("pid")
+            Me.columnname = MyBase.Columns("name")
+            Me.columnmobile = MyBase.Columns("mobile")
+            Me.columngender = MyBase.Columns("gender")
+            Me.columnage = MyBase.Columns("age")
+            Me.columnadress = MyBase.Columns("adress")
+            Me.columnExpr3 = MyBase.Columns("Expr3")
+            Me.columnExpr4 = MyBase.Columns("Expr4")
+            Me.columnappointment_id = MyBase.Columns("appointment_id")
+            Me.columnExpr5 = MyBase.Columns("Expr5")
+            Me.columncomplaints = MyBase.Columns("complaints")
+            Me.columnvision_re = MyBase.Columns("vision_re")
+            Me.columnvision_le = MyBase.Columns("vision_le")
+            Me.columniop_re = MyBase.Columns("iop_re")
+            Me.columniop_le = MyBase.Columns("iop_le")
+            Me.columnal_re = MyBase.Columns("al_re")
+            Me.columnal_le = MyBase.Columns("al_le")
+            Me.columnk1_re = MyBase.Columns("k1_re")
+            Me.columnK1_le = MyBase.Columns("K1_le")
+            Me.columnk2_re = MyBase.Columns("k2_re")
+            Me.columnK2_le = MyBase.Columns("K2_le")
+            Me.columniol_re = MyBase.Columns("iol_re")
+            Me.columniol_le = MyBase.Columns("iol_le")
+            Me.columnref_sph_re = MyBase.Columns("ref_sph_re")
+            Me.columnref_sph_le = MyBase.Columns("ref_sph_le")
+            Me.columnref_cyl_re = MyBase.Columns("ref_cyl_re")
+            Me.columnref_cyl_le = MyBase.Columns("ref_cyl_le")
+            Me.columnref_axis_re = MyBase.Columns("ref_axis_re")
+            Me.columnref_axis_le = MyBase.Columns("ref_axis_le")
+            Me.columnref_vn_re = MyBase.Columns("ref_vn_re")
+            Me.columnref_vn_le = MyBase.Columns("ref_vn_le")
+            Me.columnant_re = MyBase.Columns("ant_re")
+            Me.columnant_le = MyBase.Columns("ant_le")
+            Me.columnfandus_re = MyBase.Columns("fandus_re")
+            Me.columnfandus_le = MyBase.Columns("fandus_le")
+            Me.columndiagnosis = MyBase.Columns("diagnosis")
+            Me.columninvestigation = MyBase.Columns("investigation")
+            Me.columnadvice = MyBase.Columns("advice")
+            Me.columnsph_re = MyBase.Columns("sph_re")
+            Me.columnsph_le = MyBase.Columns("sph_le")
+            Me.columnsph_na = MyBase.Columns("sph_na")
+            Me.columncyl_re = MyBase.Columns("cyl_re")
+            Me.columncyl_le = MyBase.Columns("cyl_le")
+            Me.columncyl_na = MyBase.Columns("cyl_na")
+            Me.columnaxis_re = MyBase.Columns("axis_re")
+            Me.columnaxis_le = MyBase.Columns("axis_le")
+            Me.columnaxis_na = MyBase.Columns("axis_na")
+            Me.columnvn_re = MyBase.Columns("vn_re")
+            Me.columnvn_le = MyBase.Columns("vn_le")
+            Me.columnvn_na = MyBase.Columns("vn_na")
+            Me.columnhistory = MyBase.Columns("history")
+            Me.columndiagnosis_le = MyBase.Columns("diagnosis_le")
+            Me.columnvnspec_re = MyBase.Columns("vnspec_re")
+            Me.columnvnspec_le = MyBase.Columns("vnspec_le")
+            Me.columnbcua_re = MyBase.Columns("bcua_re")
+            Me.columnbcua_le = MyBase.Columns("bcua_le")
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Private Sub InitClass()
+            Me.columnid = New Global.System.Data.DataColumn("id", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnid)
+            Me.columnpatient_id = New Global.System.Data.DataColumn("patient_id", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnpatient_id)
+            Me.columnadate = New Global.System.Data.DataColumn("adate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnadate)
+            Me.columnatime = New Global.System.Data.DataColumn("atime", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnatime)
+            Me.columnnotes = New Global.System.Data.DataColumn("notes", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnnotes)
+            Me.columnclinical_notes = New Global.System.Data.DataColumn("clinical_notes", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnclinical_notes)
+            Me.columnbstatus = New Global.System.Data.DataColumn("bstatus", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnbstatus)
+            Me.columnPstatus = New Global.System.Data.DataColumn("Pstatus", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPstatus)
+            Me.columnamount = New Global.System.Data.DataColumn("amount", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnamount)
+            Me.columnmode = New Global.System.Data.DataColumn("mode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnmode)
+            Me.columnd_status = New Global.System.Data.DataColumn("d_status", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnd_status)
+            Me.columnbp = New Global.System.Data.DataColumn("bp", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnbp)
+            Me.columndiabetes = New Global.System.Data.DataColumn("diabetes", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columndiabetes)
+            Me.columnarthritis = New Global.System.Data.DataColumn("arthritis", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnarthritis)
+            Me.columnExpr1 = New Global.System.Data.DataColumn("Expr1", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnExpr1)
+            Me.columnheaderid = New Global.System.Data.DataColumn("headerid", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnheaderid)
+            Me.columnmedicine = New Global.System.Data.DataColumn("medicine", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnmedicine)
+            Me.columndosage = New Global.System.Data.DataColumn("dosage", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columndosage)
+            Me.columnfrequency = New Global.System.Data.DataColumn("frequency", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnfrequency)
+            Me.columnintake = New Global.System.Data.DataColumn("intake", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnintake)
+            Me.columnduration = New Global.System.Data.DataColumn("duration", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnduration)
+            Me.columnExpr2 = New Global.System.Data.DataColumn("Expr2", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnExpr2)
+            Me.columnedate = New Global.System.Data.DataColumn("edate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnedate)
+            Me.columnpid = New Global.System.Data.DataColumn("pid", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnpid)
+            Me.columnname = New Global.System.Data.DataColumn("name", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnname)
+            Me.columnmobile = New Global.System.Data.DataColumn("mobile", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnmobile)
+            Me.columngender = New Global.System.Data.DataColumn("gender", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columngender)
+            Me.columnage = New Global.System.Data.DataColumn("age", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnage)
+            Me.columnadress = New Global.System.Data.DataColumn("adress", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnadress)
+            Me.columnExpr3 = New Global.System.Data.DataColumn("Expr3", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnExpr3)
+            Me.columnExpr4 = New Global.System.Data.DataColumn("Expr4", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnExpr4)
+            Me.columnappointment_id = New Global.System.Data.DataColumn("appointment_id", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnappointment_id)
+            Me.columnExpr5 = New Global.System.Data.DataColumn("Expr5", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnExpr5)
+            Me.columncomplaints = New Global.System.Data.DataColumn("complaints", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columncomplaints)
+            Me.columnvision_re = New Global.System.Data.DataColumn("vision_re", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnvision_re)
+            Me.columnvision_le = New Global.System.Data.DataColumn("vision_le", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnvision_le)
+            Me.columniop_re = New Global.System.Data.DataColumn("iop_re", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columniop_re)
+            Me.columniop_le = New Global.System.Data.DataColumn("iop_le", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columniop_le)
+            Me.columnal_re = New Global.System.Data.DataColumn("al_re", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnal_re)
+            Me.columnal_le = New Global.System.Data.DataColumn("al_le", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnal_le)
+            Me.columnk1_re = New Global.System.Data.DataColumn("k1_re", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnk1_re)
+            Me.columnK1_le = New Global.System.Data.DataColumn("K1_le", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnK1_le)
+            Me.columnk2_re = New Global.System.Data.DataColumn("k2_re", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnk2_re)
+            Me.columnK2_le = New Global.System.Data.DataColumn("K2_le", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnK2_le)
+            Me.columniol_re = New Global.System.Data.DataColumn("iol_re", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columniol_re)
+            Me.columniol_le = New Global.System.Data.DataColumn("iol_le", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columniol_le)
+            Me.columnref_sph_re = New Global.System.Data.DataColumn("ref_sph_re", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnref_sph_re)
+            Me.columnref_sph_le = New Global.System.Data.DataColumn("ref_sph_le", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnref_sph_le)
+            Me.columnref_cyl_re = New Global.System.Data.DataColumn("ref_cyl_re", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnref_cyl_re)
+            Me.columnref_cyl_le = New Global.System.Data.DataColumn("ref_cyl_le", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnref_cyl_le)
+            Me.columnref_axis_re = New Global.System.Data.DataColumn("ref_axis_re", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnref_axis_re)
+            Me.columnref_axis_le = New Global.System.Data.DataColumn("ref_axis_le", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnref_axis_le)
+            Me.columnref_vn_re = New Global.System.Data.DataColumn("ref_vn_re", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnref_vn_re)
+            Me.columnref_vn_le = New Global.System.Data.DataColumn("ref_vn_le", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnref_vn_le)
+            Me.columnant_re = New Global.System.Data.DataColumn("ant_re", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnant_re)
+            Me.columnant_le = New Global.System.Data.DataColumn("ant_le", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnant_le)
+            Me.columnfandus_re = New Global.System.Data.DataColumn("fandus_re", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnfandus_re)
+            Me.columnfandus_le = New Global.System.Data.DataColumn("fandus_le", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnfandus_le)
+            Me.columndiagnosis = New Global.System.Data.DataColumn("diagnosis", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columndiagnosis)
+            Me.columninvestigation = New Global.System.Data.DataColumn("investigation", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columninvestigation)
+            Me.columnadvice = New Global.System.Data.DataColumn("advice", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnadvice)
+            Me.columnsph_re = New Global.System.Data.DataColumn("sph_re", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnsph_re)
+            Me.columnsph_le = New Global.System.Data.DataColumn("sph_le", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnsph_le)
+            Me.columnsph_na = New Global.System.Data.DataColumn("sph_na", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnsph_na)
+            Me.columncyl_re = New Global.System.Data.DataColumn("cyl_re", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columncyl_re)
+            Me.columncyl_le = New Global.System.Data.DataColumn("cyl_le", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columncyl_le)
+            Me.columncyl_na = New Global.System.Data.DataColumn("cyl_na", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columncyl_na)
+            Me.columnaxis_re = New Global.System.Data.DataColumn("axis_re", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnaxis_re)
+            Me.columnaxis_le = New Global.System.Data.DataColumn("axis_le", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnaxis_le)
+            Me.columnaxis_na = New Global.System.Data.DataColumn("axis_na", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnaxis_na)
+            Me.columnvn_re = New Global.System.Data.DataColumn("vn_re", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnvn_re)
+            Me.columnvn_le = New Global.System.Data.DataColumn("vn_le", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnvn_le)
+            Me.columnvn_na = New Global.System.Data.DataColumn("vn_na", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnvn_na)
+            Me.columnhistory = New Global.System.Data.DataColumn("history", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnhistory)
+            Me.columndiagnosis_le = New Global.System.Data.DataColumn("diagnosis_le", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columndiagnosis_le)
+            Me.columnvnspec_re = New Global.System.Data.DataColumn("vnspec_re", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnvnspec_re)
+            Me.columnvnspec_le = New Global.System.Data.DataColumn("vnspec_le", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnvnspec_le)
+            Me.columnbcua_re = New Global.System.Data.DataColumn("bcua_re", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnbcua_re)
+            Me.columnbcua_le = New Global.System.Data.DataColumn("bcua_le", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnbcua_le)
+            Me.columnid.AutoIncrement = true
+            Me.columnid.AutoIncrementSeed = -1
+            Me.columnid.AutoIncrementStep = -1
+            Me.columnid.AllowDBNull = false
+            Me.columnid.ReadOnly = true
+            Me.columnatime.DateTimeMode = Global.System.Data.DataSetDateTime.Local
+            Me.columnnotes.MaxLength = 200
+            Me.columnclinical_notes.MaxLength = 200
+            Me.columnbstatus.MaxLength = 20
+            Me.columnPstatus.MaxLength = 20
+            Me.columnmode.MaxLength = 10
+            Me.columnd_status.MaxLength = 20
+            Me.columnbp.MaxLength = 10
+            Me.columndiabetes.MaxLength = 10
+            Me.columnarthritis.MaxLength = 10
+            Me.columnExpr1.AutoIncrement = true
+            Me.columnExpr1.AutoIncrementSeed = -1
+            Me.columnExpr1.AutoIncrementStep = -1
+            Me.columnExpr1.AllowDBNull = false
+            Me.columnExpr1.ReadOnly = true
+            Me.columnmedicine.MaxLength = 50
+            Me.columndosage.MaxLength = 20
+            Me.columnfrequency.MaxLength = 20
+            Me.columnintake.MaxLength = 20
+            Me.columnduration.MaxLength = 20
+            Me.columnExpr2.AutoIncrement = true
+            Me.columnExpr2.AutoIncrementSeed = -1
+            Me.columnExpr2.AutoIncrementStep = -1
+            Me.columnExpr2.AllowDBNull = false
+            Me.columnExpr2.ReadOnly = true
+            Me.columnname.MaxLength = 50
+            Me.columnmobile.MaxLength = 20
+            Me.columngender.MaxLength = 10
+            Me.columnadress.MaxLength = 200
+            Me.columnExpr3.AutoIncrement = true
+            Me.columnExpr3.AutoIncrementSeed = -1
+            Me.columnExpr3.AutoIncrementStep = -1
+            Me.columnExpr3.AllowDBNull = false
+            Me.columnExpr3.ReadOnly = true
+            Me.columncomplaints.MaxLength = 200
+            Me.columnvision_re.MaxLength = 20
+            Me.columnvision_le.MaxLength = 20
+            Me.columniop_re.MaxLength = 20
+            Me.columniop_le.MaxLength = 20
+            Me.columnal_re.MaxLength = 20
+            Me.columnal_le.MaxLength = 20
+            Me.columnk1_re.MaxLength = 20
+            Me.columnK1_le.MaxLength = 20
+            Me.columnk2_re.MaxLength = 20
+            Me.columnK2_le.MaxLength = 20
+            Me.columniol_re.MaxLength = 20
+            Me.columniol_le.MaxLength = 20
+            Me.columnref_sph_re.MaxLength = 20
+            Me.columnref_sph_le.MaxLength = 20
+            Me.columnref_cyl_re.MaxLength = 20
+            Me.columnref_cyl_le.MaxLength = 20
+            Me.columnref_axis_re.MaxLength = 20
+            Me.columnref_axis_le.MaxLength = 20
+            Me.columnref_vn_re.MaxLength = 20
+            Me.columnref_vn_le.MaxLength = 20
+            Me.columnant_re.MaxLength = 200
+            Me.columnant_le.MaxLength = 200
+            Me.columnfandus_re.MaxLength = 200
+            Me.columnfandus_le.MaxLength = 200
+            Me.columndiagnosis.MaxLength = 200
+            Me.columninvestigation.MaxLength = 200
+            Me.columnadvice.MaxLength = 200
+            Me.columnsph_re.MaxLength = 20
+            Me.columnsph_le.MaxLength = 20
+            Me.columnsph_na.MaxLength = 20
+            Me.columncyl_re.MaxLength = 20
+            Me.columncyl_le.MaxLength = 20
+            Me.columncyl_na.MaxLength = 20
+            Me.columnaxis_re.MaxLength = 20
+            Me.columnaxis_le.MaxLength = 20
+            Me.columnaxis_na.MaxLength = 20
+            Me.columnvn_re.MaxLength = 20
+            Me.columnvn_le.MaxLength = 20
+            Me.columnvn_na.MaxLength = 20
+            Me.columnhistory.MaxLength = 200
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function NewDataTable1Row() As DataTable1Row
+            Return CType(Me.NewRow,DataTable1Row)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New DataTable1Row(builder)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(DataTable1Row)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            If (Not (Me.DataTable1RowChangedEvent) Is Nothing) Then
+                RaiseEvent DataTable1RowChanged(Me, New DataTable1RowChangeEvent(CType(e.Row,DataTable1Row), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            If (Not (Me.DataTable1RowChangingEvent) Is Nothing) Then
+                RaiseEvent DataTable1RowChanging(Me, New DataTable1RowChangeEvent(CType(e.Row,DataTable1Row), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            If (Not (Me.DataTable1RowDeletedEvent) Is Nothing) Then
+                RaiseEvent DataTable1RowDeleted(Me, New DataTable1RowChangeEvent(CType(e.Row,DataTable1Row), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            If (Not (Me.DataTable1RowDeletingEvent) Is Nothing) Then
+                RaiseEvent DataTable1RowDeleting(Me, New DataTable1RowChangeEvent(CType(e.Row,DataTable1Row), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub RemoveDataTable1Row(ByVal row As DataTable1Row)
+            Me.Rows.Remove(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Shared Function GetTypedTableSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
+            Dim type As Global.System.Xml.Schema.XmlSchemaComplexType = New Global.System.Xml.Schema.XmlSchemaComplexType()
+            Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence()
+            Dim ds As pres = New pres()
+            Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            any1.Namespace = "http://www.w3.org/2001/XMLSchema"
+            any1.MinOccurs = New Decimal(0)
+            any1.MaxOccurs = Decimal.MaxValue
+            any1.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any1)
+            Dim any2 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            any2.Namespace = "urn:schemas-microsoft-com:xml-diffgram-v1"
+            any2.MinOccurs = New Decimal(1)
+            any2.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any2)
+            Dim attribute1 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+            attribute1.Name = "namespace"
+            attribute1.FixedValue = ds.Namespace
+            type.Attributes.Add(attribute1)
+            Dim attribute2 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+            attribute2.Name = "tableTypeName"
+            attribute2.FixedValue = "DataTable1DataTable"
+            type.Attributes.Add(attribute2)
+            type.Particle = sequence
+            Dim dsSchema As Global.System.Xml.Schema.XmlSchema = ds.GetSchemaSerializable
+            If xs.Contains(dsSchema.TargetNamespace) Then
+                Dim s1 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                Dim s2 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                Try 
+                    Dim schema As Global.System.Xml.Schema.XmlSchema = Nothing
+                    dsSchema.Write(s1)
+                    Dim schemas As Global.System.Collections.IEnumerator = xs.Schemas(dsSchema.TargetNamespace).GetEnumerator
+                    Do While schemas.MoveNext
+                        schema = CType(schemas.Current,Global.System.Xml.Schema.XmlSchema)
+                        s2.SetLength(0)
+                        schema.Write(s2)
+                        If (s1.Length = s2.Length) Then
+                            s1.Position = 0
+                            s2.Position = 0
+                            
+                            Do While ((s1.Position <> s1.Length)  _
+                                        AndAlso (s1.ReadByte = s2.ReadByte))
+                                
+                                
+                            Loop
+                            If (s1.Position = s1.Length) Then
+                                Return type
+                            End If
+                        End If
+                        
+                    Loop
+                Finally
+                    If (Not (s1) Is Nothing) Then
+                        s1.Close
+                    End If
+                    If (Not (s2) Is Nothing) Then
+                        s2.Close
+                    End If
+                End Try
+            End If
+            xs.Add(dsSchema)
+            Return type
+        End Function
+    End Class
+    
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    <Global.System.Serializable(),  _
+     Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
+    Partial Public Class DataTable2DataTable
+        Inherits Global.System.Data.TypedTableBase(Of DataTable2Row)
+        
+        Private columnid As Global.System.Data.DataColumn
+        
+        Private columnpatient_id As Global.System.Data.DataColumn
+        
+        Private columnadate As Global.System.Data.DataColumn
+        
+        Private columnatime As Global.System.Data.DataColumn
+        
+        Private columnnotes As Global.System.Data.DataColumn
+        
+        Private columnclinical_notes As Global.System.Data.DataColumn
+        
+        Private columnbstatus As Global.System.Data.DataColumn
+        
+        Private columnPstatus As Global.System.Data.DataColumn
+        
+        Private columnamount As Global.System.Data.DataColumn
+        
+        Private columnmode As Global.System.Data.DataColumn
+        
+        Private columnd_status As Global.System.Data.DataColumn
+        
+        Private columnExpr1 As Global.System.Data.DataColumn
+        
+        Private columnedate As Global.System.Data.DataColumn
+        
+        Private columnpid As Global.System.Data.DataColumn
+        
+        Private columnname As Global.System.Data.DataColumn
+        
+        Private columnmobile As Global.System.Data.DataColumn
+        
+        Private columngender As Global.System.Data.DataColumn
+        
+        Private columnage As Global.System.Data.DataColumn
+        
+        Private columnadress As Global.System.Data.DataColumn
+        
+    End Class
+    
+End Class
