@@ -1,0 +1,67 @@
+''' <summary>
+''' IPD discharge summary: table discharge holds the summary, tblipddischargemed its medicines;
+''' Picture1 is the letter-head space (height from My.Settings.bp_top). Print.PP_filldetails_Dischargesum
+''' gives it one joined table (it goes to discharge); dischargesummary_new and dischargeticket fill
+''' both tables from the procedure's two result sets.
+''' Typed wrapper written for this project in the style of prescr_new; it names the tables,
+''' sections, report objects and parameters the program's code reaches (the Crystal Reports
+''' stand-in shows the report as a plain page, so no .rpt is embedded).
+''' </summary>
+Public Class dischargesummary
+    Inherits CrystalDecisions.CrystalReports.Engine.ReportClass
+
+    Public Sub New()
+        DefineTables("discharge", "tblipddischargemed")
+        DefineReportObjects("Picture1")
+        DefineParameters("address", "lab", "logopath")
+    End Sub
+
+    Public Overrides Property ResourceName() As String
+        Get
+            Return "dischargesummary.rpt"
+        End Get
+        Set(ByVal value As String)
+            ' Do nothing
+        End Set
+    End Property
+
+    Public Overrides Property NewGenerator() As Boolean
+        Get
+            Return True
+        End Get
+        Set(ByVal value As Boolean)
+            ' Do nothing
+        End Set
+    End Property
+
+    Public Overrides Property FullResourceName() As String
+        Get
+            Return "billing1.dischargesummary.rpt"
+        End Get
+        Set(ByVal value As String)
+            ' Do nothing
+        End Set
+    End Property
+
+    <System.ComponentModel.Browsable(False), System.ComponentModel.DesignerSerializationVisibility(System.ComponentModel.DesignerSerializationVisibility.Hidden)> _
+    Public ReadOnly Property Parameter_address() As CrystalDecisions.Shared.IParameterField
+        Get
+            Return Me.DataDefinition.ParameterFields(0)
+        End Get
+    End Property
+
+    <System.ComponentModel.Browsable(False), System.ComponentModel.DesignerSerializationVisibility(System.ComponentModel.DesignerSerializationVisibility.Hidden)> _
+    Public ReadOnly Property Parameter_lab() As CrystalDecisions.Shared.IParameterField
+        Get
+            Return Me.DataDefinition.ParameterFields(1)
+        End Get
+    End Property
+
+    <System.ComponentModel.Browsable(False), System.ComponentModel.DesignerSerializationVisibility(System.ComponentModel.DesignerSerializationVisibility.Hidden)> _
+    Public ReadOnly Property Parameter_logopath() As CrystalDecisions.Shared.IParameterField
+        Get
+            Return Me.DataDefinition.ParameterFields(2)
+        End Get
+    End Property
+
+End Class
