@@ -1,4 +1,4 @@
-Partial Public Class PrescriptionDataSet
+Partial Public Class pres
     Inherits Global.System.Data.DataSet
     
     Partial Public Class DataTable4DataTable
@@ -383,7 +383,7 @@ Partial Public Class PrescriptionDataSet
         Public Shared Function GetTypedTableSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
             Dim type As Global.System.Xml.Schema.XmlSchemaComplexType = New Global.System.Xml.Schema.XmlSchemaComplexType()
             Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence()
-            Dim ds As PrescriptionDataSet = New PrescriptionDataSet()
+            Dim ds As pres = New pres()
             Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
             any1.Namespace = "http://www.w3.org/2001/XMLSchema"
             any1.MinOccurs = New Decimal(0)
