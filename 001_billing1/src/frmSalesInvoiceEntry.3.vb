@@ -258,7 +258,7 @@ Partial Public Class frmSalesInvoiceEntry
     Private Sub LinkLabel1_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
         ' This acts only when a patient has been chosen.
         If txtpatientid.Text <> "" Then
-            PatientEntry.Show()
+            newpatiententry.Show()
         End If
     End Sub
 
