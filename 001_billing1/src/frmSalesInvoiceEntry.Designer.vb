@@ -1,6 +1,8 @@
 ' Designer for frmSalesInvoiceEntry (lab-test billing), written for this project: the first commit has
 ' the form's code in five pieces but no designer. It creates, plainly laid out, every control those
-' pieces declare or use, with the grid columns the code reads by name and by position.
+' pieces declare or use, with the grid columns the code reads by name and by position. The date pickers
+' show the culture's short date and long time, the text CStr(Date) gives: the code assigns that text, and
+' Mono's DateTimePicker accepts only text in its own format.
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class frmSalesInvoiceEntry
     Inherits System.Windows.Forms.Form
@@ -64,7 +66,6 @@ Partial Class frmSalesInvoiceEntry
         Me.txtproductid = New System.Windows.Forms.TextBox()
         Me.txtcategory = New System.Windows.Forms.TextBox()
         Me.cmbgroup = New System.Windows.Forms.ComboBox()
-        Me.txtupdatedon = New System.Windows.Forms.DateTimePicker()
         Me.GroupBox4 = New System.Windows.Forms.GroupBox()
         Me.Panel4 = New System.Windows.Forms.Panel()
         Me.Label32 = New System.Windows.Forms.Label()
@@ -96,6 +97,8 @@ Partial Class frmSalesInvoiceEntry
         Me.cmbmode = New System.Windows.Forms.ComboBox()
         Me.Label17 = New System.Windows.Forms.Label()
         Me.txtpaidamount_main = New System.Windows.Forms.TextBox()
+        Me.Label23 = New System.Windows.Forms.Label()
+        Me.txtupdatedon = New System.Windows.Forms.DateTimePicker()
         Me.Label18 = New System.Windows.Forms.Label()
         Me.txtsubtotal = New System.Windows.Forms.TextBox()
         Me.chktotaldiscount = New System.Windows.Forms.CheckBox()
@@ -290,18 +293,19 @@ Partial Class frmSalesInvoiceEntry
         '
         'Label2
         '
-        Me.Label2.Location = New System.Drawing.Point(785, 51)
+        Me.Label2.Location = New System.Drawing.Point(778, 51)
         Me.Label2.Name = "Label2"
-        Me.Label2.Size = New System.Drawing.Size(40, 20)
+        Me.Label2.Size = New System.Drawing.Size(35, 20)
         Me.Label2.Text = "Date"
         '
         'txtdate
         '
-        Me.txtdate.Location = New System.Drawing.Point(830, 48)
+        Me.txtdate.Location = New System.Drawing.Point(815, 48)
         Me.txtdate.Name = "txtdate"
-        Me.txtdate.Size = New System.Drawing.Size(150, 23)
+        Me.txtdate.Size = New System.Drawing.Size(170, 23)
         Me.txtdate.TabIndex = 3
-        Me.txtdate.Format = System.Windows.Forms.DateTimePickerFormat.Short
+        Me.txtdate.CustomFormat = System.Globalization.CultureInfo.CurrentCulture.DateTimeFormat.ShortDatePattern & " " & System.Globalization.CultureInfo.CurrentCulture.DateTimeFormat.LongTimePattern
+        Me.txtdate.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         '
         'Label8
         '
@@ -479,15 +483,6 @@ Partial Class frmSalesInvoiceEntry
         Me.cmbgroup.Size = New System.Drawing.Size(60, 23)
         Me.cmbgroup.TabIndex = 45
         Me.cmbgroup.Visible = False
-        '
-        'txtupdatedon
-        '
-        Me.txtupdatedon.Location = New System.Drawing.Point(780, 144)
-        Me.txtupdatedon.Name = "txtupdatedon"
-        Me.txtupdatedon.Size = New System.Drawing.Size(150, 23)
-        Me.txtupdatedon.TabIndex = 46
-        Me.txtupdatedon.Format = System.Windows.Forms.DateTimePickerFormat.Short
-        Me.txtupdatedon.Visible = False
         '
         'GroupBox4
         '
@@ -715,6 +710,22 @@ Partial Class frmSalesInvoiceEntry
         Me.txtpaidamount_main.Size = New System.Drawing.Size(130, 23)
         Me.txtpaidamount_main.TabIndex = 17
         '
+        'Label23
+        '
+        Me.Label23.Location = New System.Drawing.Point(12, 543)
+        Me.Label23.Name = "Label23"
+        Me.Label23.Size = New System.Drawing.Size(90, 20)
+        Me.Label23.Text = "Updated On"
+        '
+        'txtupdatedon
+        '
+        Me.txtupdatedon.Location = New System.Drawing.Point(105, 540)
+        Me.txtupdatedon.Name = "txtupdatedon"
+        Me.txtupdatedon.Size = New System.Drawing.Size(180, 23)
+        Me.txtupdatedon.TabIndex = 18
+        Me.txtupdatedon.CustomFormat = System.Globalization.CultureInfo.CurrentCulture.DateTimeFormat.ShortDatePattern & " " & System.Globalization.CultureInfo.CurrentCulture.DateTimeFormat.LongTimePattern
+        Me.txtupdatedon.Format = System.Windows.Forms.DateTimePickerFormat.Custom
+        '
         'Label18
         '
         Me.Label18.Location = New System.Drawing.Point(620, 453)
@@ -841,9 +852,9 @@ Partial Class frmSalesInvoiceEntry
         '
         Me.txttdate.Location = New System.Drawing.Point(70, 40)
         Me.txttdate.Name = "txttdate"
-        Me.txttdate.Size = New System.Drawing.Size(150, 23)
+        Me.txttdate.Size = New System.Drawing.Size(155, 23)
         Me.txttdate.TabIndex = 0
-        Me.txttdate.CustomFormat = "dd-MMM-yyyy HH:mm"
+        Me.txttdate.CustomFormat = System.Globalization.CultureInfo.CurrentCulture.DateTimeFormat.ShortDatePattern & " " & System.Globalization.CultureInfo.CurrentCulture.DateTimeFormat.LongTimePattern
         Me.txttdate.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         '
         'Label26
@@ -1006,7 +1017,6 @@ Partial Class frmSalesInvoiceEntry
         Me.Controls.Add(Me.txtproductid)
         Me.Controls.Add(Me.txtcategory)
         Me.Controls.Add(Me.cmbgroup)
-        Me.Controls.Add(Me.txtupdatedon)
         Me.Controls.Add(Me.GroupBox4)
         Me.Controls.Add(Me.Label10)
         Me.Controls.Add(Me.txtremarks)
@@ -1016,6 +1026,8 @@ Partial Class frmSalesInvoiceEntry
         Me.Controls.Add(Me.cmbmode)
         Me.Controls.Add(Me.Label17)
         Me.Controls.Add(Me.txtpaidamount_main)
+        Me.Controls.Add(Me.Label23)
+        Me.Controls.Add(Me.txtupdatedon)
         Me.Controls.Add(Me.Label18)
         Me.Controls.Add(Me.txtsubtotal)
         Me.Controls.Add(Me.chktotaldiscount)
@@ -1054,6 +1066,7 @@ Partial Class frmSalesInvoiceEntry
     Friend WithEvents Label11 As System.Windows.Forms.Label
     Friend WithEvents Label16 As System.Windows.Forms.Label
     Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents Label23 As System.Windows.Forms.Label
     Friend WithEvents Label18 As System.Windows.Forms.Label
     Friend WithEvents Label19 As System.Windows.Forms.Label
     Friend WithEvents Label20 As System.Windows.Forms.Label
