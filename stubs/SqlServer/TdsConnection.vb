@@ -84,6 +84,14 @@ Public Class TdsConnection
                     WriteException(w, ex, "")
                     WriteDone(w, DONE, DONE_ERROR, 0, 0)
                 End Try
+                If _transaction <> 0 AndAlso Not _session.InTransaction Then
+                    ' the engine ended the transaction itself: tell the client before the results
+                    Dim ended As New TdsWriter()
+                    WriteEnvChangeBytes(ended, 10, New Byte() {}, BitConverter.GetBytes(_transaction))
+                    ended.Append(w)
+                    w = ended
+                    _transaction = 0
+                End If
                 _io.WriteMessage(PKT_REPLY, w.ToArray())
                 Return True
             Case Else
