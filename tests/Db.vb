@@ -1,0 +1,74 @@
+Imports System.IO
+
+''' <summary>
+''' Starts the SQL Server stand-in once for the test run, points the program's settings at it, creates the
+''' database through dbsetup's own button and logs in as the seeded admin, as the program does.
+''' </summary>
+Public Module Db
+    Private server As Process
+    Private installed As Boolean
+    Public Port As Integer
+    Public Const Database As String = "hospital"
+
+    Public Sub StartServer()
+        If server IsNot Nothing Then Return
+        Dim repo = AppDomain.CurrentDomain.BaseDirectory
+        While Not File.Exists(Path.Combine(repo, "stubs", "SqlServer", "ntlm_users"))
+            repo = Path.GetDirectoryName(repo.TrimEnd(Path.DirectorySeparatorChar))
+        End While
+        Environment.SetEnvironmentVariable("NTLM_USER_FILE", Path.Combine(repo, "stubs", "SqlServer", "ntlm_users"))
+        Dim free As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        free.Start()
+        Port = CType(free.LocalEndpoint, Net.IPEndPoint).Port
+        free.Stop()
+        Dim data = Path.Combine(Path.GetTempPath(), "billing1-tests-" & Process.GetCurrentProcess().Id)
+        Directory.CreateDirectory(data)
+        Dim exe = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "SqlServer.exe")
+        server = Process.Start(New ProcessStartInfo("mono", """" & exe & """ """ & data & """ " & Port) With {
+                                   .UseShellExecute = False, .RedirectStandardOutput = True})
+        AddHandler AppDomain.CurrentDomain.ProcessExit, Sub() If Not server.HasExited Then server.Kill()
+        Dim line As String
+        Do
+            line = server.StandardOutput.ReadLine()
+            If line Is Nothing Then Throw New Exception("the SQL Server stand-in did not start")
+        Loop Until line.StartsWith("listening")
+        Dim s = billing1.My.MySettings.Default
+        s.server = "127.0.0.1," & Port
+        s.database = Database
+        s.user = "sa"
+        s.password = "sa"
+    End Sub
+
+    ''' <summary>The database made by dbsetup's "Create" button, and the admin logged in (behind the licence).</summary>
+    Public Sub Ready()
+        If installed Then Return
+        StartServer()
+        Ui.Run(Sub()
+                   Dim setup = billing1.My.MyProject.Forms.dbsetup
+                   setup.Show()
+                   setup.Button3.PerformClick()
+                   setup.Close()
+               End Sub)
+        LoginAsAdmin()
+        installed = True
+    End Sub
+
+    ''' <summary>What login.pp_login does for the seeded admin, plus the validity date get_firm takes from a licence.</summary>
+    Public Sub LoginAsAdmin()
+        Ui.Run(Sub()
+                   billing1.PP_Create_Connection()
+                   Dim f = billing1.My.MyProject.Forms.login
+                   f.txtuser.Text = "admin"
+                   f.txtpassword.Text = "admin"
+                   GetType(billing1.login).GetMethod("pp_login", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, Nothing)
+                   billing1.My.MyProject.Forms.frmBG.lblvalidity.Text = Today.AddYears(1).ToString("yyyy-MM-dd")
+               End Sub)
+    End Sub
+
+    ''' <summary>Runs a query on the program's own connection.</summary>
+    Public Function Query(sql As String) As DataTable
+        Dim dt As New DataTable
+        Ui.Run(Sub() billing1.GetDataTable(sql, dt))
+        Return dt
+    End Function
+End Module

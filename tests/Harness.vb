@@ -1,0 +1,60 @@
+Imports System.Threading
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Runs the program's forms on one long-lived UI thread (the program's default instances are per thread),
+''' answers its message boxes and keeps their texts.
+''' </summary>
+Public Module Ui
+    Private uiThread As Thread
+    Private host As Form
+    Private WithEvents watcher As System.Windows.Forms.Timer
+    ''' <summary>The texts of the message boxes shown since the last Run.</summary>
+    Public ReadOnly Messages As New List(Of String)
+    ''' <summary>The answer given to every message box.</summary>
+    Public Answer As DialogResult = DialogResult.No
+
+    Private Sub Start()
+        If uiThread IsNot Nothing Then Return
+        Dim ready As New ManualResetEvent(False)
+        uiThread = New Thread(Sub()
+                                  host = New Form With {.ShowInTaskbar = False}
+                                  Dim h = host.Handle
+                                  watcher = New System.Windows.Forms.Timer With {.Interval = 100, .Enabled = True}
+                                  ready.Set()
+                                  Application.Run()
+                              End Sub)
+        uiThread.SetApartmentState(ApartmentState.STA)
+        uiThread.IsBackground = True
+        uiThread.Start()
+        ready.WaitOne()
+    End Sub
+
+    ''' <summary>Runs the action on the UI thread, with fresh message texts and answer No.</summary>
+    Public Sub Run(action As Action)
+        Start()
+        Messages.Clear()
+        Answer = DialogResult.No
+        Dim failure As Exception = Nothing
+        host.Invoke(Sub()
+                        Try
+                            action()
+                            Application.DoEvents()
+                        Catch ex As Exception
+                            failure = ex
+                        End Try
+                    End Sub)
+        If failure IsNot Nothing Then Throw New Exception("UI action failed", failure)
+    End Sub
+
+    Private Sub watcher_Tick(sender As Object, e As EventArgs) Handles watcher.Tick
+        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+            If f.GetType().Name = "MessageBoxForm" Then
+                Dim field = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                Messages.Add(CStr(field.GetValue(f)))
+                f.DialogResult = Answer
+            End If
+        Next
+    End Sub
+End Module
