@@ -6,17 +6,13 @@ Imports System.IO
 ''' </summary>
 Public Module Db
     Private server As Process
-    Private installed As Boolean
+    Private installed, shownIn As Integer
     Public Port As Integer
     Public Const Database As String = "hospital"
 
     Public Sub StartServer()
         If server IsNot Nothing Then Return
-        Dim repo = AppDomain.CurrentDomain.BaseDirectory
-        While Not File.Exists(Path.Combine(repo, "stubs", "SqlServer", "ntlm_users"))
-            repo = Path.GetDirectoryName(repo.TrimEnd(Path.DirectorySeparatorChar))
-        End While
-        Environment.SetEnvironmentVariable("NTLM_USER_FILE", Path.Combine(repo, "stubs", "SqlServer", "ntlm_users"))
+        Environment.SetEnvironmentVariable("NTLM_USER_FILE", Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "ntlm_users"))
         Dim free As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
         free.Start()
         Port = CType(free.LocalEndpoint, Net.IPEndPoint).Port
@@ -26,7 +22,8 @@ Public Module Db
         Dim exe = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "SqlServer.exe")
         server = Process.Start(New ProcessStartInfo("mono", """" & exe & """ """ & data & """ " & Port) With {
                                    .UseShellExecute = False, .RedirectStandardOutput = True})
-        AddHandler AppDomain.CurrentDomain.ProcessExit, Sub() If Not server.HasExited Then server.Kill()
+        AddHandler AppDomain.CurrentDomain.ProcessExit, AddressOf StopServer
+        AddHandler AppDomain.CurrentDomain.DomainUnload, AddressOf StopServer
         Dim line As String
         Do
             line = server.StandardOutput.ReadLine()
@@ -39,18 +36,27 @@ Public Module Db
         s.password = "sa"
     End Sub
 
+    Private Sub StopServer(sender As Object, e As EventArgs)
+        If Not server.HasExited Then server.Kill()
+    End Sub
+
     ''' <summary>The database made by dbsetup's "Create" button, and the admin logged in (behind the licence).</summary>
     Public Sub Ready()
-        If installed Then Return
         StartServer()
+        Ui.Run(Sub() If shownIn <> Ui.Generation Then billing1.My.MyProject.Forms.MDIParent1.Show())
+        If shownIn = Ui.Generation Then Return
+        shownIn = Ui.Generation
+        If installed > 0 Then LoginAsAdmin() : Return
         Ui.Run(Sub()
                    Dim setup = billing1.My.MyProject.Forms.dbsetup
+                   setup.MdiParent = billing1.My.MyProject.Forms.MDIParent1
                    setup.Show()
                    setup.Button3.PerformClick()
                    setup.Close()
                End Sub)
+        If Ui.Messages.Count <> 1 Then Throw New Exception("dbsetup: " & String.Join(" | ", Ui.Messages))
         LoginAsAdmin()
-        installed = True
+        installed = 1
     End Sub
 
     ''' <summary>What login.pp_login does for the seeded admin, plus the validity date get_firm takes from a licence.</summary>

@@ -14,11 +14,25 @@ Public Module Ui
     Public ReadOnly Messages As New List(Of String)
     ''' <summary>The answer given to every message box.</summary>
     Public Answer As DialogResult = DialogResult.No
+    ''' <summary>Counts the UI threads started; each has its own default instances of the program's forms.</summary>
+    Public Generation As Integer
+
+    ''' <summary>Leaves the current UI thread, so that the next Run starts the program's forms afresh.</summary>
+    Public Sub Fresh()
+        If uiThread Is Nothing Then Return
+        host.Invoke(Sub() Application.ExitThread())
+        uiThread.Join()
+        uiThread = Nothing
+    End Sub
 
     Private Sub Start()
         If uiThread IsNot Nothing Then Return
+        Generation += 1
         Dim ready As New ManualResetEvent(False)
         uiThread = New Thread(Sub()
+                                  'Mono ends the application on an exception in a message handler (a paint that reaches a
+                                  'just-closed MDI child); the program's own start keeps running, so the tests do too.
+                                  AddHandler Application.ThreadException, Sub(sender, e) Console.WriteLine("UI: " & e.Exception.Message)
                                   host = New Form With {.ShowInTaskbar = False}
                                   Dim h = host.Handle
                                   watcher = New System.Windows.Forms.Timer With {.Interval = 100, .Enabled = True}

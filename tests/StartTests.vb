@@ -3,6 +3,7 @@ Imports billing1
 Public Class StartTests
     <Fact>
     Public Sub StartOpensMdiParentWithLoginInside()
+        Ui.Fresh()
         Ui.Run(Sub()
                    Dim app = billing1.My.MyProject.Application
                    Dim flags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
@@ -15,5 +16,6 @@ Public Class StartTests
                    Assert.True(loginForm.Visible)
                    Assert.Same(main, loginForm.MdiParent)
                End Sub)
+        Ui.Fresh()
     End Sub
 End Class

@@ -12,6 +12,22 @@ Public Class MDIParent1
         login.Show()
     End Sub
 
+    'Each menu item's Tag names the screen it opens.
+    Private Sub menu_item_Click(sender As Object, e As EventArgs) Handles mnupatiententry.Click, mnunewappointment.Click, mnuappointmentmaster.Click, mnutestbilling.Click, mnuaddprescription.Click, mnuprescriptionentry.Click, mnumedicineadd.Click, mnunewipd.Click, mnuipdreport.Click, mnuipddischarged.Click, mnuotbilling.Click, mnudischargeentry.Click, mnutparateipd.Click, mnutparatetest.Click, mnudocmaster.Click, mnupresc_sugg.Click, mnuaccountmaster.Click, mnucashbook.Click, mnuopdmis.Click, mnuipdmis.Click, mnutestmis.Click, mnuvoucher.Click, mnuuser.Click, mnudatabasesetup.Click, mnudbsetup.Click, mnuregistration.Click
+        PP_Show(CallByName(My.Forms, sender.Tag, CallType.Get))
+    End Sub
+
+    'The screen joins this window before it is shown (Mono keeps painting a closed MDI child that was shown first).
+    Public Sub PP_Show(f As Form)
+        f.MdiParent = Me
+        f.Show()
+        f.BringToFront()
+    End Sub
+
+    Private Sub mnubackupnow_Click(sender As Object, e As EventArgs) Handles mnubackupnow.Click
+        PP_Autobackup()
+    End Sub
+
     Public Sub PP_Autobackup()
         Try
             Dim file As String = IO.Path.Combine(My.Settings.backuppath, My.Settings.database & "_" & Now.ToString("yyyyMMdd_HHmmss") & ".bak")

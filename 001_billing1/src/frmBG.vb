@@ -7,34 +7,34 @@ Public Class frmBG
     End Sub
 
     Private Sub btnnewappointment_Click(sender As Object, e As EventArgs) Handles btnnewappointment.Click
-        NewAppointment.Show()
+        MDIParent1.PP_Show(NewAppointment)
     End Sub
 
     Private Sub btnappointments_Click(sender As Object, e As EventArgs) Handles btnappointments.Click
-        AppointmentMaster.Show()
+        MDIParent1.PP_Show(AppointmentMaster)
     End Sub
 
     Private Sub btntestbilling_Click(sender As Object, e As EventArgs) Handles btntestbilling.Click
-        frmSalesInvoiceEntry.Show()
+        MDIParent1.PP_Show(frmSalesInvoiceEntry)
     End Sub
 
     Private Sub btnnewipd_Click(sender As Object, e As EventArgs) Handles btnnewipd.Click
-        addnewipd.Show()
+        MDIParent1.PP_Show(addnewipd)
     End Sub
 
     Private Sub btnipdentries_Click(sender As Object, e As EventArgs) Handles btnipdentries.Click
-        frmIPDreport.Show()
+        MDIParent1.PP_Show(frmIPDreport)
     End Sub
 
     Private Sub btndischarged_Click(sender As Object, e As EventArgs) Handles btndischarged.Click
-        ipdreport_discharged.Show()
+        MDIParent1.PP_Show(ipdreport_discharged)
     End Sub
 
     Private Sub btnprescription_Click(sender As Object, e As EventArgs) Handles btnprescription.Click
-        AddPrescription.Show()
+        MDIParent1.PP_Show(AddPrescription)
     End Sub
 
     Private Sub btneyeprescription_Click(sender As Object, e As EventArgs) Handles btneyeprescription.Click
-        PrescriptionEntry.Show()
+        MDIParent1.PP_Show(PrescriptionEntry)
     End Sub
 End Class
