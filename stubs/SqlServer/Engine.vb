@@ -230,9 +230,21 @@ Public Class Session
                 res.RowCount = res.Rows.Count
                 Return res
             Catch ex As SqliteException
+                If _inTran AndAlso Not TransactionOpen() Then _inTran = False
                 Throw MapError(ex, st)
             End Try
         End Using
+    End Function
+
+    ''' <summary>Whether SQLite still holds the transaction after an error (some errors end it): BEGIN fails inside one.</summary>
+    Private Function TransactionOpen() As Boolean
+        Try
+            Run("BEGIN")
+        Catch ex As SqliteException
+            Return True
+        End Try
+        Run("ROLLBACK")
+        Return False
     End Function
 
     Private Function MapError(ex As SqliteException, st As Stmt) As SqlEngineException
