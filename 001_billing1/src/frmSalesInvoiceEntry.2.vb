@@ -32,7 +32,7 @@ Partial Public Class frmSalesInvoiceEntry
     Friend WithEvents txtremarks As System.Windows.Forms.TextBox
     Friend WithEvents txtdailyno As System.Windows.Forms.TextBox
 
-    Dim daH As SqlDataAdapter
+    Dim daH As New SqlDataAdapter
     Private Sub TextBox1_TextChanged(sender As System.Object, e As System.EventArgs)
         txtgtotal.Text = Val(txtsubtotal.Text) - Val(txtdiscountamount.Text) + Val(txtothercharges.Text)
     End Sub
@@ -159,7 +159,7 @@ Partial Public Class frmSalesInvoiceEntry
             lstproduct.Visible = False
 
             txtdiscountper.Text = dat.Rows(0).Item("disper").ToString
-            cmbtpa.SelectedValue = dat.Rows(0).Item("f3").ToString
+            cmbtpa.SelectedValue = dat.Rows(0).Item("f3")
             txtothercharges.Text = dat.Rows(0).Item("othercharges").ToString
             txtsubtotal.Text = dat.Rows(0).Item("subtotal").ToString
             txtgtotal.Text = dat.Rows(0).Item("total").ToString
