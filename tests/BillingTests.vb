@@ -156,4 +156,165 @@ Public Class BillingTests
         Assert.Equal(250D, CDec(Scalar("select paidamount from tblOPDInvoiceHeader where id=" & invid)))
         Assert.Equal(1, Db.Query("select * from tblOPDInvoiceDetails where headerid=" & invid).Rows.Count)
     End Sub
+
+    <Fact>
+    Public Sub TpaTestRatesAreAddedListedEditedAndDeleted()
+        Ready()
+        Dim tag = "R" & Now.ToString("HHmmss")
+        Dim tpa = Insert("insert into tbltpacompany (tpaname) values ('TPA " & tag & "')")
+        Dim test = Insert("insert into tblparticular (name,rate,unit,category) values ('LFT " & tag & "',400,'Nos',0)")
+        Ui.Run(Sub()
+                   Forms.MDIParent1.mnutparatetest.PerformClick()
+                   Dim f = Forms.frmtparatetest
+                   f.cmbtpaadd.SelectedValue = tpa
+                   f.cmbtest.SelectedValue = test
+                   f.txtrate.Text = "320"
+                   f.txtcode.Text = "C-" & tag
+                   f.btnadd_billing.PerformClick()
+                   Assert.Equal({"Data Saved Successfully"}, Ui.Messages)
+                   f.cmbtpa.SelectedValue = tpa
+                   f.Button1.PerformClick()
+                   Assert.Equal(1, f.dgv1.Rows.Count)
+                   Assert.Equal("LFT " & tag, f.dgv1.Rows(0).Cells("doctor").Value)
+                   ClickCell(f.dgv1, 0, 0)
+                   Assert.Equal("TPA " & tag, f.cmbtpaadd.Text)
+                   Assert.Equal("320.00", f.txtrate.Text)
+                   f.txtrate.Text = "300"
+                   f.btnadd_billing.PerformClick()
+                   Assert.Equal("Data Updated Successfully", Ui.Messages.Last())
+               End Sub)
+        Dim rate = Db.Query("select * from tbltparate_test where tpaid=" & tpa)
+        Assert.Equal(1, rate.Rows.Count)
+        Assert.Equal({test, 300}, {CInt(rate.Rows(0)("testid")), CInt(rate.Rows(0)("trate"))})
+        Assert.Equal("C-" & tag, rate.Rows(0)("tcode"))
+        Ui.Run(Sub()
+                   Dim f = Forms.frmtparatetest
+                   Ui.Answer = DialogResult.Yes
+                   ClickCell(f.dgv1, 1, 0)
+                   Assert.Equal({"Do You Want To Delete Data Permanently ?", "Data Deleted Successfully"}, Ui.Messages)
+                   Assert.Equal(0, f.dgv1.Rows.Count)
+                   f.Close()
+               End Sub)
+        Assert.Equal(0, Db.Query("select * from tbltparate_test where tpaid=" & tpa).Rows.Count)
+    End Sub
+
+    ''' <summary>A patient with an appointment (OT billing and the day-care discharge find only those).</summary>
+    Private Shared Function AppointedPatient(tag As String) As Integer
+        Dim id = Insert("insert into tblpatient (edate,pid,name,mobile,gender,age,adress) values ('2024-01-02','" & Right(tag, 5) & "','Pat " & tag & "','97" & tag & "','Female',52,'Road " & tag & "')")
+        Db.Query("insert into tblappointment (patient_id,adate,amount,d_status) values (" & id & ",'2024-01-02',0,0)")
+        Return id
+    End Function
+
+    <Fact>
+    Public Sub OtBillingBillsAPackageAndPrintsTheInvoice()
+        Ready()
+        Dim tag = "O" & Now.ToString("HHmmss")
+        Dim patient = AppointedPatient(tag)
+        Db.Query("insert into tblpackage (grp,particular,amount) values ('Pkg " & tag & "','Surgeon',15000)")
+        Db.Query("insert into tblpackage (grp,particular,amount) values ('Pkg " & tag & "','Theatre',5000)")
+        Dim invno As Integer
+        Ui.Run(Sub()
+                   Forms.MDIParent1.mnuotbilling.PerformClick()
+                   Dim f = Forms.OTBillingEntry
+                   invno = CInt(f.txtchallan.Text)
+                   f.txtname.Text = "Pat " & tag
+                   Assert.Equal(CStr(patient), f.txtpatientid.Text)
+                   f.cmbitem.Text = "Pkg " & tag
+                   f.btnadd.PerformClick()
+                   Assert.Equal("20000", f.txtgtotal.Text)
+                   f.cmbpayment.Text = "Cash"
+                   Ui.Answer = DialogResult.Yes
+                   f.btnsave.PerformClick()
+                   Assert.Equal({"Data Saved", "Do you want print receipt ?"}, Ui.Messages)
+                   Assert.Contains("Theatre", Forms.Print.crv.Controls("txtpage").Text)
+                   Forms.Print.Close()
+                   Assert.Equal(CStr(invno + 1), f.txtchallan.Text)
+               End Sub)
+        Dim h = Db.Query("select * from tblbillingheader where patientid=" & patient).Rows(0)
+        Assert.Equal({invno, 20000}, {CInt(h("invno")), CInt(h("total"))})
+        Assert.Equal(Today, CDate(h("edate")).Date)
+        Assert.Equal(2, Db.Query("select * from tblbillingdetails where headerid=" & CInt(h("id"))).Rows.Count)
+    End Sub
+
+    <Fact>
+    Public Sub DayCareDischargeIsSavedAndPrinted()
+        Ready()
+        Dim tag = "D" & Now.ToString("HHmmss")
+        Dim patient = AppointedPatient(tag)
+        Dim refno As Integer
+        Ui.Run(Sub()
+                   Forms.MDIParent1.mnudischargeentry.PerformClick()
+                   Dim f = Forms.DischargeEntry
+                   refno = CInt(f.txtchallan.Text)
+                   f.txtname.Text = "Pat " & tag
+                   Assert.Equal(CStr(patient), f.txtpatientid.Text)
+                   Assert.True(f.rbfemale.Checked)
+                   f.txtdiagnosis_re.Text = "Cataract " & tag
+                   f.txtiol_re.Text = "PCIOL 21D"
+                   f.txtprocedure_re.Text = "Phaco " & tag
+                   Ui.Answer = DialogResult.Yes
+                   f.btnsave.PerformClick()
+                   Assert.Equal({"Data Saved Successfully", "Do you want print receipt ?"}, Ui.Messages)
+                   Assert.Contains("Phaco " & tag, Forms.Print.crv.Controls("txtpage").Text)
+                   Forms.Print.Close()
+                   Assert.Equal("", f.txtname.Text)
+               End Sub)
+        Dim d = Db.Query("select * from tbldischarge where patientid=" & patient).Rows(0)
+        Assert.Equal(CStr(refno), d("refno"))
+        Assert.Equal({"Day-Care", "Cataract " & tag, "PCIOL 21D"}, {d("atype"), d("diagnosis_re"), d("iol_re")})
+        Assert.Equal(Today, CDate(d("adate")).Date)
+    End Sub
+
+    <Fact>
+    Public Sub VoucherAgainstAnAccountIsEnteredEditedAndPrinted()
+        Ready()
+        Dim tag = "V" & Now.ToString("HHmmss")
+        Dim cbid As String = Nothing
+        Ui.Run(Sub()
+                   Forms.MDIParent1.mnuaccountmaster.PerformClick()
+                   Dim a = Forms.frmaccountmaster
+                   a.txtname.Text = "Acc " & tag
+                   a.txtmobile.Text = "96" & tag
+                   a.txtaddress.Text = "Lane " & tag
+                   a.btnsave.PerformClick()
+                   Assert.Equal({"Data Saved Successfully"}, Ui.Messages)
+                   a.Close()
+               End Sub)
+        Dim accid = CInt(Scalar("select accid from tblaccount where accname='Acc " & tag & "'"))
+        Ui.Run(Sub()
+                   Forms.MDIParent1.mnuvoucher.PerformClick()
+                   Dim f = Forms.frmvoucher
+                   f.txtname.Text = "Acc " & tag
+                   Focus(f.txtname, leave:=True)
+                   Assert.Equal(CStr(accid), f.txtpatientid.Text)
+                   Assert.Equal("Old", f.Button1.Text)
+                   f.txtpaymentfor.Text = "Receipt"
+                   f.txtamt.Text = "750"
+                   f.cmbpayment.Text = "UPI"
+                   f.txtcnotes.Text = "rent " & tag
+                   Ui.Answer = DialogResult.Yes
+                   f.btnsave.PerformClick()
+                   Assert.Equal({"Do you want print receipt ?"}, Ui.Messages)
+                   Assert.Contains("rent " & tag, Forms.Print.crv.Controls("txtpage").Text)
+                   cbid = Forms.Print.TextBox1.Text
+                   Forms.Print.Close()
+               End Sub)
+        Dim v = Db.Query("select * from tblcbheader where cbid=" & cbid).Rows(0)
+        Assert.Equal({CStr(accid), "Receipt", "UPI"}, {v("accid"), v("category"), v("mode")})
+        Assert.Equal({0, 750}, {CInt(v("dr")), CInt(v("cr"))})
+        Assert.StartsWith("V" & CInt(Now.ToString("yy")) & "/", CStr(v("refno")))
+
+        ' Edit: the voucher loaded by its cbid (PP_Filldetails, which no screen calls) and saved again.
+        Ui.Run(Sub()
+                   Dim f = Forms.frmvoucher
+                   f.PP_Filldetails(cbid)
+                   Assert.Equal("750", f.txtamt.Text)
+                   f.txtamt.Text = "800"
+                   f.btnsave.PerformClick()
+                   Assert.Equal({"Data Updated Successfully", "Do you want print receipt ?"}, Ui.Messages)
+                   f.Close()
+               End Sub)
+        Assert.Equal(800, CInt(Scalar("select cr from tblcbheader where cbid=" & cbid)))
+        Assert.Equal(v("refno"), Scalar("select refno from tblcbheader where cbid=" & cbid))
+    End Sub
 End Class

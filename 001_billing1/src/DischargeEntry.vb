@@ -51,12 +51,12 @@ Public Class DischargeEntry
     Private Sub PP_Clearall()
         txtheaderid.Clear()
         txtpatientid.Clear()
-        txtedate.Text = System.DateTime.Now
+        txtedate.Value = System.DateTime.Now
         txtpid.Clear()
         txtname.Clear()
         txtgender.Clear()
         txtage.Clear()
-        txtadate.Text = System.DateTime.Now
+        txtadate.Value = System.DateTime.Now
         cmbatype.Text = "Day-Care"
         txtdiagnosis_re.Clear()
         txtdiagnosis_le.Clear()

@@ -32,7 +32,7 @@ Public Class OTBillingEntry
     Private Sub PP_clearALL()
         txtheaderid.Clear()
         txtchallan.Clear()
-        DateTime1.Text = Date.Now
+        DateTime1.Value = Date.Now
         txtpatientid.Clear()
         txtpid.Clear()
         txtname.Clear()
@@ -260,6 +260,8 @@ Public Class OTBillingEntry
 
             '=======================SAVING THE BILLING DETAILS 
             For Each rw As DataGridViewRow In dgvdetail.Rows
+                ' The grid's empty new-row placeholder is not a bill line.
+                If rw.IsNewRow Then Continue For
                 itemname = rw.Cells("grp").Value
                 ' A blank amount is saved as "0" and a blank particular as a single space.
                 If (IsDBNull(rw.Cells("amount").Value) OrElse rw.Cells("amount").Value Is Nothing OrElse rw.Cells("amount").Value.ToString.Trim = "") Then

@@ -84,7 +84,7 @@ Public Class frmvoucher
         Try
             ' DateTimePicker1.Text is parsed with the current culture. Seconds are dropped when it
             ' is stored.
-            Dim d As Date = DateTimePicker1.Text
+            Dim d As Date = DateTimePicker1.Value
             Dim creditat As String = d.ToString("yyyy-MM-dd HH:mm")
             ' No account id means txtname_Leave found no exact name match, so a new account row is
             ' added first.
@@ -175,7 +175,7 @@ Public Class frmvoucher
         Dim da As New SqlDataAdapter, strSQL As String
 
         Try
-            Dim d As Date = DateTimePicker1.Text
+            Dim d As Date = DateTimePicker1.Value
             Dim creditat As String = d.ToString("yyyy-MM-dd HH:mm")
             If txtpaymentfor.Text = "Receipt" Then
                 strSQL = "update tblcbheader set accid=@accid,category=@category,dr=0,cr=@amount,mode=@mode,remarks=@remarks,entry_datetime=@entry_datetime where cbid=@cbid"
@@ -277,7 +277,7 @@ Public Class frmvoucher
             txtaddress.Text = dt.Rows(0)("accadress").ToString
             ' Setting txtpatientid above fires pp_filladds, which loads the same account fields
             ' again.
-            DateTimePicker1.Text = dt.Rows(0)("entry_datetime").ToString
+            DateTimePicker1.Value = dt.Rows(0)("entry_datetime")
             txtcnotes.Text = dt.Rows(0)("remarks").ToString
             txtpaymentfor.Text = dt.Rows(0)("category").ToString
             ' Saves always write 0 to one of dr and cr, so their sum gives back the amount. For
