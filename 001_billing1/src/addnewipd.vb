@@ -276,7 +276,7 @@ Public Class addnewipd
         txtage.Clear()
 
         txtaddress.Clear()
-        txtadate.Text = Date.Now
+        txtadate.Value = Date.Now
         
        
 
@@ -335,21 +335,21 @@ Public Class addnewipd
            
             txtaddress.Text = dtsearch.Rows(0).Item("adress").ToString
 
-            txtadate.Text = dtsearch.Rows(0).Item("admit").ToString
+            txtadate.Value = dtsearch.Rows(0).Item("admit")
            
             ' Combos are set by display text here, so SelectedValue follows only when the text
             ' matches a loaded item. cmbtpa is set by value because incco stores tpaid.
             cmbrefby.Text = dtsearch.Rows(0).Item("docname").ToString
             txtdoa.Text = dtsearch.Rows(0).Item("doa").ToString
             txtmrd.Text = dtsearch.Rows(0).Item("mrd").ToString
-            cmbtpa.SelectedValue = dtsearch.Rows(0).Item("incco").ToString
+            cmbtpa.SelectedValue = CInt(dtsearch.Rows(0).Item("incco"))
             txtinsuranceno.Text = dtsearch.Rows(0).Item("incsno").ToString
             cmbward.Text = dtsearch.Rows(0).Item("wname").ToString
             cmbbed.Text = dtsearch.Rows(0).Item("bname").ToString
 
             txtarea.Text = dtsearch.Rows(0).Item("area").ToString
             txtletterno.Text = dtsearch.Rows(0).Item("letterno").ToString
-            txtletterdate.Text = dtsearch.Rows(0).Item("letterdate").ToString
+            txtletterdate.Value = dtsearch.Rows(0).Item("letterdate")
             cmbdoctor.Text = dtsearch.Rows(0).Item("hdname").ToString
             cmbmlc.Text = dtsearch.Rows(0).Item("mlc").ToString
 
