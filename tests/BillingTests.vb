@@ -62,6 +62,15 @@ Public Class BillingTests
                End Sub)
     End Sub
 
+    ''' <summary>Opens a screen through its menu item, afresh (an instance left open by a failed test is closed first).</summary>
+    Private Shared Function Open(Of T As Form)(menu As ToolStripMenuItem) As T
+        For Each old In Application.OpenForms.OfType(Of T).ToList()
+            old.Close()
+        Next
+        menu.PerformClick()
+        Return Application.OpenForms.OfType(Of T).Single()
+    End Function
+
     ''' <summary>A TPA, a test category, a test with its rate, a doctor and a patient for test billing.</summary>
     Private Class LabRows
         Public Tpa, Other, Category, Test, Doctor, Patient As Integer
@@ -78,9 +87,7 @@ Public Class BillingTests
 
     ''' <summary>Opens test billing, finds the patient and the doctor, and adds qty of the test under the TPA.</summary>
     Private Shared Function NewInvoice(r As LabRows, tag As String, tpa As Integer, qty As String) As frmSalesInvoiceEntry
-        Forms.MDIParent1.mnutestbilling.PerformClick()
-        Dim f = Forms.frmSalesInvoiceEntry
-        f.btnnew.PerformClick()
+        Dim f = Open(Of frmSalesInvoiceEntry)(Forms.MDIParent1.mnutestbilling)
         f.TextBox2.Text = "98" & tag
         PickByEnter(f.lstproduct, CStr(r.Patient))
         f.txtdoctor.Text = "Dr " & tag
@@ -152,6 +159,7 @@ Public Class BillingTests
                    Assert.True(Forms.Print.Visible)
                    Assert.Contains("CBC " & tag, Forms.Print.crv.Controls("txtpage").Text)
                    Forms.Print.Close()
+                   Forms.frmSalesInvoiceEntry.Close()
                End Sub)
         Assert.Equal(250D, CDec(Scalar("select paidamount from tblOPDInvoiceHeader where id=" & invid)))
         Assert.Equal(1, Db.Query("select * from tblOPDInvoiceDetails where headerid=" & invid).Rows.Count)
@@ -164,8 +172,7 @@ Public Class BillingTests
         Dim tpa = Insert("insert into tbltpacompany (tpaname) values ('TPA " & tag & "')")
         Dim test = Insert("insert into tblparticular (name,rate,unit,category) values ('LFT " & tag & "',400,'Nos',0)")
         Ui.Run(Sub()
-                   Forms.MDIParent1.mnutparatetest.PerformClick()
-                   Dim f = Forms.frmtparatetest
+                   Dim f = Open(Of frmtparatetest)(Forms.MDIParent1.mnutparatetest)
                    f.cmbtpaadd.SelectedValue = tpa
                    f.cmbtest.SelectedValue = test
                    f.txtrate.Text = "320"
@@ -214,8 +221,7 @@ Public Class BillingTests
         Db.Query("insert into tblpackage (grp,particular,amount) values ('Pkg " & tag & "','Theatre',5000)")
         Dim invno As Integer
         Ui.Run(Sub()
-                   Forms.MDIParent1.mnuotbilling.PerformClick()
-                   Dim f = Forms.OTBillingEntry
+                   Dim f = Open(Of OTBillingEntry)(Forms.MDIParent1.mnuotbilling)
                    invno = CInt(f.txtchallan.Text)
                    f.txtname.Text = "Pat " & tag
                    Assert.Equal(CStr(patient), f.txtpatientid.Text)
@@ -243,8 +249,7 @@ Public Class BillingTests
         Dim patient = AppointedPatient(tag)
         Dim refno As Integer
         Ui.Run(Sub()
-                   Forms.MDIParent1.mnudischargeentry.PerformClick()
-                   Dim f = Forms.DischargeEntry
+                   Dim f = Open(Of DischargeEntry)(Forms.MDIParent1.mnudischargeentry)
                    refno = CInt(f.txtchallan.Text)
                    f.txtname.Text = "Pat " & tag
                    Assert.Equal(CStr(patient), f.txtpatientid.Text)
@@ -271,8 +276,7 @@ Public Class BillingTests
         Dim tag = "V" & Now.ToString("HHmmss")
         Dim cbid As String = Nothing
         Ui.Run(Sub()
-                   Forms.MDIParent1.mnuaccountmaster.PerformClick()
-                   Dim a = Forms.frmaccountmaster
+                   Dim a = Open(Of frmaccountmaster)(Forms.MDIParent1.mnuaccountmaster)
                    a.txtname.Text = "Acc " & tag
                    a.txtmobile.Text = "96" & tag
                    a.txtaddress.Text = "Lane " & tag
@@ -282,8 +286,7 @@ Public Class BillingTests
                End Sub)
         Dim accid = CInt(Scalar("select accid from tblaccount where accname='Acc " & tag & "'"))
         Ui.Run(Sub()
-                   Forms.MDIParent1.mnuvoucher.PerformClick()
-                   Dim f = Forms.frmvoucher
+                   Dim f = Open(Of frmvoucher)(Forms.MDIParent1.mnuvoucher)
                    f.txtname.Text = "Acc " & tag
                    Focus(f.txtname, leave:=True)
                    Assert.Equal(CStr(accid), f.txtpatientid.Text)
@@ -316,5 +319,186 @@ Public Class BillingTests
                End Sub)
         Assert.Equal(800, CInt(Scalar("select cr from tblcbheader where cbid=" & cbid)))
         Assert.Equal(v("refno"), Scalar("select refno from tblcbheader where cbid=" & cbid))
+    End Sub
+
+    <Fact>
+    Public Sub InvoiceAndDailyNumbersFollowTheLatestInvoice()
+        Ready()
+        Dim tag = "N" & Now.ToString("HHmmss")
+        Dim r As New LabRows(tag)
+        Dim yy = CInt(Now.ToString("yy"))
+        ' The newest invoice of the year numbers the next one; the day's highest daily number the next one's.
+        Db.Query("insert into tblOPDInvoiceHeader (invno,clientid,edate,total,f2) values ('T" & yy & "/900'," & r.Patient & ",'" & Today.ToString("yyyy-MM-dd") & "',0,9000)")
+        Dim ids As New List(Of Integer)
+        Ui.Run(Sub()
+                   For n = 1 To 2
+                       Dim f = NewInvoice(r, tag, r.Tpa, "1")
+                       f.btnsave.PerformClick()
+                       ids.Add(CInt(f.txtid.Text))
+                   Next
+                   Forms.frmSalesInvoiceEntry.Close()
+               End Sub)
+        Dim h = Db.Query("select invno,f2 from tblOPDInvoiceHeader where id in (" & ids(0) & "," & ids(1) & ") order by id")
+        Assert.Equal({"T" & yy & "/901", "T" & yy & "/902"}, {h.Rows(0)("invno"), h.Rows(1)("invno")})
+        Assert.Equal({9001, 9002}, {CInt(h.Rows(0)("f2")), CInt(h.Rows(1)("f2"))})
+    End Sub
+
+    <Fact>
+    Public Sub InvoiceTotalsTakeTheTpaOrListRateTheDiscountAndOtherCharges()
+        Ready()
+        Dim tag = "T" & Now.ToString("HHmmss")
+        Dim r As New LabRows(tag)
+        Dim invid As Integer
+        Ui.Run(Sub()
+                   ' A payer without a rate of its own pays the list rate, with no code.
+                   Dim f = NewInvoice(r, tag, r.Other, "2")
+                   Assert.Equal({"250.00", ""}, {f.dgv.Rows(0).Cells("price").Value, f.dgv.Rows(0).Cells("description").Value})
+                   f.cmbtpa.SelectedValue = r.Tpa
+                   Focus(f.txtproduct)
+                   f.txtproduct.Text = "CBC " & tag
+                   PickByEnter(f.lststudent, CStr(r.Test))
+                   f.btnadd.PerformClick()
+                   Assert.Equal({"180.00", "TC-" & tag}, {f.dgv.Rows(1).Cells("price").Value, f.dgv.Rows(1).Cells("description").Value})
+                   Assert.Equal("680", f.txtsubtotal.Text)
+                   f.chktotaldiscount.Checked = True
+                   f.txtdiscountper.Text = "10"
+                   f.txtothercharges.Text = "20"
+                   Assert.Equal({"68", "632"}, {f.txtdiscountamount.Text, f.txtgtotal.Text})
+                   f.btnsave.PerformClick()
+                   Assert.Empty(Ui.Messages)
+                   invid = CInt(f.txtid.Text)
+                   f.Close()
+               End Sub)
+        Dim h = Db.Query("select * from tblOPDInvoiceHeader where id=" & invid).Rows(0)
+        Assert.Equal({680, 10, 68, 20, 632}, {CInt(h("subtotal")), CInt(h("disper")), CInt(h("discount")), CInt(h("othercharges")), CInt(h("total"))})
+        Assert.Equal(r.Tpa, CInt(h("f3")))
+        Assert.Equal(2, Db.Query("select * from tblOPDInvoiceDetails where headerid=" & invid).Rows.Count)
+    End Sub
+
+    <Fact>
+    Public Sub InvoiceRefusesMissingInputsADuplicateNumberAndADateAfterTheLicence()
+        Ready()
+        Dim tag = "E" & Now.ToString("HHmmss")
+        Dim r As New LabRows(tag)
+        Dim before = CInt(Scalar("select count(*) from tblOPDInvoiceHeader"))
+        Ui.Run(Sub()
+                   Dim f = Open(Of frmSalesInvoiceEntry)(Forms.MDIParent1.mnutestbilling)
+                   f.btnnew.PerformClick()
+                   f.btnadd.PerformClick()
+                   f.btnsave.PerformClick()
+                   Assert.Equal({"Not Product Found..", "Chould Not Save ,Pls Check The Colored Values"}, Ui.Messages)
+                   f.txtpatientid.Text = CStr(r.Patient)
+                   f.txtdoctor.Text = "Dr " & tag
+                   PickByEnter(f.lstdoctor, CStr(r.Doctor))
+                   Focus(f.txtproduct)
+                   f.txtproduct.Text = "CBC " & tag
+                   PickByEnter(f.lststudent, CStr(r.Test))
+                   f.txtqty.Text = "0"
+                   f.btnadd.PerformClick()
+                   f.btnsave.PerformClick()
+               End Sub)
+        Assert.Equal({"Please Check Qty...", "No Product Found..."}, Ui.Messages.Skip(2))
+        Dim existing = CStr(Scalar("select top 1 invno from tblOPDInvoiceHeader order by id desc"))
+        Ui.Run(Sub()
+                   Dim f = Forms.frmSalesInvoiceEntry
+                   f.txtqty.Text = "1"
+                   f.btnadd.PerformClick()
+                   f.txtinvno.Text = existing
+                   f.btnsave.PerformClick()
+                   Assert.Equal({"Invoice Number Already Exists.. Do You Want To Add New Invoice? "}, Ui.Messages)
+               End Sub)
+        Ui.Run(Sub()
+                   Dim f = Forms.frmSalesInvoiceEntry
+                   f.txtinvno.Clear()
+                   f.txtdate.Value = CDate(Forms.frmBG.lblvalidity.Text).AddDays(1)
+                   f.btnsave.PerformClick()
+                   Assert.Equal({"Update Available, Please contact Admin"}, Ui.Messages)
+                   f.Close()
+               End Sub)
+        Assert.Equal(before, CInt(Scalar("select count(*) from tblOPDInvoiceHeader")))
+    End Sub
+
+    <Fact>
+    Public Sub PaymentsAreEditedAndDeletedOnlyByTheirUserOrAnAdmin()
+        Ready()
+        Dim tag = "P" & Now.ToString("HHmmss")
+        Dim r As New LabRows(tag)
+        Dim clerk = Insert("insert into tbluser (userid,pass,User_role,access,[level],docid) values ('clerk" & tag & "','x','Staff','test_billing','EDIT,DELETE',0)")
+        Dim invid As Integer
+        Dim admin As String() = Nothing
+        Ui.Run(Sub()
+                   Dim f = NewInvoice(r, tag, r.Tpa, "1")
+                   f.btnsave.PerformClick()
+                   invid = CInt(f.txtid.Text)
+                   f.txttamount.Text = "100"
+                   f.Button1.PerformClick()
+                   ' The clerk logs in while the invoice stays open: what pp_login sets for the clerk's row.
+                   Dim m = Forms.MDIParent1
+                   admin = {m.Label1.Text, m.Label2.Text, m.Label4.Text}
+                   m.Label1.Text = CStr(clerk) : m.Label2.Text = "clerk" & tag : m.Label4.Text = "Staff"
+               End Sub)
+        Try
+            Ui.Run(Sub()
+                       Dim f = Forms.frmSalesInvoiceEntry
+                       ClickCell(f.dgvt, 0, 0)
+                       Assert.Equal("", f.txttid.Text)
+                       Ui.Answer = DialogResult.Yes
+                       ClickCell(f.dgvt, 1, 0)
+                       Assert.Equal({"Permission Not Available.", "Permission Not Available."}, Ui.Messages)
+                       f.txttamount.Text = "40"
+                       f.Button1.PerformClick()
+                       Dim mine = f.dgvt.Rows.Cast(Of DataGridViewRow).First(Function(x) CStr(x.Cells(7).Value) = "clerk" & tag).Index
+                       ClickCell(f.dgvt, 0, mine)
+                       Assert.Equal("40.00", f.txttamount.Text)
+                       f.txttid.Clear()
+                       Ui.Answer = DialogResult.Yes
+                       ClickCell(f.dgvt, 1, mine)
+                       Assert.Equal({"Data Saved Successfully", "Do You Want To Delete Data Permanently ?", "Data Deleted Successfully"}, Ui.Messages.Skip(2))
+                       Assert.Equal(1, f.dgvt.Rows.Count)
+                   End Sub)
+        Finally
+            Ui.Run(Sub()
+                       Dim m = Forms.MDIParent1
+                       m.Label1.Text = admin(0) : m.Label2.Text = admin(1) : m.Label4.Text = admin(2)
+                   End Sub)
+        End Try
+        ' An admin may edit anyone's payment.
+        Ui.Run(Sub()
+                   Dim f = Forms.frmSalesInvoiceEntry
+                   ClickCell(f.dgvt, 0, 0)
+                   Assert.Equal("100.00", f.txttamount.Text)
+                   f.Close()
+               End Sub)
+        Dim t = Db.Query("select tamount from tblOPDInvoicereceipt where headerid=" & invid)
+        Assert.Equal(1, t.Rows.Count)
+        Assert.Equal(100, CInt(t.Rows(0)("tamount")))
+    End Sub
+
+    <Fact>
+    Public Sub VoucherNumbersFollowTheYearsLatestAndANewNameAddsItsAccount()
+        Ready()
+        Dim tag = "W" & Now.ToString("HHmmss")
+        Dim yy = CInt(Now.ToString("yy"))
+        Db.Query("insert into tblcbheader (accid,category,dr,cr,mode,remarks,entry_datetime,entry_user,refno) values ('0','Payment',1,0,'Cash','','2024-01-02',1,'V" & yy & "/700')")
+        Ui.Run(Sub()
+                   Dim f = Open(Of frmvoucher)(Forms.MDIParent1.mnuvoucher)
+                   f.btnsave.PerformClick()
+                   Assert.Equal({"Chould Not Save ,Pls Check The Colored Values."}, Ui.Messages)
+                   f.txtname.Text = "New " & tag
+                   Focus(f.txtname, leave:=True)
+                   Assert.Equal({"New", "", False}, {f.Button1.Text, f.txtpatientid.Text, f.txtmobile.ReadOnly})
+                   f.txtmobile.Text = "95" & tag
+                   f.txtpaymentfor.Text = "Payment"
+                   f.txtamt.Text = "120"
+                   f.btnsave.PerformClick()
+                   Assert.Equal({"Do you want print receipt ?"}, Ui.Messages.Skip(1))
+                   f.Close()
+               End Sub)
+        Dim accid = Scalar("select accid from tblaccount where accname='New " & tag & "' and accmobile='95" & tag & "'")
+        Assert.NotNull(accid)
+        Dim v = Db.Query("select * from tblcbheader where accid='" & CStr(accid) & "'")
+        Assert.Equal(1, v.Rows.Count)
+        Assert.Equal({"V" & yy & "/701", "Payment"}, {v.Rows(0)("refno"), v.Rows(0)("category")})
+        Assert.Equal({120, 0}, {CInt(v.Rows(0)("dr")), CInt(v.Rows(0)("cr"))})
     End Sub
 End Class

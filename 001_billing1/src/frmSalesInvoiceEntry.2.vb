@@ -108,7 +108,7 @@ Partial Public Class frmSalesInvoiceEntry
         txtprice.Clear()
         txtcategory.Clear()
         chktotaldiscount.Checked = False
-        txtdate.Text = Date.Now
+        txtdate.Value = Date.Now
         lststudent.Visible = False
         txtdailyno.Clear()
         ' Subtotal is set before discount and grand total, so the explicit zeros below are written
@@ -149,7 +149,7 @@ Partial Public Class frmSalesInvoiceEntry
         If dat.Rows.Count <> 0 Then
             txtid.Text = dat.Rows(0).Item("headerid").ToString
             txtinvno.Text = dat.Rows(0).Item("invno").ToString
-            txtdate.Text = dat.Rows(0).Item("edate").ToString
+            txtdate.Value = dat.Rows(0).Item("edate")
             txtpatientid.Text = dat.Rows(0).Item("clientid").ToString
             txtname.Text = dat.Rows(0).Item("name").ToString
             txtaddress.Text = dat.Rows(0).Item("adress").ToString

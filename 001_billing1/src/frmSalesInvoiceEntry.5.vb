@@ -298,6 +298,7 @@ Partial Public Class frmSalesInvoiceEntry
             If dgvt.Rows(e.RowIndex).Cells(7).Value = MDIParent1.Label2.Text Or MDIParent1.Label4.Text.Contains("admin") Then
                 Dim msg As String = MsgBox("Do You Want To Delete Data Permanently ?", MsgBoxStyle.YesNo)
                 If msg = vbYes Then
+                    PP_Delete(dgvt.Rows(e.RowIndex).Cells(2).Value)
                 End If
             Else
                 MsgBox("Permission Not Available.", MsgBoxStyle.Critical)

@@ -1,8 +1,9 @@
 ' Designer for frmSalesInvoiceEntry (lab-test billing), written for this project: the first commit has
 ' the form's code in five pieces but no designer. It creates, plainly laid out, every control those
-' pieces declare or use, with the grid columns the code reads by name and by position. The date pickers
-' show the culture's short date and long time, the text CStr(Date) gives: the code assigns that text, and
-' Mono's DateTimePicker accepts only text in its own format.
+' pieces declare or use, with the grid columns the code reads by name and by position. The invoice date
+' (txtdate) shows the date only: the daily number and the reports compare invoice dates as whole days. The
+' other date pickers show the culture's short date and long time, the text CStr(Date) gives: the code
+' assigns that text, and Mono's DateTimePicker accepts only text in its own format.
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class frmSalesInvoiceEntry
     Inherits System.Windows.Forms.Form
@@ -304,8 +305,7 @@ Partial Class frmSalesInvoiceEntry
         Me.txtdate.Name = "txtdate"
         Me.txtdate.Size = New System.Drawing.Size(170, 23)
         Me.txtdate.TabIndex = 3
-        Me.txtdate.CustomFormat = System.Globalization.CultureInfo.CurrentCulture.DateTimeFormat.ShortDatePattern & " " & System.Globalization.CultureInfo.CurrentCulture.DateTimeFormat.LongTimePattern
-        Me.txtdate.Format = System.Windows.Forms.DateTimePickerFormat.Custom
+        Me.txtdate.Format = System.Windows.Forms.DateTimePickerFormat.Short
         '
         'Label8
         '
