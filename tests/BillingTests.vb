@@ -383,7 +383,6 @@ Public Class BillingTests
         Dim before = CInt(Scalar("select count(*) from tblOPDInvoiceHeader"))
         Ui.Run(Sub()
                    Dim f = Open(Of frmSalesInvoiceEntry)(Forms.MDIParent1.mnutestbilling)
-                   f.btnnew.PerformClick()
                    f.btnadd.PerformClick()
                    f.btnsave.PerformClick()
                    Assert.Equal({"Not Product Found..", "Chould Not Save ,Pls Check The Colored Values"}, Ui.Messages)
@@ -398,7 +397,8 @@ Public Class BillingTests
                    f.btnsave.PerformClick()
                End Sub)
         Assert.Equal({"Please Check Qty...", "No Product Found..."}, Ui.Messages.Skip(2))
-        Dim existing = CStr(Scalar("select top 1 invno from tblOPDInvoiceHeader order by id desc"))
+        Dim existing = "X-" & tag
+        Db.Query("insert into tblOPDInvoiceHeader (invno,clientid,edate,total) values ('" & existing & "'," & r.Patient & ",'2024-01-02',0)")
         Ui.Run(Sub()
                    Dim f = Forms.frmSalesInvoiceEntry
                    f.txtqty.Text = "1"
@@ -413,9 +413,15 @@ Public Class BillingTests
                    f.txtdate.Value = CDate(Forms.frmBG.lblvalidity.Text).AddDays(1)
                    f.btnsave.PerformClick()
                    Assert.Equal({"Update Available, Please contact Admin"}, Ui.Messages)
+                   Assert.Equal("", f.txtid.Text)
+                   ' The validity day itself is still allowed.
+                   f.txtdate.Value = CDate(Forms.frmBG.lblvalidity.Text)
+                   f.btnsave.PerformClick()
+                   Assert.Equal({"Update Available, Please contact Admin"}, Ui.Messages)
+                   Assert.NotEqual("", f.txtid.Text)
                    f.Close()
                End Sub)
-        Assert.Equal(before, CInt(Scalar("select count(*) from tblOPDInvoiceHeader")))
+        Assert.Equal(before + 2, CInt(Scalar("select count(*) from tblOPDInvoiceHeader")))
     End Sub
 
     <Fact>

@@ -82,8 +82,7 @@ Public Class frmvoucher
         Dim da As New SqlDataAdapter, id As String, strSQL As String
         Dim dr As Object
         Try
-            ' DateTimePicker1.Text is parsed with the current culture. Seconds are dropped when it
-            ' is stored.
+            ' Seconds are dropped when the date is stored.
             Dim d As Date = DateTimePicker1.Value
             Dim creditat As String = d.ToString("yyyy-MM-dd HH:mm")
             ' No account id means txtname_Leave found no exact name match, so a new account row is
