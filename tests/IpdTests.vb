@@ -37,6 +37,38 @@ Public Class IpdTests
         Return If(dt.Rows.Count = 0, Nothing, dt.Rows(0)(0))
     End Function
 
+    Private Shared Function Sql(d As Date) As String
+        Return d.ToString("yyyy-MM-dd HH:mm:ss", Globalization.CultureInfo.InvariantCulture)
+    End Function
+
+    ''' <summary>The rows of the admission's bill, receipt (one per amount, in modes), discount and refund.</summary>
+    Private Shared Sub Money(id As Integer, patient As Integer, bill As Decimal(,), paid As Decimal(), discount As Decimal, refund As Decimal)
+        For i = 0 To bill.GetUpperBound(0)
+            Db.Query("insert into tblIpdBillingDetails values (" & id & ",1,getdate(),'Line" & i & "','Room'," & bill(i, 0) & ",'Day'," & bill(i, 1) & "," & bill(i, 1) & ",getdate(),getdate(),'','')")
+        Next
+        If paid.Length > 0 Then
+            Dim rh = Insert("insert into tblreceipt_header values (1,getdate()," & patient & ",'Z" & id & "','IPD'," & id & ",'')")
+            For Each a In paid
+                Db.Query("insert into tblreceipt_PaymentMode (rh_id,mode,amount,remarks) values (" & rh & ",'Cash'," & a & ",'')")
+            Next
+        End If
+        Db.Query("update tblIPD_Header set Disamt=" & discount & " where IPD_ID=" & id)
+        If refund <> 0 Then Db.Query("insert into tblipdrefund values (" & id & ",1,getdate(),'RF" & CInt(Now.ToString("yy")) & "/" & (500 + count) & "'," & refund & ",'Cash')")
+    End Sub
+
+    ''' <summary>The grid row whose cell col holds the value.</summary>
+    Private Shared Function RowOf(g As DataGridView, col As Integer, value As Object) As Integer
+        For Each r As DataGridViewRow In g.Rows
+            If CStr(r.Cells(col).Value) = CStr(value) Then Return r.Index
+        Next
+        Return -1
+    End Function
+
+    ''' <summary>The text the print viewer shows (report name, parameters, rows).</summary>
+    Private Shared Function Page() As String
+        Return Forms.Print.crv.Controls("txtpage").Text
+    End Function
+
     Private Shared Sub Press(c As Control, key As Keys)
         GetType(Control).GetMethod("OnKeyDown", Flags).Invoke(c, {New KeyEventArgs(key)})
     End Sub
@@ -92,8 +124,8 @@ Public Class IpdTests
         End Sub
 
         ''' <summary>An admission written as addnewipd writes it, for the tests of the screens that follow it.</summary>
-        Public Function Admit(Optional admitted As String = "2026-12-01 10:00:00") As Integer
-            Return Insert("insert into tblIPD_Header values (1,getdate(),'X" & Tag & "'," & Patient & ",'" & admitted & "','No','0','0','0','0','1900-01-01'," & Doctor & "," & Referrer & ",'','MRD'," & Ward & "," & Bed & "," & Tpa & ",'','Area','L1','2026-12-01','No')")
+        Public Function Admit(admitted As Date) As Integer
+            Return Insert("insert into tblIPD_Header values (1,getdate(),'X" & Tag & "'," & Patient & ",'" & Sql(admitted) & "','No','0','0','0','0','1900-01-01'," & Doctor & "," & Referrer & ",'','MRD'," & Ward & "," & Bed & "," & Tpa & ",'','Area','L1','2026-12-01','No')")
         End Function
     End Class
 
@@ -161,5 +193,104 @@ Public Class IpdTests
         Assert.Equal("Moved " & m.Tag, CStr(h("area")))
         Assert.Equal(m.Patient, CInt(h("patient_id")))
         Assert.Equal(1, Db.Query("select * from tbldoctor where docname='NewRef " & m.Tag & "'").Rows.Count)
+    End Sub
+
+    <Fact>
+    Public Sub IpdEntriesListMoneySearchesAdmittedOpensAndDeletes()
+        Ready()
+        Dim m As New Masters
+        Dim id = m.Admit(Today.AddDays(-3).AddHours(10))
+        Money(id, m.Patient, {{2, 500}, {1, 300}}, {400, 200}, 100, 50)
+        Run(Sub()
+                Forms.MDIParent1.mnuipdreport.PerformClick()
+                Dim f = Forms.frmIPDreport
+                f.cbadm.Checked = True
+                f.dtp1.Value = Today.AddDays(-7)
+                f.dtp2.Value = Today
+                f.cbpatient.Checked = True
+                f.txtname.Text = m.Mobile
+                PickByEnter(f.lstproduct, CStr(m.Patient))
+                f.cbdoctor.Checked = True
+                f.cmbdoctor.SelectedValue = m.Doctor
+                f.btnSearch.PerformClick()
+                Assert.True(f.dgv.Visible)
+                Assert.Equal(1, f.dgv.Rows.Count)
+                Dim r = f.dgv.Rows(0)
+                Assert.Equal(CStr(id), CStr(r.Cells(5).Value))
+                Assert.Equal("Admitted", r.Cells(3).Value)
+                Assert.Equal({1300D, 600D, 100D, 50D, 650D}, {16, 17, 18, 19, 20}.Select(Function(c) CDec(r.Cells(c).Value)).ToArray())
+                Assert.Equal("TPA " & m.Tag, r.Cells(24).Value)
+                f.Button1.PerformClick()
+                Dim a = RowOf(f.dgv, 5, id)
+                Assert.True(a >= 0)
+                Assert.True(f.dgv.Rows.Cast(Of DataGridViewRow).All(Function(x) CStr(x.Cells(3).Value) = "Admitted"))
+                ClickCell(f.dgv, 0, a)
+                Assert.Equal(CStr(id), Forms.ipdupdate.txtid.Text)
+                Ui.Answer = DialogResult.Yes
+                ClickCell(f.dgv, 1, a)
+                Assert.Equal({"Do You Want To Delete Data Permanently ?", "Data Deleted Successfully"}, Ui.Messages)
+                f.Close()
+            End Sub)
+        Assert.Empty(Db.Query("select * from tblIPD_Header where IPD_ID=" & id).Rows)
+        Assert.Empty(Db.Query("select * from tblIpdBillingDetails where IPD_ID=" & id).Rows)
+        Assert.Empty(Db.Query("select * from tblreceipt_header where RefID=" & id).Rows)
+    End Sub
+
+    <Fact>
+    Public Sub DischargedListSearchesByDatesDoctorUserPatientOpensAndBulkDeletes()
+        Ready()
+        Dim m As New Masters
+        Dim a = m.Admit(Today.AddDays(-20).AddHours(9))
+        Dim b = m.Admit(Today.AddDays(-2).AddHours(9))
+        Dim c = m.Admit(Today.AddDays(-4).AddHours(9))
+        Money(a, m.Patient, {{3, 100}}, {250}, 0, 0)
+        For Each x In {a, c}
+            Db.Query("insert into tblipddischarge values (1,'" & Sql(Today.AddDays(If(x = a, -1, -3)).AddHours(12)) & "'," & x & ",'','','','','','','','','','','Normal','D" & CInt(Now.ToString("yy")) & "/" & (700 + x) & "','')")
+        Next
+        Dim admin = CInt(Scalar("select id from tbluser where userid='admin'"))
+        Run(Sub()
+                Forms.MDIParent1.mnuipddischarged.PerformClick()
+                Dim f = Forms.ipdreport_discharged
+                Dim found = Function() f.dgv.Rows.Cast(Of DataGridViewRow).Where(Function(g) f.dgv.Visible).Select(Function(g) CInt(g.Cells(5).Value)).Where(Function(i) i = a Or i = b Or i = c).OrderBy(Function(i) i).ToArray()
+                f.cbpatient.Checked = True
+                f.txtname.Text = m.Mobile
+                PickByEnter(f.lstproduct, CStr(m.Patient))
+                f.btnSearch.PerformClick()
+                Assert.Equal({a, c}, found())
+                Dim r = f.dgv.Rows(RowOf(f.dgv, 5, a))
+                Assert.Equal("Discharged", r.Cells(3).Value)
+                Assert.Equal({300D, 250D, 0D, 0D, 50D}, {16, 17, 18, 19, 20}.Select(Function(i) CDec(r.Cells(i).Value)).ToArray())
+                f.cbddate.Checked = True
+                f.dtp3.Value = Today.AddDays(-2)
+                f.dtp4.Value = Today
+                f.btnSearch.PerformClick()
+                Assert.Equal({a}, found())
+                f.cbddate.Checked = False
+                f.cbadm.Checked = True
+                f.dtp1.Value = Today.AddDays(-5)
+                f.dtp2.Value = Today.AddDays(-4)
+                f.btnSearch.PerformClick()
+                Assert.Equal({c}, found())
+                f.cbadm.Checked = False
+                f.cbuser.Checked = True
+                f.cmbuser.SelectedValue = admin
+                f.cbdoctor.Checked = True
+                f.cmbdoctor.SelectedValue = m.Doctor
+                f.btnSearch.PerformClick()
+                Assert.Equal({a, c}, found())
+                ClickCell(f.dgv, 0, RowOf(f.dgv, 5, c))
+                Assert.Equal(CStr(c), Forms.ipdupdate.txtid.Text)
+                Assert.True(f.Button1.Visible)
+                f.dgv.Rows(RowOf(f.dgv, 5, a)).Cells("SN").Value = True
+                Ui.Answer = DialogResult.Yes
+                f.Button1.PerformClick()
+                Assert.Equal({"Do You Want To Delete Data Permanently ?", "Data Deleted Successfully"}, Ui.Messages)
+                Assert.Equal({c}, found())
+                f.Close()
+            End Sub)
+        Assert.Empty(Db.Query("select * from tblIPD_Header where IPD_ID=" & a).Rows)
+        Assert.Empty(Db.Query("select * from tblipddischarge where IPD_ID=" & a).Rows)
+        Assert.Empty(Db.Query("select * from tblIpdBillingDetails where IPD_ID=" & a).Rows)
+        Assert.Equal(2, Db.Query("select * from tblIPD_Header where IPD_ID in (" & b & "," & c & ")").Rows.Count)
     End Sub
 End Class

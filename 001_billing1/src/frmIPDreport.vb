@@ -77,10 +77,10 @@ Public Class frmIPDreport
             ' Each clause begins with "and" because it is appended after the fixed WHERE
             ' conditions. The matching parameter is added below only when the same box is ticked,
             ' so the two checks must stay paired.
-            docstr = "and c.hdid=@hdid"
+            docstr = "and c.hdid=@hdid "
         End If
         If cbuser.Checked = True Then
-            userstr = "and a.user_id=@userid"
+            userstr = "and a.user_id=@userid "
         End If
 
         If cbpatient.Checked = True Then
