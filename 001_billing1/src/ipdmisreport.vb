@@ -70,24 +70,24 @@ Public Class ipdmisreport
         End If
 
         If cbdoctor.Checked = True Then
-            docqrystr = "and c.hdid=@docid"
+            docqrystr = "and c.hdid=@docid "
             ' A checked filter needs a list item selected. With none selected, SelectedValue is
             ' Nothing and ToString throws.
             prms.Add(New SqlParameter("@docid", cmbdoctor.SelectedValue.ToString()))
         End If
 
         If cbtpa.Checked = True Then
-            tpaqrystr = "and a.incco=@tpaid"
+            tpaqrystr = "and a.incco=@tpaid "
             prms.Add(New SqlParameter("@tpaid", cmbtpa.SelectedValue.ToString()))
         End If
 
         If cbuser.Checked = True Then
-            userqrystr = "and a.user_id=@userid"
+            userqrystr = "and a.user_id=@userid "
             prms.Add(New SqlParameter("@userid", cmbuser.SelectedValue.ToString()))
         End If
 
         If cbrefby.Checked = True Then
-            refbyqrystr = "and a.refby=@refby"
+            refbyqrystr = "and a.refby=@refby "
             prms.Add(New SqlParameter("@refby", cmbrefby.SelectedValue.ToString()))
         End If
 
@@ -146,22 +146,22 @@ Public Class ipdmisreport
         End If
 
         If cbdoctor.Checked = True Then
-            docqrystr = "and c.hdid=@docid"
+            docqrystr = "and c.hdid=@docid "
             prms.Add(New SqlParameter("@docid", cmbdoctor.SelectedValue.ToString()))
         End If
 
         If cbtpa.Checked = True Then
-            tpaqrystr = "and a.incco=@tpaid"
+            tpaqrystr = "and a.incco=@tpaid "
             prms.Add(New SqlParameter("@tpaid", cmbtpa.SelectedValue.ToString()))
         End If
 
         If cbuser.Checked = True Then
-            userqrystr = "and a.user_id=@userid"
+            userqrystr = "and a.user_id=@userid "
             prms.Add(New SqlParameter("@userid", cmbuser.SelectedValue.ToString()))
         End If
 
         If cbrefby.Checked = True Then
-            refbyqrystr = "and a.refby=@refby"
+            refbyqrystr = "and a.refby=@refby "
             prms.Add(New SqlParameter("@refby", cmbrefby.SelectedValue.ToString()))
         End If
 
@@ -220,23 +220,23 @@ Public Class ipdmisreport
         If cbdoctor.Checked = True Then
             ' Here the doctor is matched on the stay's kp column; in the admission query the same
             ' value is reached through c.hdid.
-            docqrystr = "and c.kp=@docid"
+            docqrystr = "and c.kp=@docid "
             prms.Add(New SqlParameter("@docid", cmbdoctor.SelectedValue.ToString()))
         End If
 
         If cbtpa.Checked = True Then
-            tpaqrystr = "and c.incco=@tpaid"
+            tpaqrystr = "and c.incco=@tpaid "
             prms.Add(New SqlParameter("@tpaid", cmbtpa.SelectedValue.ToString()))
         End If
 
         If cbuser.Checked = True Then
             ' Filters on the user who entered the receipt, not the user who admitted the patient.
-            userqrystr = "and b.user_id=@userid"
+            userqrystr = "and b.user_id=@userid "
             prms.Add(New SqlParameter("@userid", cmbuser.SelectedValue.ToString()))
         End If
 
         If cbrefby.Checked = True Then
-            refbyqrystr = "and c.refby=@refby"
+            refbyqrystr = "and c.refby=@refby "
             prms.Add(New SqlParameter("@refby", cmbrefby.SelectedValue.ToString()))
         End If
 
@@ -282,23 +282,23 @@ Public Class ipdmisreport
         End If
 
         If cbdoctor.Checked = True Then
-            docqrystr = "and c.kp=@docid"
+            docqrystr = "and c.kp=@docid "
             prms.Add(New SqlParameter("@docid", cmbdoctor.SelectedValue.ToString()))
         End If
 
         If cbtpa.Checked = True Then
-            tpaqrystr = "and c.incco=@tpaid"
+            tpaqrystr = "and c.incco=@tpaid "
             prms.Add(New SqlParameter("@tpaid", cmbtpa.SelectedValue.ToString()))
         End If
 
         If cbuser.Checked = True Then
             ' Filters on the user recorded on the refund.
-            userqrystr = "and a.userid=@userid"
+            userqrystr = "and a.userid=@userid "
             prms.Add(New SqlParameter("@userid", cmbuser.SelectedValue.ToString()))
         End If
 
         If cbrefby.Checked = True Then
-            refbyqrystr = "and c.refby=@refby"
+            refbyqrystr = "and c.refby=@refby "
             prms.Add(New SqlParameter("@refby", cmbrefby.SelectedValue.ToString()))
         End If
 

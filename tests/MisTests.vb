@@ -1,0 +1,671 @@
+Imports System.IO
+Imports billing1
+
+''' <summary>
+''' MIS reports, stock reports and settings (issue 12): cashbookreport, opdmisreport, ipdmisreport, testmisreport,
+''' Print's day-wise and product-wise stock reports and database_setup, opened from MDIParent1's menus, on OPD, test,
+''' IPD, refund and voucher rows inserted here.
+''' </summary>
+Public Class MisTests
+
+    ''' <summary>The ids of one set of input rows.</summary>
+    Private Class Input
+        Public Adm, Clerk, DocA, DocB, RefA, RefB, TpaA, TpaB, PatA, PatB, Ward, Bed As String
+    End Class
+
+    Private Shared Function NewId(sql As String) As String
+        Return CInt(Db.Query(sql & "; select scope_identity()").Rows(0)(0)).ToString()
+    End Function
+
+    Private Shared Function Sql(d As Date) As String
+        Return d.ToString("yyyy-MM-dd")
+    End Function
+
+    ''' <summary>Masters for one test: a second user, two hospital doctors, two referring doctors, two TPA companies,
+    ''' two patients, a ward and a bed, all named after the tag.</summary>
+    Private Shared Function Arrange(tag As String) As Input
+        Dim r As New Input
+        r.Adm = Db.Query("select id from tbluser where userid='admin'").Rows(0)(0).ToString()
+        r.Clerk = NewId("insert into tbluser (userid,pass,User_role,access,[level]) values ('" & tag & "clerk','','User','','')")
+        r.DocA = NewId("insert into tblhospital_doctors (hdname,department,degree,docregno) values ('" & tag & " DrA','General','MBBS','RA')")
+        r.DocB = NewId("insert into tblhospital_doctors (hdname,department,degree,docregno) values ('" & tag & " DrB','Ortho','MS','RB')")
+        r.RefA = NewId("insert into tbldoctor (docname,docaddress,doccontact) values ('" & tag & " RefA','','')")
+        r.RefB = NewId("insert into tbldoctor (docname,docaddress,doccontact) values ('" & tag & " RefB','','')")
+        r.TpaA = NewId("insert into tbltpacompany (tpaname) values ('" & tag & " TpaA')")
+        r.TpaB = NewId("insert into tbltpacompany (tpaname) values ('" & tag & " TpaB')")
+        r.PatA = NewId("insert into tblpatient (edate,pid,name,mobile,gender,age,adress,title,dmy) values ('2033-01-01','M1','" & tag & " PatA','9811100001','Male',41,'1 Mis Road','Mr','Y')")
+        r.PatB = NewId("insert into tblpatient (edate,pid,name,mobile,gender,age,adress,title,dmy) values ('2033-01-01','M2','" & tag & " PatB','9811100002','Female',35,'2 Mis Road','Mrs','Y')")
+        r.Ward = NewId("insert into tblward (wname) values ('" & tag & "W')")
+        r.Bed = NewId("insert into tblbed (wid,bname) values (" & r.Ward & ",'" & tag & "B')")
+        Return r
+    End Function
+
+    ''' <summary>An OPD appointment as NewAppointment stores it (notes = doctor, f1 = TPA, f2 = referring doctor).</summary>
+    Private Shared Function Opd(r As Input, day As Date, pat As String, doc As String, tpa As String, ref As String, user As String, amount As Decimal, reg As Decimal, status As String, invno As String) As String
+        Return NewId("insert into tblappointment (patient_id,adate,atime,notes,pstatus,amount,mode,d_status,invno,userid,dailyno,f1,f2) values (" & pat & ",'" & Sql(day) & "','10:00','" & doc & "','" & status & "'," & amount & ",'Cash'," & reg & ",'" & invno & "'," & user & ",1," & tpa & "," & ref & ")")
+    End Function
+
+    ''' <summary>An admission as addnewipd stores it.</summary>
+    Private Shared Function Admit(r As Input, day As Date, pat As String, doc As String, tpa As String, ref As String, user As String, sn As String, Optional discount As Decimal = 0) As String
+        Return NewId("insert into tblIPD_Header (user_id,entrydate,SN,patient_id,admit,discharge,subtotal,disper,Disamt,total,dischargedate,kp,refby,ward,bed,incco,mlc) values (" & user & ",'" & Sql(day) & "','" & sn & "'," & pat & ",'" & Sql(day) & "','No',0,0," & discount & ",0,'1900-01-01','" & doc & "'," & ref & ",'" & r.Ward & "','" & r.Bed & "','" & tpa & "','No')")
+    End Function
+
+    ''' <summary>An IPD receipt (header and one payment line) as ipd_receipt stores it.</summary>
+    Private Shared Function Receipt(ipd As String, pat As String, day As Date, user As String, recsn As String, amount As Decimal, mode As String) As String
+        Dim rh = NewId("insert into tblreceipt_header (user_id,entrydate,patient_id,Rec_SN,billing_from,RefID,paymentdesc) values (" & user & ",'" & Sql(day) & "'," & pat & ",'" & recsn & "','IPD'," & ipd & ",'')")
+        Db.Query("insert into tblreceipt_PaymentMode (rh_id,mode,amount,remarks) values (" & rh & ",'" & mode & "'," & amount & ",'" & recsn & " note')")
+        Return rh
+    End Function
+
+    Private Shared Function Refund(ipd As String, day As Date, user As String, no As String, amount As Decimal) As String
+        Return NewId("insert into tblipdrefund (IPD_ID,userid,refundedate,refundno,refundamt,refundmode) values (" & ipd & "," & user & ",'" & Sql(day) & "','" & no & "'," & amount & ",'Cash')")
+    End Function
+
+    ''' <summary>A test invoice as frmSalesInvoiceEntry stores it (f1 = doctor, f3 = TPA), with one receipt.</summary>
+    Private Shared Function Invoice(day As Date, pat As String, doc As String, tpa As String, user As String, invno As String, total As Decimal, paid As Decimal) As String
+        Dim id = NewId("insert into tblOPDInvoiceHeader (invno,clientid,edate,disper,othercharges,paidamount,paymenttype,remarks,subtotal,discount,total,balance,status,due,updatedate,userid,f1,f2,f3) values ('" & invno & "'," & pat & ",'" & Sql(day) & "',0,0," & paid & ",'Cash','" & invno & " rem'," & total & ",0," & total & ",0,'',0,'" & Sql(day) & "'," & user & "," & doc & ",1," & tpa & ")")
+        Db.Query("insert into tblOPDInvoicereceipt (headerid,tdate,tamount,tremark,tuserid,tmode) values (" & id & ",'" & Sql(day) & "'," & paid & ",'" & invno & " paid'," & user & ",'Cash')")
+        Return id
+    End Function
+
+    ''' <summary>The viewer's page.</summary>
+    Private Shared Function Page(crv As CrystalDecisions.Windows.Forms.CrystalReportViewer) As String
+        Return crv.Controls("txtpage").Text
+    End Function
+
+    ''' <summary>The rows of the page's first table, as column name to cell text (grid or row-by-row layout).</summary>
+    Private Shared Function RowsOf(text As String) As List(Of Dictionary(Of String, String))
+        Dim lines = text.Split({vbCrLf}, StringSplitOptions.None)
+        Dim result As New List(Of Dictionary(Of String, String))
+        Dim i = Array.FindIndex(lines, Function(l) l.StartsWith("Table "))
+        If i < 0 OrElse i + 1 >= lines.Length Then Return result
+        If lines(i + 1).StartsWith("  Row ") Then
+            For Each l In lines.Skip(i + 1).TakeWhile(Function(x) x <> "")
+                If l.StartsWith("  Row ") Then
+                    result.Add(New Dictionary(Of String, String))
+                Else
+                    Dim k = l.IndexOf(": ")
+                    result.Last()(l.Substring(4, k - 4)) = l.Substring(k + 2)
+                End If
+            Next
+        Else
+            Dim header = lines(i + 1), rule = lines(i + 2)
+            Dim spans As New List(Of Integer())
+            Dim p = 2
+            While p < rule.Length
+                Dim e = rule.IndexOf(" "c, p)
+                If e < 0 Then e = rule.Length
+                spans.Add({p, e - p})
+                p = e + 2
+            End While
+            For Each l In lines.Skip(i + 3).TakeWhile(Function(x) x <> "")
+                Dim row As New Dictionary(Of String, String)
+                For Each s In spans
+                    Dim name = header.PadRight(s(0) + s(1)).Substring(s(0), s(1)).Trim()
+                    row(name) = l.PadRight(s(0) + s(1)).Substring(s(0), s(1)).Trim()
+                Next
+                result.Add(row)
+            Next
+        End If
+        Return result
+    End Function
+
+    ''' <summary>The rows whose column holds one of the values given (input rows of this test only).</summary>
+    Private Shared Function Only(rows As List(Of Dictionary(Of String, String)), column As String, ParamArray values As String()) As List(Of Dictionary(Of String, String))
+        Return rows.Where(Function(x) values.Contains(x(column))).ToList()
+    End Function
+
+    Private Shared Function Column(rows As List(Of Dictionary(Of String, String)), name As String) As String()
+        Return rows.Select(Function(x) x(name)).ToArray()
+    End Function
+
+    ''' <summary>cups-pdf writes under the PDF folder of the home (from passwd) of the user the job runs as.</summary>
+    Private Shared Function PdfFolder() As String
+        For Each line In File.ReadAllLines("/etc/passwd")
+            Dim f = line.Split(":"c)
+            If f(0) = Environment.UserName Then Return Path.Combine(f(5), "PDF")
+        Next
+        Throw New Exception("no passwd entry for " & Environment.UserName)
+    End Function
+
+    Private Shared Function PdfFiles() As String()
+        Dim folder = PdfFolder()
+        Return If(Directory.Exists(folder), Directory.GetFiles(folder, "*.pdf"), New String() {})
+    End Function
+
+    ''' <summary>The text of the first new PDF holding the mark (Ghostscript reads it), waiting for cups-pdf.</summary>
+    Private Shared Function Printed(before As String(), mark As String) As String
+        For i = 1 To 60
+            For Each file In PdfFiles().Except(before)
+                Dim gs = Process.Start(New ProcessStartInfo("gs", "-q -dNOPAUSE -dBATCH -dSAFER -sDEVICE=txtwrite -sOutputFile=- """ & file & """") With {
+                                           .UseShellExecute = False, .RedirectStandardOutput = True, .RedirectStandardError = True})
+                Dim text = gs.StandardOutput.ReadToEnd()
+                gs.WaitForExit()
+                If gs.ExitCode = 0 AndAlso text.Contains(mark) Then Return text
+            Next
+            Threading.Thread.Sleep(500)
+        Next
+        Return Nothing
+    End Function
+
+    Private Shared Function Hospital() As String
+        Dim h = ""
+        Ui.Run(Sub() h = billing1.My.MyProject.Forms.MDIParent1.Hospital.Text)
+        Return h
+    End Function
+
+    ' ---------------------------------------------------------------- cash book
+
+    ''' <summary>Runs the cash book's Collection Report for the range; returns Print's page.</summary>
+    Private Shared Function CashBook(from As Date, till As Date) As String
+        Dim text As String = Nothing
+        Ui.Run(Sub()
+                   Dim f = billing1.My.MyProject.Forms
+                   f.MDIParent1.mnucashbook.PerformClick()
+                   f.cashbookreport.dtp1.Value = from
+                   f.cashbookreport.dtp2.Value = till
+                   f.cashbookreport.Button2.PerformClick()
+                   text = Page(f.Print.crv)
+               End Sub)
+        Return text
+    End Function
+
+    Private Shared Sub Voucher(r As Input, day As Date, account As String, dr As Decimal, cr As Decimal, refno As String)
+        Dim acc = NewId("insert into tblaccount (accname,accmobile,accadress,f1,f2) values ('" & account & "','9822','','',0)")
+        Db.Query("insert into tblcbheader (accid,category,dr,cr,mode,remarks,entry_datetime,entry_user,refno) values ('" & acc & "','" & If(dr > 0, "Payment", "Receipt") & "'," & dr & "," & cr & ",'Cash','" & refno & " note','" & Sql(day) & "'," & r.Adm & ",'" & refno & "')")
+    End Sub
+
+    <Fact>
+    Public Sub CashBookShowsTheDaysRowsAndPrints()
+        Db.Ready()
+        Dim r = Arrange("MisCb")
+        Dim day = New Date(2033, 5, 10)
+        Opd(r, day, r.PatA, r.DocA, r.TpaA, r.RefA, r.Adm, 300, 50, "New", "MCB-OPD1")
+        Invoice(day, r.PatB, r.DocA, r.TpaA, r.Adm, "MCB-T1", 900, 400)
+        Dim ipd = Admit(r, day, r.PatA, r.DocA, r.TpaA, r.RefA, r.Adm, "MCB-IPD")
+        Receipt(ipd, r.PatA, day, r.Adm, "MCB-R1", 1000, "Cash")
+        Refund(ipd, day, r.Adm, "MCB-RF", 150)
+        Voucher(r, day, "MisCb Stores", 75, 0, "MCB-V1")
+
+        Dim text = CashBook(day, day)
+        Dim shownDay = ""
+        Ui.Run(Sub() shownDay = billing1.My.MyProject.Forms.cashbookreport.dtp1.Text)
+        Assert.StartsWith("cashbookdetails" & vbCrLf, text)
+        Assert.Contains("  edt: " & shownDay & vbCrLf & "  lab: " & Hospital() & vbCrLf & "  rptname: Cash Book" & vbCrLf & "  sdt: " & shownDay & vbCrLf, text)
+        ' One row of each kind, ordered by head (descending) within the day; OPD takes amount plus registration.
+        Dim rows = RowsOf(text)
+        Assert.Equal({"VOUCHER", "TEST", "REFUND", "OPD", "IPD"}, Column(rows, "Head"))
+        Assert.Equal({"MCB-V1", "MCB-T1", "MCB-RF", "MCB-OPD1", "MCB-R1"}, Column(rows, "OPDNo"))
+        Assert.Equal({"MisCb Stores", "MisCb PatB", "MisCb PatA", "MisCb PatA", "MisCb PatA"}, Column(rows, "Patient Name"))
+        Assert.Equal({"75.00", "0.00", "150.00", "0.00", "0.00"}, Column(rows, "DR"))
+        Assert.Equal({"0.00", "400.00", "0.00", "350.00", "1000.00"}, Column(rows, "CR"))
+        ' The doctor of the OPD visit and of the test invoice.
+        Assert.Equal({"", "MisCb DrA", "", "MisCb DrA", ""}, Column(rows, "Doctor"))
+
+        ' Print's Print button: the page goes to the default printer (CUPS PDF).
+        Dim before = PdfFiles()
+        Ui.Run(Sub() billing1.My.MyProject.Forms.Print.Button1.PerformClick())
+        Dim pdf = Printed(before, "MCB-OPD1")
+        Assert.NotNull(pdf)
+        Assert.Contains("cashbookdetails", pdf)
+        Assert.Contains("MCB-R1", pdf)
+        Ui.Run(Sub() billing1.My.MyProject.Forms.cashbookreport.Close())
+    End Sub
+
+    <Fact>
+    Public Sub CashBookRangeTakesBothEndDaysOrdersByDateAndSaysWhenEmpty()
+        Db.Ready()
+        Dim r = Arrange("MisCr")
+        Dim d1 = New Date(2033, 5, 20), d2 = New Date(2033, 5, 21)
+        Opd(r, d1.AddDays(-1), r.PatA, r.DocA, r.TpaA, r.RefA, r.Adm, 111, 0, "New", "MCR-OUT1")
+        Opd(r, d2, r.PatA, r.DocA, r.TpaA, r.RefA, r.Clerk, 200, 0, "Old", "MCR-OPD2")
+        Voucher(r, d2, "MisCr Rent", 0, 60, "MCR-V2")
+        Invoice(d1, r.PatB, r.DocB, r.TpaB, r.Clerk, "MCR-T1", 500, 500)
+        Opd(r, d1, r.PatB, r.DocB, r.TpaB, r.RefB, r.Adm, 100, 25, "New", "MCR-OPD1")
+        Dim ipd = Admit(r, d1, r.PatB, r.DocB, r.TpaB, r.RefB, r.Adm, "MCR-IPD")
+        Refund(ipd, d2, r.Adm, "MCR-RF", 40)
+        Receipt(ipd, r.PatB, d2.AddDays(1), r.Adm, "MCR-OUT2", 90, "Cash")
+
+        Dim rows = RowsOf(CashBook(d1, d2))
+        Assert.Equal({"MCR-T1", "MCR-OPD1", "MCR-V2", "MCR-RF", "MCR-OPD2"}, Column(rows, "OPDNo"))
+        Assert.Equal({"500.00", "125.00", "60.00", "0.00", "200.00"}, Column(rows, "CR"))
+        Assert.Equal({"0.00", "0.00", "0.00", "40.00", "0.00"}, Column(rows, "DR"))
+        Assert.Equal({"MisCrclerk", "admin", "admin", "", "MisCrclerk"}, Column(rows, "User"))
+
+        ' A range with no rows: a message, and Print keeps the last report.
+        Dim shown As String = Nothing
+        Ui.Run(Sub() shown = Page(billing1.My.MyProject.Forms.Print.crv))
+        Assert.Equal(shown, CashBook(New Date(2033, 5, 25), New Date(2033, 5, 26)))
+        Assert.Equal({"No Data Found."}, Ui.Messages)
+        Ui.Run(Sub() billing1.My.MyProject.Forms.cashbookreport.Close())
+    End Sub
+
+    ' ---------------------------------------------------------------- OPD MIS
+
+    ''' <summary>opdmisreport from the MIS menu with the range and the filters the setup checks; Print; the viewer's page.</summary>
+    Private Shared Function OpdMis(from As Date, till As Date, setup As Action(Of billing1.opdmisreport)) As String
+        Dim text As String = Nothing
+        Ui.Run(Sub()
+                   Dim f = billing1.My.MyProject.Forms
+                   f.MDIParent1.mnuopdmis.PerformClick()
+                   Dim m = f.opdmisreport
+                   m.dtp1.Value = from
+                   m.dtp2.Value = till
+                   For Each c In {m.CheckBox1, m.CheckBox2, m.CheckBox3, m.CheckBox4, m.CheckBox01}
+                       c.Checked = False
+                   Next
+                   setup(m)
+                   m.Button3.PerformClick()
+                   text = Page(m.crv)
+               End Sub)
+        Return text
+    End Function
+
+    <Fact>
+    Public Sub OpdMisShowsTheRangesVisitsAndPrints()
+        Db.Ready()
+        Dim r = Arrange("MisOp")
+        Dim day = New Date(2033, 6, 10)
+        Opd(r, day, r.PatA, r.DocA, r.TpaA, r.RefA, r.Adm, 300, 50, "New", "MOP-1")
+        Opd(r, day.AddDays(1), r.PatB, r.DocB, r.TpaB, r.RefB, r.Clerk, 200, 0, "Old", "MOP-2")
+        Opd(r, day.AddDays(2), r.PatB, r.DocB, r.TpaB, r.RefB, r.Clerk, 200, 0, "Old", "MOP-OUT")
+
+        Dim text = OpdMis(day, day.AddDays(1), Sub(m)
+                                                  End Sub)
+        Assert.StartsWith("opdmisreport_detailed" & vbCrLf, text)
+        Dim rows = RowsOf(text)
+        Assert.Equal({"MOP-1", "MOP-2"}, Column(rows, "invno"))
+        Assert.Equal({"MisOp PatA", "MisOp PatB"}, Column(rows, "name"))
+        Assert.Equal({"MisOp DrA", "MisOp DrB"}, Column(rows, "hdname"))
+        Assert.Equal({"MisOp RefA", "MisOp RefB"}, Column(rows, "docname"))
+        Assert.Equal({"MisOp TpaA", "MisOp TpaB"}, Column(rows, "tpaname"))
+        Assert.Equal({"admin", "MisOpclerk"}, Column(rows, "userid"))
+        Assert.Equal({"300.00", "200.00"}, Column(rows, "amount"))
+
+        ' The viewer's print prints the page shown to the default printer.
+        Dim before = PdfFiles()
+        Ui.Run(Sub() billing1.My.MyProject.Forms.opdmisreport.crv.PrintReport())
+        Dim pdf = Printed(before, "MOP-2")
+        Assert.NotNull(pdf)
+        Assert.Contains("opdmisreport_detailed", pdf)
+        Ui.Run(Sub() billing1.My.MyProject.Forms.opdmisreport.Close())
+    End Sub
+
+    <Fact>
+    Public Sub OpdMisFiltersByUserReferrerTpaDoctorAndStatus()
+        Db.Ready()
+        Dim r = Arrange("MisOf")
+        Dim day = New Date(2033, 6, 20)
+        Opd(r, day, r.PatA, r.DocA, r.TpaA, r.RefA, r.Adm, 100, 0, "New", "MOF-1")
+        Opd(r, day, r.PatB, r.DocB, r.TpaB, r.RefB, r.Clerk, 100, 0, "Old", "MOF-2")
+        Opd(r, day, r.PatA, r.DocA, r.TpaB, r.RefB, r.Clerk, 100, 0, "New", "MOF-3")
+        Opd(r, day, r.PatB, r.DocB, r.TpaA, r.RefA, r.Adm, 100, 0, "Emergency", "MOF-4")
+        Dim inv = Function(setup As Action(Of billing1.opdmisreport)) Column(RowsOf(OpdMis(day, day, setup)), "invno")
+
+        Assert.Equal({"MOF-2", "MOF-3"}, inv(Sub(m)
+                                                 m.CheckBox1.Checked = True
+                                                 m.cmbuser.SelectedValue = CInt(r.Clerk)
+                                             End Sub))
+        Assert.Equal({"MOF-1", "MOF-4"}, inv(Sub(m)
+                                                 m.CheckBox2.Checked = True
+                                                 m.cmbrefby.SelectedValue = CInt(r.RefA)
+                                             End Sub))
+        Assert.Equal({"MOF-2", "MOF-3"}, inv(Sub(m)
+                                                 m.CheckBox3.Checked = True
+                                                 m.cmbtpa.SelectedValue = CInt(r.TpaB)
+                                             End Sub))
+        Assert.Equal({"MOF-2", "MOF-4"}, inv(Sub(m)
+                                                 m.CheckBox4.Checked = True
+                                                 m.cmbdoctor.SelectedValue = CInt(r.DocB)
+                                             End Sub))
+        Assert.Equal({"MOF-4"}, inv(Sub(m)
+                                        m.CheckBox01.Checked = True
+                                        m.cmbstatus.Text = "Emergency"
+                                    End Sub))
+        ' All five together.
+        Dim all = Sub(m As billing1.opdmisreport)
+                      m.CheckBox1.Checked = True : m.cmbuser.SelectedValue = CInt(r.Clerk)
+                      m.CheckBox2.Checked = True : m.cmbrefby.SelectedValue = CInt(r.RefB)
+                      m.CheckBox3.Checked = True : m.cmbtpa.SelectedValue = CInt(r.TpaB)
+                      m.CheckBox4.Checked = True : m.cmbdoctor.SelectedValue = CInt(r.DocA)
+                      m.CheckBox01.Checked = True : m.cmbstatus.Text = "New"
+                  End Sub
+        Dim text = OpdMis(day, day, all)
+        Assert.Equal({"MOF-3"}, Column(RowsOf(text), "invno"))
+        ' Nothing matching: the viewer keeps what it showed.
+        Assert.Equal(text, OpdMis(day, day, Sub(m)
+                                                all(m)
+                                                m.cmbstatus.Text = "FREE"
+                                            End Sub))
+        Ui.Run(Sub() billing1.My.MyProject.Forms.opdmisreport.Close())
+    End Sub
+
+    ' ---------------------------------------------------------------- IPD MIS
+
+    ''' <summary>Three admissions: 1 (day, A-side masters, admin; bill 2x500+1x250, discount 100, receipts 1000 and
+    ''' 200 by the clerk the next day, refund 150 and discharge two days on), 2 (next day, B-side, clerk; receipt 300
+    ''' and refund 50 that day by the clerk, discharge three days on), 3 (four days on, doctor A, TPA B, referrer B).</summary>
+    Private Shared Sub ArrangeIpd(r As Input, tag As String, day As Date)
+        Dim i1 = Admit(r, day, r.PatA, r.DocA, r.TpaA, r.RefA, r.Adm, tag & "-1", 100)
+        Db.Query("insert into tblIpdBillingDetails (IPD_ID,user_id,entrydate,head,descrip,qty,unit,rate,amount) values (" & i1 & "," & r.Adm & ",'" & Sql(day) & "','Room','',2,'Day',500,500); insert into tblIpdBillingDetails (IPD_ID,user_id,entrydate,head,descrip,qty,unit,rate,amount) values (" & i1 & "," & r.Adm & ",'" & Sql(day) & "','Visit','',1,'No',250,250)")
+        Receipt(i1, r.PatA, day, r.Adm, tag & "-R1", 1000, "Cash")
+        Receipt(i1, r.PatA, day.AddDays(1), r.Clerk, tag & "-R2", 200, "Card")
+        Refund(i1, day.AddDays(2), r.Adm, tag & "-F1", 150)
+        Db.Query("insert into tblipddischarge (user_id,entrydate,IPD_ID,distype,disno) values (" & r.Adm & ",'" & Sql(day.AddDays(2)) & "'," & i1 & ",'Normal','" & tag & "-D1')")
+        Dim i2 = Admit(r, day.AddDays(1), r.PatB, r.DocB, r.TpaB, r.RefB, r.Clerk, tag & "-2")
+        Receipt(i2, r.PatB, day.AddDays(1), r.Clerk, tag & "-R3", 300, "Cash")
+        Refund(i2, day.AddDays(1), r.Clerk, tag & "-F2", 50)
+        Db.Query("insert into tblipddischarge (user_id,entrydate,IPD_ID,distype,disno) values (" & r.Clerk & ",'" & Sql(day.AddDays(3)) & "'," & i2 & ",'Normal','" & tag & "-D2')")
+        Admit(r, day.AddDays(4), r.PatA, r.DocA, r.TpaB, r.RefB, r.Adm, tag & "-3")
+    End Sub
+
+    ''' <summary>ipdmisreport from the MIS menu, every filter box cleared, then the setup, then the button it names.</summary>
+    Private Shared Function IpdMis(setup As Func(Of billing1.ipdmisreport, Button), Optional ByRef text As String = Nothing) As List(Of Dictionary(Of String, String))
+        Dim shown As String = Nothing
+        Ui.Run(Sub()
+                   Dim f = billing1.My.MyProject.Forms
+                   f.MDIParent1.mnuipdmis.PerformClick()
+                   Dim m = f.ipdmisreport
+                   For Each c In {m.cbadmdate, m.cbdisdate, m.cbdoctor, m.cbtpa, m.cbuser, m.cbrefby, m.CheckBox1}
+                       c.Checked = False
+                   Next
+                   setup(m).PerformClick()
+                   shown = Page(m.crv)
+               End Sub)
+        text = shown
+        Return RowsOf(shown)
+    End Function
+
+    Private Shared Sub Range(a As DateTimePicker, b As DateTimePicker, from As Date, till As Date)
+        a.Value = from
+        b.Value = till
+    End Sub
+
+    <Fact>
+    Public Sub IpdMisAdmissionDischargePaymentAndRefundReports()
+        Db.Ready()
+        Dim r = Arrange("MisIp")
+        Dim day = New Date(2033, 7, 10)
+        ArrangeIpd(r, "MIP", day)
+        Dim report = ""
+
+        ' Admission Details for the admission dates: bill (qty x rate), paid, discount, refund and discharge no.
+        Dim rows = IpdMis(Function(m)
+                              m.cbadmdate.Checked = True
+                              Range(m.dtp1, m.dtp2, day, day.AddDays(1))
+                              Return m.Button3
+                          End Function, report)
+        Assert.StartsWith("ipd1misreport_detailed" & vbCrLf, report)
+        Assert.Equal({"MIP-1", "MIP-2"}, Column(rows, "SN"))
+        Assert.Equal({"MisIp PatA", "MisIp PatB"}, Column(rows, "name"))
+        Assert.Equal({"MisIp DrA", "MisIp DrB"}, Column(rows, "hdname"))
+        Assert.Equal({"MisIp TpaA", "MisIp TpaB"}, Column(rows, "tpaname"))
+        Assert.Equal({"MisIp RefA", "MisIp RefB"}, Column(rows, "docname"))
+        Assert.Equal({"MisIpW", "MisIpW"}, Column(rows, "wname"))
+        Assert.Equal({"1250.00", ""}, Column(rows, "amt"))
+        Assert.Equal({"1200.00", "300.00"}, Column(rows, "paid"))
+        Assert.Equal({"100.00", "0.00"}, Column(rows, "disamt"))
+        Assert.Equal({"150.00", "50.00"}, Column(rows, "Refund"))
+        Assert.Equal({"MIP-D1", "MIP-D2"}, Column(rows, "disno"))
+
+        ' Discharge Details for the discharge dates.
+        rows = IpdMis(Function(m)
+                          m.cbdisdate.Checked = True
+                          Range(m.dtp3, m.dtp4, day.AddDays(2), day.AddDays(2))
+                          Return m.Button4
+                      End Function, report)
+        Assert.StartsWith("ipd2misreport_detailed" & vbCrLf, report)
+        Assert.Equal({"MIP-1"}, Column(rows, "SN"))
+        Assert.Equal({"MIP-D1"}, Column(rows, "disno"))
+        Assert.Equal({"1250.00"}, Column(rows, "amt"))
+
+        ' Payment Receipt for the payment dates: one row per payment line.
+        rows = IpdMis(Function(m)
+                          m.CheckBox1.Checked = True
+                          Range(m.DateTimePicker1, m.DateTimePicker2, day, day.AddDays(1))
+                          Return m.Button2
+                      End Function, report)
+        Assert.StartsWith("ipdrecptreport" & vbCrLf, report)
+        Assert.Equal({"MIP-R1", "MIP-R2", "MIP-R3"}, Column(rows, "Rec_SN"))
+        Assert.Equal({"1000.00", "200.00", "300.00"}, Column(rows, "Amount"))
+        Assert.Equal({"Cash", "Card", "Cash"}, Column(rows, "Mode"))
+        Assert.Equal({"admin", "MisIpclerk", "MisIpclerk"}, Column(rows, "userid"))
+
+        ' Refund: its dates come from the payment-date pickers, switched on by the admission-date box.
+        rows = IpdMis(Function(m)
+                          m.cbadmdate.Checked = True
+                          Range(m.DateTimePicker1, m.DateTimePicker2, day.AddDays(1), day.AddDays(2))
+                          Return m.Button5
+                      End Function, report)
+        Assert.StartsWith("ipdrefundreport" & vbCrLf, report)
+        Assert.Equal({"MIP-F1", "MIP-F2"}, Column(rows, "refundno"))
+        Assert.Equal({"150.00", "50.00"}, Column(rows, "refundamt"))
+        Assert.Equal({"MIP-1", "MIP-2"}, Column(rows, "SN"))
+        Ui.Run(Sub() billing1.My.MyProject.Forms.ipdmisreport.Close())
+    End Sub
+
+    <Fact>
+    Public Sub IpdMisFiltersCombine()
+        Db.Ready()
+        Dim r = Arrange("MisIf")
+        Dim day = New Date(2033, 7, 20)
+        ArrangeIpd(r, "MIF", day)
+        Dim admitted = Sub(m As billing1.ipdmisreport)
+                           m.cbadmdate.Checked = True
+                           Range(m.dtp1, m.dtp2, day, day.AddDays(4))
+                       End Sub
+        Dim doctor = Sub(m As billing1.ipdmisreport, id As String)
+                         m.cbdoctor.Checked = True
+                         m.cmbdoctor.SelectedValue = CInt(id)
+                     End Sub
+        Dim tpa = Sub(m As billing1.ipdmisreport, id As String)
+                      m.cbtpa.Checked = True
+                      m.cmbtpa.SelectedValue = CInt(id)
+                  End Sub
+        Dim user = Sub(m As billing1.ipdmisreport, id As String)
+                       m.cbuser.Checked = True
+                       m.cmbuser.SelectedValue = CInt(id)
+                   End Sub
+        Dim refby = Sub(m As billing1.ipdmisreport, id As String)
+                        m.cbrefby.Checked = True
+                        m.cmbrefby.SelectedValue = CInt(id)
+                    End Sub
+
+        ' Admission Details: each filter alone, then all four together.
+        Dim sn = Function(setup As Action(Of billing1.ipdmisreport)) Column(IpdMis(Function(m)
+                                                                                        admitted(m)
+                                                                                        setup(m)
+                                                                                        Return m.Button3
+                                                                                    End Function), "SN")
+        Assert.Equal({"MIF-1", "MIF-2", "MIF-3"}, sn(Sub(m)
+                                                          End Sub))
+        Assert.Equal({"MIF-1", "MIF-3"}, sn(Sub(m) doctor(m, r.DocA)))
+        Assert.Equal({"MIF-2", "MIF-3"}, sn(Sub(m) tpa(m, r.TpaB)))
+        Assert.Equal({"MIF-2"}, sn(Sub(m) user(m, r.Clerk)))
+        Assert.Equal({"MIF-2", "MIF-3"}, sn(Sub(m) refby(m, r.RefB)))
+        Assert.Equal({"MIF-3"}, sn(Sub(m)
+                                       doctor(m, r.DocA)
+                                       tpa(m, r.TpaB)
+                                       refby(m, r.RefB)
+                                       user(m, r.Adm)
+                                   End Sub))
+
+        ' Discharge Details: admission and discharge dates with doctor and TPA.
+        Assert.Equal({"MIF-2"}, Column(IpdMis(Function(m)
+                                                  admitted(m)
+                                                  m.cbdisdate.Checked = True
+                                                  Range(m.dtp3, m.dtp4, day.AddDays(2), day.AddDays(3))
+                                                  doctor(m, r.DocB)
+                                                  tpa(m, r.TpaB)
+                                                  Return m.Button4
+                                              End Function), "SN"))
+
+        ' Payment Receipt: the admission's doctor with the receipt's user; the admission's TPA with its referrer.
+        Dim paid = Sub(m As billing1.ipdmisreport)
+                       m.CheckBox1.Checked = True
+                       Range(m.DateTimePicker1, m.DateTimePicker2, day, day.AddDays(1))
+                   End Sub
+        Assert.Equal({"MIF-R2"}, Column(IpdMis(Function(m)
+                                                   paid(m)
+                                                   doctor(m, r.DocA)
+                                                   user(m, r.Clerk)
+                                                   Return m.Button2
+                                               End Function), "Rec_SN"))
+        Assert.Equal({"MIF-R3"}, Column(IpdMis(Function(m)
+                                                   paid(m)
+                                                   tpa(m, r.TpaB)
+                                                   refby(m, r.RefB)
+                                                   Return m.Button2
+                                               End Function), "Rec_SN"))
+
+        ' Refund: the refund's user with the admission's doctor, TPA and referrer.
+        Assert.Equal({"MIF-F2"}, Column(IpdMis(Function(m)
+                                                   m.cbadmdate.Checked = True
+                                                   Range(m.DateTimePicker1, m.DateTimePicker2, day, day.AddDays(2))
+                                                   user(m, r.Clerk)
+                                                   doctor(m, r.DocB)
+                                                   tpa(m, r.TpaB)
+                                                   refby(m, r.RefB)
+                                                   Return m.Button5
+                                               End Function), "refundno"))
+        Ui.Run(Sub() billing1.My.MyProject.Forms.ipdmisreport.Close())
+    End Sub
+
+    ' ---------------------------------------------------------------- test MIS
+
+    ''' <summary>Categories "tag Haem" (CBC) and "tag Bio" (LFT); invoice 1 (day, patient A, doctor A, TPA A, admin: CBC 400
+    ''' and LFT 800, total 1200, paid 500) and invoice 2 (next day, patient B, doctor B, TPA B, clerk: CBC 300, paid in full).</summary>
+    Private Shared Function ArrangeTests(r As Input, tag As String, day As Date) As String()
+        Dim haem = NewId("insert into tblparticular_category (pcname) values ('" & tag & " Haem')")
+        Dim bio = NewId("insert into tblparticular_category (pcname) values ('" & tag & " Bio')")
+        Dim cbc = NewId("insert into tblparticular (name,rate,unit,category) values ('" & tag & " CBC',400,'Test'," & haem & ")")
+        Dim lft = NewId("insert into tblparticular (name,rate,unit,category) values ('" & tag & " LFT',800,'Test'," & bio & ")")
+        Dim line = Sub(inv As String, test As String, name As String, amount As Decimal) Db.Query("insert into tblOPDInvoiceDetails (headerid,productid,productname,description,unit,qty,price,amount) values (" & inv & "," & test & ",'" & tag & " " & name & "','','Test',1," & amount & "," & amount & ")")
+        Dim i1 = Invoice(day, r.PatA, r.DocA, r.TpaA, r.Adm, tag & "-1", 1200, 500)
+        line(i1, cbc, "CBC", 400)
+        line(i1, lft, "LFT", 800)
+        Dim i2 = Invoice(day.AddDays(1), r.PatB, r.DocB, r.TpaB, r.Clerk, tag & "-2", 300, 300)
+        line(i2, cbc, "CBC", 300)
+        Return {haem, bio}
+    End Function
+
+    ''' <summary>testmisreport from the MIS menu for the range, filters cleared, then the setup, which names the button.</summary>
+    Private Shared Function TestMis(from As Date, till As Date, setup As Func(Of billing1.testmisreport, Button), Optional ByRef text As String = Nothing) As List(Of Dictionary(Of String, String))
+        Dim shown As String = Nothing
+        Ui.Run(Sub()
+                   Dim f = billing1.My.MyProject.Forms
+                   f.MDIParent1.mnutestmis.PerformClick()
+                   Dim m = f.testmisreport
+                   m.dtp1.Value = from
+                   m.dtp2.Value = till
+                   For Each c In {m.cbdoctor, m.cbtpa, m.cbstatus, m.cbuser, m.cbcat, m.cbtest}
+                       c.Checked = False
+                   Next
+                   setup(m).PerformClick()
+                   shown = Page(m.crv)
+               End Sub)
+        text = shown
+        Return RowsOf(shown)
+    End Function
+
+    <Fact>
+    Public Sub TestMisReceiptsLinesByCategoryAndPayments()
+        Db.Ready()
+        Dim r = Arrange("MisTm")
+        Dim day = New Date(2033, 8, 10)
+        ArrangeTests(r, "MTM", day)
+        Dim text = ""
+
+        ' Print Details: invoices of the range with their receipt and their tests in one column.
+        Dim rows = TestMis(day, day.AddDays(1), Function(m) m.Button3, text)
+        Assert.StartsWith("testmisreport_detailed" & vbCrLf, text)
+        Assert.Equal({"MTM-1", "MTM-2"}, Column(rows, "invno"))
+        Assert.Equal({"MisTm PatA", "MisTm PatB"}, Column(rows, "name"))
+        Assert.Equal({" MTM CBC; MTM LFT", " MTM CBC"}, Column(rows, "productname"))
+        Assert.Equal({"1200.00", "300.00"}, Column(rows, "total"))
+        Assert.Equal({"500.00", "300.00"}, Column(rows, "tamount"))
+        Assert.Equal({"MisTm DrA", "MisTm DrB"}, Column(rows, "hdname"))
+        Assert.Equal({"MisTm TpaA", "MisTm TpaB"}, Column(rows, "tpaname"))
+
+        ' Print: one row per test line, with its category.
+        rows = TestMis(day, day.AddDays(1), Function(m) m.Button1, text)
+        Assert.StartsWith("testmisreport_cat_pro" & vbCrLf, text)
+        Assert.Equal({"MTM CBC", "MTM LFT", "MTM CBC"}, Column(rows, "productname"))
+        Assert.Equal({"MTM Haem", "MTM Bio", "MTM Haem"}, Column(rows, "pcname"))
+        Assert.Equal({"400.00", "800.00", "300.00"}, Column(rows, "amount"))
+
+        ' Payment Receipt: the receipts of the range, newest first, with the range as parameters.
+        Dim shownFrom = "", shownTill = ""
+        rows = TestMis(day, day.AddDays(1), Function(m)
+                                                shownFrom = m.dtp1.Text
+                                                shownTill = m.dtp2.Text
+                                                Return m.Button2
+                                            End Function, text)
+        Assert.StartsWith("recptreport" & vbCrLf, text)
+        Assert.Contains("  edt: " & shownTill & vbCrLf & "  sdt: " & shownFrom & vbCrLf, text)
+        Assert.Equal({"MTM-2", "MTM-1"}, Column(rows, "invno"))
+        Assert.Equal({"300.00", "500.00"}, Column(rows, "tamount"))
+        Assert.Equal({"MisTmclerk", "admin"}, Column(rows, "Userid"))
+        Ui.Run(Sub() billing1.My.MyProject.Forms.testmisreport.Close())
+    End Sub
+
+    <Fact>
+    Public Sub TestMisFiltersBalanceCategoryTestUserDoctorTpa()
+        Db.Ready()
+        Dim r = Arrange("MisTf")
+        Dim day = New Date(2033, 8, 20)
+        Dim cats = ArrangeTests(r, "MTF", day)
+        Dim till = day.AddDays(1)
+        Dim pick = Sub(box As CheckBox, list As ComboBox, id As String)
+                       box.Checked = True
+                       list.SelectedValue = CInt(id)
+                   End Sub
+
+        ' Print Details: balance entries (total <> paid), user, doctor, TPA.
+        Dim details = Function(setup As Action(Of billing1.testmisreport)) Column(TestMis(day, till, Function(m)
+                                                                                                         setup(m)
+                                                                                                         Return m.Button3
+                                                                                                     End Function), "invno")
+        Assert.Equal({"MTF-1"}, details(Sub(m) m.cbstatus.Checked = True))
+        Assert.Equal({"MTF-2"}, details(Sub(m) pick(m.cbuser, m.cmbuser, r.Clerk)))
+        Assert.Equal({"MTF-1"}, details(Sub(m)
+                                            pick(m.cbdoctor, m.cmbdoctor, r.DocA)
+                                            pick(m.cbtpa, m.cmbtpa, r.TpaA)
+                                            pick(m.cbuser, m.cmbuser, r.Adm)
+                                            m.cbstatus.Checked = True
+                                        End Sub))
+
+        ' Print: category and test name, alone and with the other filters.
+        Dim lines = Function(setup As Action(Of billing1.testmisreport)) TestMis(day, till, Function(m)
+                                                                                                setup(m)
+                                                                                                Return m.Button1
+                                                                                            End Function).Select(Function(x) x("invno") & " " & x("productname")).ToArray()
+        Assert.Equal({"MTF-1 MTF LFT"}, lines(Sub(m) pick(m.cbcat, m.cmbcategory, cats(1))))
+        Assert.Equal({"MTF-1 MTF CBC", "MTF-2 MTF CBC"}, lines(Sub(m)
+                                                                    m.cbtest.Checked = True
+                                                                    m.txttest.Text = "MTF CBC"
+                                                                End Sub))
+        Assert.Equal({"MTF-2 MTF CBC"}, lines(Sub(m)
+                                                  pick(m.cbcat, m.cmbcategory, cats(0))
+                                                  pick(m.cbdoctor, m.cmbdoctor, r.DocB)
+                                                  pick(m.cbtpa, m.cmbtpa, r.TpaB)
+                                                  pick(m.cbuser, m.cmbuser, r.Clerk)
+                                              End Sub))
+
+        ' Payment Receipt: the invoice's doctor and TPA, the receipt's user; a range with no receipts says so
+        ' and leaves the viewer as it was.
+        Dim text = ""
+        Dim receipts = TestMis(day, till, Function(m)
+                                              pick(m.cbdoctor, m.cmbdoctor, r.DocA)
+                                              pick(m.cbtpa, m.cmbtpa, r.TpaA)
+                                              pick(m.cbuser, m.cmbuser, r.Adm)
+                                              Return m.Button2
+                                          End Function, text)
+        Assert.Equal({"MTF-1"}, Column(receipts, "invno"))
+        Dim after = ""
+        TestMis(day.AddDays(5), day.AddDays(6), Function(m) m.Button2, after)
+        Assert.Equal({"No Data Found."}, Ui.Messages)
+        Assert.Equal(text, after)
+        Ui.Run(Sub() billing1.My.MyProject.Forms.testmisreport.Close())
+    End Sub
+End Class
