@@ -668,4 +668,182 @@ Public Class MisTests
         Assert.Equal(text, after)
         Ui.Run(Sub() billing1.My.MyProject.Forms.testmisreport.Close())
     End Sub
+
+    ' ---------------------------------------------------------------- stock reports
+
+    <Fact>
+    Public Sub StockReportsDayWiseAndProductWise()
+        Db.Ready()
+        Dim day = New Date(2033, 9, 5)
+        Dim gauze = NewId("insert into tblinventory_items (itmname) values ('MisSt Gauze')")
+        Dim cotton = NewId("insert into tblinventory_items (itmname) values ('MisSt Cotton')")
+        NewId("insert into tblinventory_items (itmname) values ('MisSt Tape')")
+        Dim move = Sub(item As String, d As Date, qin As Integer, qout As Integer, remark As String) Db.Query("insert into tblinventory_trans (proid,edate,itmin,itmout,remark) values (" & item & ",'" & Sql(d) & "'," & qin & "," & qout & ",'" & remark & "')")
+        move(gauze, day.AddDays(-4), 10, 0, "MisSt bought")
+        move(gauze, day.AddDays(-2), 5, 3, "MisSt used")
+        move(gauze, day, 0, 2, "MisSt ward")
+        move(gauze, day.AddDays(1), 4, 0, "MisSt later")
+        move(cotton, day, 7, 0, "MisSt first")
+
+        ' Day-wise (as a stock screen would call it with the day's text): every item, its stock before the day and
+        ' its in and out on the day; "lab" carries the day's text.
+        Dim text As String = Nothing
+        Dim dayText = day.ToShortDateString()
+        Ui.Run(Sub()
+                   Dim p = billing1.My.MyProject.Forms.Print
+                   p.pp_daywisestockreport(dayText)
+                   p.Show()
+                   text = Page(p.crv)
+               End Sub)
+        Assert.StartsWith("daywisestockreport" & vbCrLf, text)
+        Assert.Contains("  lab: " & dayText & vbCrLf, text)
+        Dim rows = Only(RowsOf(text), "itmname", "MisSt Cotton", "MisSt Gauze", "MisSt Tape")
+        Assert.Equal({"MisSt Cotton", "MisSt Gauze", "MisSt Tape"}, Column(rows, "itmname"))
+        Assert.Equal({"", "12", ""}, Column(rows, "Stock"))
+        Assert.Equal({"7", "0", ""}, Column(rows, "IN"))
+        Assert.Equal({"0", "2", ""}, Column(rows, "out"))
+
+        ' Product-wise: every movement of the one product.
+        Ui.Run(Sub()
+                   Dim p = billing1.My.MyProject.Forms.Print
+                   p.pp_prowisestockreport(gauze)
+                   text = Page(p.crv)
+               End Sub)
+        Assert.StartsWith("prowisestockreport" & vbCrLf, text)
+        rows = RowsOf(text).OrderBy(Function(x) CDate(x("edate"))).ToList()
+        Assert.Equal({"MisSt bought", "MisSt used", "MisSt ward", "MisSt later"}, Column(rows, "remark"))
+        Assert.Equal({"10", "5", "0", "4"}, Column(rows, "itmin"))
+        Assert.Equal({"0", "3", "2", "0"}, Column(rows, "itmout"))
+        Assert.Equal({"MisSt Gauze"}, Column(rows, "itmname").Distinct())
+    End Sub
+
+    ' ---------------------------------------------------------------- settings
+
+    ''' <summary>tblhospital's letterpad and risk-bond values, to put back after a test changes them.</summary>
+    Private Shared Function HospitalSettings() As DataRow
+        Return Db.Query("select pretype,pretop,prebottom,rb1heading,rb1content,rb2heading,rb2content from tblhospital").Rows(0)
+    End Function
+
+    Private Shared Sub PutBack(h As DataRow)
+        Dim q = Function(v As Object) If(IsDBNull(v), "null", "'" & v.ToString().Replace("'", "''") & "'")
+        Db.Query("update tblhospital set pretype=" & q(h("pretype")) & ",pretop=" & q(h("pretop")) & ",prebottom=" & q(h("prebottom")) & ",rb1heading=" & q(h("rb1heading")) & ",rb1content=" & q(h("rb1content")) & ",rb2heading=" & q(h("rb2heading")) & ",rb2content=" & q(h("rb2content")))
+    End Sub
+
+    Private Shared Function SettingsNow() As String()
+        Dim s = billing1.My.MySettings.Default
+        Return {s.printer, s.autobackup, s.backuppath, s.bckupinterval, s.bp_top}
+    End Function
+
+    Private Shared Sub PutBack(v As String())
+        Dim s = billing1.My.MySettings.Default
+        s.printer = v(0) : s.autobackup = v(1) : s.backuppath = v(2) : s.bckupinterval = v(3) : s.bp_top = v(4)
+    End Sub
+
+    ''' <summary>Settings from the Setting menu, as loaded.</summary>
+    Private Shared Function OpenSettings() As billing1.database_setup
+        Dim f = billing1.My.MyProject.Forms
+        f.MDIParent1.mnudatabasesetup.PerformClick()
+        Return f.database_setup
+    End Function
+
+    ''' <summary>The "Check" link beside the backup folder.</summary>
+    Private Shared Sub ClickCheck(s As billing1.database_setup)
+        GetType(LinkLabel).GetMethod("OnLinkClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(s.LinkLabel1, {New LinkLabelLinkClickedEventArgs(s.LinkLabel1.Links(0))})
+    End Sub
+
+    <Fact>
+    Public Sub SettingsListPrintersSaveToSettingsAndHospitalAndBackUpNow()
+        Db.Ready()
+        Dim hospitalBefore = HospitalSettings()
+        Dim settingsBefore = SettingsNow()
+        Dim folder = Path.Combine(Path.GetTempPath(), "mis-backup-" & Process.GetCurrentProcess().Id)
+        Directory.CreateDirectory(folder)
+        Try
+            Dim printers = System.Drawing.Printing.PrinterSettings.InstalledPrinters.Cast(Of String)().ToArray()
+            Assert.NotEmpty(printers)
+            Ui.Run(Sub()
+                       Dim s = OpenSettings()
+                       ' This machine's printers, and what tblhospital holds.
+                       Assert.Equal(printers, s.cmbprinter.Items.Cast(Of String)().ToArray())
+                       Assert.Equal(hospitalBefore("pretop").ToString(), s.txttop.Text)
+                       Assert.Equal(hospitalBefore("prebottom").ToString(), s.txtbottom.Text)
+                       Assert.Equal(CInt(hospitalBefore("pretype")), s.cmblptype.SelectedIndex)
+                       Assert.Equal(hospitalBefore("rb1heading").ToString(), s.txtrb1heading.Text)
+                       Assert.Equal(hospitalBefore("rb2content").ToString(), s.txtrb2content.Text)
+
+                       s.cmbprinter.Text = printers.Last()
+                       s.cbbackup.Checked = True
+                       s.txtdatapath.Text = folder
+                       s.cmbbackupinterval.Text = "6 Hours"
+                       s.cmblptype.SelectedIndex = 2
+                       s.txttop.Text = "150"
+                       s.txtbottom.Text = "90"
+                       s.txtrb1heading.Text = "MisSet consent"
+                       s.txtrb1content.Text = "MisSet I agree to the operation."
+                       s.txtrb2heading.Text = "MisSet high risk"
+                       s.txtrb2content.Text = "MisSet I know the risks."
+                       s.btnDebug.PerformClick()
+                       s.Close()
+                   End Sub)
+            Assert.Equal({"Data Updated... Please Restart the software."}, Ui.Messages)
+            Assert.Equal({printers.Last(), "1", folder, "6 Hours", "150"}, SettingsNow())
+            Dim h = HospitalSettings()
+            Assert.Equal({"2", "150", "90", "MisSet consent", "MisSet I agree to the operation.", "MisSet high risk", "MisSet I know the risks."}, h.ItemArray.Select(Function(x) x.ToString()).ToArray())
+
+            ' Opened again, the screen shows what was saved; "Check" backs the database up into the folder now.
+            Ui.Run(Sub()
+                       Dim s = OpenSettings()
+                       Assert.Equal(printers.Last(), s.cmbprinter.Text)
+                       Assert.True(s.cbbackup.Checked)
+                       Assert.Equal(folder, s.txtdatapath.Text)
+                       Assert.Equal("6 Hours", s.cmbbackupinterval.Text)
+                       Assert.Equal("UserDefined", s.cmblptype.Text)
+                       Assert.Equal("150", s.txttop.Text)
+                       Assert.Equal("MisSet I know the risks.", s.txtrb2content.Text)
+                       ClickCheck(s)
+                       s.Close()
+                   End Sub)
+            Dim backups = Directory.GetFiles(folder, "hospital_*.bak")
+            Assert.Equal({"Backup Done : " & backups.Single()}, Ui.Messages)
+            Assert.True(New FileInfo(backups.Single()).Length > 0)
+        Finally
+            PutBack(hospitalBefore)
+            PutBack(settingsBefore)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub SettingsKeepTheSettingsWhenTheTableUpdateFailsAndBackupToAMissingFolderSaysNotDone()
+        Db.Ready()
+        Dim hospitalBefore = HospitalSettings()
+        Dim settingsBefore = SettingsNow()
+        Try
+            ' A top margin that is no number: the settings are saved first, the table update fails and says so.
+            Ui.Run(Sub()
+                       Dim s = OpenSettings()
+                       s.cbbackup.Checked = False
+                       s.txtdatapath.Text = "/nonexistent/mis-backup"
+                       s.txttop.Text = "MisSet tall"
+                       s.txtrb1heading.Text = "MisSet not saved"
+                       s.btnDebug.PerformClick()
+                   End Sub)
+            Assert.Single(Ui.Messages)
+            Assert.StartsWith("Data Not Saved", Ui.Messages(0))
+            Dim saved = billing1.My.MySettings.Default
+            Assert.Equal({"0", "/nonexistent/mis-backup", "MisSet tall"}, {saved.autobackup, saved.backuppath, saved.bp_top})
+            Assert.Equal(hospitalBefore.ItemArray, HospitalSettings().ItemArray)
+
+            ' "Check" with a folder that does not exist.
+            Ui.Run(Sub()
+                       Dim s = billing1.My.MyProject.Forms.database_setup
+                       ClickCheck(s)
+                       s.Close()
+                   End Sub)
+            Assert.Single(Ui.Messages)
+            Assert.StartsWith("Backup Not Done", Ui.Messages(0))
+        Finally
+            PutBack(hospitalBefore)
+            PutBack(settingsBefore)
+        End Try
+    End Sub
 End Class
