@@ -809,6 +809,7 @@ Public Class MisTests
         Finally
             PutBack(hospitalBefore)
             PutBack(settingsBefore)
+            Directory.Delete(folder, True)
         End Try
     End Sub
 
