@@ -315,8 +315,8 @@ Partial Public Class AddPrescription
         txtgender.Clear()
         txtaddress.Clear()
         txtmobile.Clear()
-        ' The current date and time is assigned through a conversion to text.
-        dtp1.Text = DateTime.Now
+        ' The current date and time (Value: Mono parses an assigned Text exactly in the picker's format).
+        dtp1.Value = DateTime.Now
         txt1.Clear()
         txt2.Clear()
         txt3.Clear()

@@ -49,8 +49,9 @@ Partial Public Class AddPrescription
             ' Clears any rows already in the grid, so loaded lines replace the grid's contents
             ' instead of being added to them.
             dgv.RowCount = 0
-            ' Adds one grid row for each joined row returned.
+            ' Adds one grid row for each medicine of that newest prescription (the rows of older ones follow it).
             For Each dr As DataRow In dtb.Rows
+                If dr("preid").ToString <> dtb.Rows(0)("preid").ToString Then Continue For
                 With dgv
                     .Rows.Add()
                     .Rows(.Rows.Count - 1).Cells("medicine").Value = dr("med")
@@ -146,7 +147,7 @@ Partial Public Class AddPrescription
                 .ClearSelection()
                 .Rows(slrow - 1).Cells(slcell).Selected = True
                 .FirstDisplayedScrollingRowIndex = slrow - 1
-                .CurrentCell = .Item(.FirstDisplayedCell.ColumnIndex, slrow - 1)
+                .CurrentCell = .Item(slcell, slrow - 1)
             Catch
             End Try
 
@@ -175,7 +176,7 @@ Partial Public Class AddPrescription
             .ClearSelection()
             .Rows(slrow + 1).Cells(slcell).Selected = True
             .FirstDisplayedScrollingRowIndex = slrow + 1
-            .CurrentCell = .Item(.FirstDisplayedCell.ColumnIndex, slrow + 1)
+            .CurrentCell = .Item(slcell, slrow + 1)
         End With
     End Sub
 
@@ -255,7 +256,7 @@ Partial Public Class AddPrescription
     End Sub
 
     Private Sub Button5_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
-        frmpresc_sugg_master.Show()
+        MDIParent1.PP_Show(frmpresc_sugg_master)
     End Sub
 
     Private Sub txtcomplaint_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtcomplaint.TextChanged
@@ -362,7 +363,7 @@ Partial Public Class AddPrescription
     Private Sub LinkLabel1_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
         ' Shows the patient entry form first, then loads the current patient into it by the
         ' database id.
-        newpatiententry.Show()
+        MDIParent1.PP_Show(newpatiententry)
         newpatiententry.PP_Filldetails(txtpatientid.Text)
     End Sub
 

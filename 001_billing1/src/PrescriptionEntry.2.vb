@@ -298,7 +298,7 @@ Partial Public Class PrescriptionEntry
     End Sub
 
 
-    Private Sub Button1_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles Button1.Click
         Try
             Call PP_SaveHeader_And_Details()
         Catch ex As Exception
@@ -318,7 +318,7 @@ Partial Public Class PrescriptionEntry
         End Try
     End Sub
 
-    Private Sub Button2_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Button2_Click(sender As System.Object, e As System.EventArgs) Handles Button2.Click
         Try
             Call PP_SaveHeader_And_Details()
         Catch ex As Exception
@@ -453,10 +453,10 @@ Partial Public Class PrescriptionEntry
         Me.lstproduct.Visible = False
     End Sub
 
-    Private Sub btnnew_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub btnnew_Click(sender As System.Object, e As System.EventArgs) Handles btnnew.Click
         PP_ClearAll()
     End Sub
-    Private Sub PrescriptionEntry_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs)
+    Private Sub PrescriptionEntry_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
         ' Ctrl+S saves.
         If e.Control = True And e.KeyCode = 83 Then Call PP_SaveHeader_And_Details()
 

@@ -3,7 +3,7 @@ Imports System.Data.SqlClient
 Partial Public Class PrescriptionEntry
     Inherits System.Windows.Forms.Form
 
-    Dim daH As SqlDataAdapter
+    Dim daH As New SqlDataAdapter
     Friend WithEvents txtmedicine As System.Windows.Forms.TextBox
     Friend WithEvents dgv As System.Windows.Forms.DataGridView
     Friend WithEvents cmbintake As System.Windows.Forms.ComboBox
@@ -78,7 +78,7 @@ Partial Public Class PrescriptionEntry
 
     End Sub
 
-    Private Sub lstproduct_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub lstproduct_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles lstproduct.KeyDown
         If e.KeyCode = Keys.Enter Then
             If lstproduct.SelectedItems.Count <> 0 Then
                 With lstproduct.SelectedItems(0)
@@ -98,7 +98,7 @@ Partial Public Class PrescriptionEntry
         End If
     End Sub
 
-    Private Sub lstproduct_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub lstproduct_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lstproduct.MouseDoubleClick
         If lstproduct.SelectedItems.Count <> 0 Then
             With lstproduct.SelectedItems(0)
                 txtmid.Text = .Text
@@ -110,7 +110,7 @@ Partial Public Class PrescriptionEntry
         End If
     End Sub
 
-    Private Sub lstproduct_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub lstproduct_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles lstproduct.Leave
         lstproduct.Visible = False
     End Sub
     Sub pp_Fillmedicinemaster()
@@ -138,7 +138,7 @@ Partial Public Class PrescriptionEntry
         End If
     End Sub
 
-    Private Sub DataGridView1_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub DataGridView1_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellClick
         ' A header click gives RowIndex -1.
         If e.RowIndex < 0 Then Exit Sub
         With dgv
@@ -161,7 +161,7 @@ Partial Public Class PrescriptionEntry
         lstproduct.Visible = True
     End Sub
 
-    Private Sub btnmedicinesave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnmedicinesave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnmedicinesave.Click
         Dim da As SqlDataAdapter
         Dim dt As New DataTable
         da = New SqlDataAdapter
@@ -183,7 +183,7 @@ Partial Public Class PrescriptionEntry
         pp_Fillmedicinemaster()
     End Sub
 
-    Private Sub btnaddmedicineclose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnaddmedicineclose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnaddmedicineclose.Click
         gbmedicine.Visible = False
     End Sub
 
@@ -230,7 +230,7 @@ Partial Public Class PrescriptionEntry
         End If
     End Sub
 
-    Private Sub dgv_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub dgv_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgv.CellClick
         ' Any click in the first column removes that row.
         If e.ColumnIndex = 0 And e.RowIndex >= 0 Then
             dgv.Rows.Remove(dgv.Rows(e.RowIndex))
@@ -279,7 +279,7 @@ Partial Public Class PrescriptionEntry
                 .FirstDisplayedScrollingRowIndex = intSelectedRowIndex - 1
 
                 ' we re-set the current cell
-                .CurrentCell = .Item(.FirstDisplayedCell.ColumnIndex, intSelectedRowIndex - 1)
+                .CurrentCell = .Item(intColumnDisplayIndex, intSelectedRowIndex - 1)
             Catch
 
             End Try
@@ -323,7 +323,7 @@ Partial Public Class PrescriptionEntry
             .FirstDisplayedScrollingRowIndex = intSelectedRowIndex + 1
 
             ' we re-set the current cell
-            .CurrentCell = .Item(.FirstDisplayedCell.ColumnIndex, intSelectedRowIndex + 1)
+            .CurrentCell = .Item(intColumnDisplayIndex, intSelectedRowIndex + 1)
         End With
     End Sub
 

@@ -42,7 +42,7 @@ Partial Public Class PrescriptionEntry
     Friend WithEvents age As System.Windows.Forms.ColumnHeader
     Friend WithEvents Mobile As System.Windows.Forms.ColumnHeader
 
-    Private Sub PrescriptionEntry_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PrescriptionEntry_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.MdiParent = MDIParent1
         Me.FormBorderStyle = Windows.Forms.FormBorderStyle.None
         PP_Textboxsuggest(txtcomplaints, "complaints", "tblprescription")
