@@ -37,10 +37,10 @@ Public Class AppointmentMaster
         ' A doctor login opens filtered to that doctor; any other login opens filtered to its own
         ' user.
         If MDIParent1.lbldocid.Text <> "0" Then
-            cmbdoctor.SelectedValue = MDIParent1.lbldocid.Text
+            cmbdoctor.SelectedValue = CInt(Val(MDIParent1.lbldocid.Text))
             CheckBox4.Checked = True
         Else
-            cmbuser.SelectedValue = MDIParent1.Label1.Text
+            cmbuser.SelectedValue = CInt(Val(MDIParent1.Label1.Text))
             CheckBox2.Checked = True
         End If
 

@@ -102,7 +102,7 @@ Public Class NewAppointment
         End If
 
 
-        Dim d As Date = CDate(txtadate.Text)
+        Dim d As Date = Date.ParseExact(txtadate.Text, "dd/MM/yyyy", Nothing)
         Dim d1 As String = d.ToString("yyyy-MM-dd")
 
         ' The appointment date, not today's date, is checked against the date shown on frmBG.
@@ -128,7 +128,7 @@ Public Class NewAppointment
         End If
         Dim daH As New SqlClient.SqlDataAdapter
         Dim dtt As New DataTable
-        Dim d As Date = CDate(txtadate.Text)
+        Dim d As Date = Date.ParseExact(txtadate.Text, "dd/MM/yyyy", Nothing)
         ' Date text such as "2024-3-7" has no zero padding and is only used for the token lookup.
         Dim sql As String = d.Year.ToString + "-" + d.Month.ToString + "-" + d.Day.ToString
         If txtid.Text = "" Then
@@ -155,7 +155,7 @@ Public Class NewAppointment
             If txtpatientid.Text = "" Then
                 Dim dl As Date = Date.Now
                 Dim regdate As String = dl.Month.ToString + "/" + dl.Day.ToString + "/" + dl.Year.ToString
-                Dim dr As Date = CDate(txtadate.Text)
+                Dim dr As Date = Date.ParseExact(txtadate.Text, "dd/MM/yyyy", Nothing)
                 sql = dr.Month.ToString + "/" + dr.Day.ToString + "/" + dr.Year.ToString
                 ' This positional insert relies on the column order of tblpatient: reg date, pid,
                 ' name, mobile, gender, age, address, then five empty columns.
@@ -184,7 +184,7 @@ Public Class NewAppointment
             Else
                 Dim dl As Date = Date.Now
                 Dim regdate As String = dl.Month.ToString + "/" + dl.Day.ToString + "/" + dl.Year.ToString
-                Dim dr As Date = CDate(txtadate.Text)
+                Dim dr As Date = Date.ParseExact(txtadate.Text, "dd/MM/yyyy", Nothing)
                 sql = dr.Month.ToString + "/" + dr.Day.ToString + "/" + dr.Year.ToString
                 sqll = "insert into tblappointment values(@p0,@p1,@p2,@p3,@p4,@p5,@p6,@p7,@p8,@p9,@p10,@p11,@p12,@p13,@p14,@p15,@p16,@p17,@p18,@p19)"
                 sqll = sqll & " select scope_identity()"
@@ -228,7 +228,7 @@ Public Class NewAppointment
         Try
             Dim dl As Date = Date.Now
             Dim regdate As String = dl.Month.ToString + "/" + dl.Day.ToString + "/" + dl.Year.ToString
-            Dim d As Date = CDate(txtadate.Text)
+            Dim d As Date = Date.ParseExact(txtadate.Text, "dd/MM/yyyy", Nothing)
             Dim sql As String = d.Month.ToString + "/" + d.Day.ToString + "/" + d.Year.ToString
             ' Only appointment fields change here. The patient row, invno, dailyno and userid keep
             ' their saved values. d_status takes the reg charges, notes takes the doctor id, f1
@@ -382,7 +382,7 @@ Public Class NewAppointment
             txtatime.Text = dt.Rows(0).Item("atime").ToString
             cmbdoctor.Text = dt.Rows(0).Item("hdname").ToString
             cmbrefby.Text = dt.Rows(0).Item("docname").ToString
-            cmbtpa.SelectedValue = dt.Rows(0).Item("f1").ToString
+            cmbtpa.SelectedValue = CInt(Val(dt.Rows(0).Item("f1").ToString))
             txtnotes.Text = dt.Rows(0).Item("notes").ToString
             txtcnotes.Text = dt.Rows(0).Item("clinical_notes").ToString
             txtbillingstatus.Text = dt.Rows(0).Item("bstatus").ToString
@@ -605,7 +605,7 @@ Public Class NewAppointment
             txtaddress.Text = dt.Rows(0).Item("adress").ToString
             txtgender.Text = dt.Rows(0).Item("gender").ToString
             txtage.Text = dt.Rows(0).Item("age").ToString
-            cmbtpa.SelectedValue = dt.Rows(0).Item("f1").ToString
+            cmbtpa.SelectedValue = CInt(Val(dt.Rows(0).Item("f1").ToString))
             LinkLabel1.Visible = True
         End If
     End Sub
@@ -684,7 +684,7 @@ Public Class NewAppointment
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
         ' Marks the patient entry form as opened from OPD.
         newpatiententry.txtsource.Text = "OPD"
-        newpatiententry.Show()
+        MDIParent1.PP_Show(newpatiententry)
     End Sub
 
     ''' <summary>
