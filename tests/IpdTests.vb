@@ -64,6 +64,25 @@ Public Class IpdTests
         Return -1
     End Function
 
+    ''' <summary>The admission's hub, opened as the IPD lists open it.</summary>
+    Private Shared Function Hub(id As Integer) As ipdupdate
+        Forms.ipdupdate.PP_Filldetails(CStr(id))
+        Forms.ipdupdate.Show()
+        Return Forms.ipdupdate
+    End Function
+
+    ''' <summary>A user with the admin's password ("admin") and the given role and level, logged in through login.pp_login.</summary>
+    Private Shared Function LoginAs(name As String, role As String, level As String) As Integer
+        Dim id = Insert("insert into tbluser (userid,pass,User_role,access,[level],docid) select '" & name & "',pass,'" & role & "','ipd_full','" & level & "',0 from tbluser where userid='admin'")
+        Ui.Run(Sub()
+                   Dim f = Forms.login
+                   f.txtuser.Text = name
+                   f.txtpassword.Text = "admin"
+                   GetType(billing1.login).GetMethod("pp_login", Flags).Invoke(f, Nothing)
+               End Sub)
+        Return id
+    End Function
+
     ''' <summary>The text the print viewer shows (report name, parameters, rows).</summary>
     Private Shared Function Page() As String
         Return Forms.Print.crv.Controls("txtpage").Text
@@ -292,5 +311,149 @@ Public Class IpdTests
         Assert.Empty(Db.Query("select * from tblipddischarge where IPD_ID=" & a).Rows)
         Assert.Empty(Db.Query("select * from tblIpdBillingDetails where IPD_ID=" & a).Rows)
         Assert.Equal(2, Db.Query("select * from tblIPD_Header where IPD_ID in (" & b & "," & c & ")").Rows.Count)
+    End Sub
+
+    ''' <summary>Opens the charges of the admission from its hub and picks the head by name.</summary>
+    Private Shared Function Charges(id As Integer, m As Masters) As ipd_charges
+        Hub(id).btncharges.PerformClick()
+        Dim f = Forms.ipd_charges
+        Focus(f.txtproduct)
+        f.txtproduct.Text = "Bed " & m.Tag
+        PickByEnter(f.lststudent, CStr(m.Head))
+        Return f
+    End Function
+
+    <Fact>
+    Public Sub ChargesAddEditAndDeleteWithTheTpaRate()
+        Ready()
+        Dim m As New Masters
+        Dim id = m.Admit(Today.AddDays(-2).AddHours(10))
+        Db.Query("insert into tbltparate_ipd (tpaid,itestid,irate,icode) values (" & m.Tpa & "," & m.Head & ",800,'T-" & m.Tag & "')")
+        Run(Sub()
+                Dim f = Charges(id, m)
+                Assert.Equal(CStr(id), f.txtid.Text)
+                Assert.Equal("Room " & m.Tag, f.txtcategory.Text)
+                Assert.Equal(800, Val(f.txtrate.Text))
+                Assert.Equal("T-" & m.Tag, f.txtipdcode.Text)
+                f.txtindate.Value = Today.AddDays(-2).AddHours(10)
+                f.txtoutdate.Value = Today.AddDays(-1).AddHours(16)
+                Assert.Equal("1.5", f.txtqty.Text)
+                f.txtdescription.Text = "Night " & m.Tag
+                f.btnadd_billing.PerformClick()
+                Assert.Equal({"Data Saved Successfully"}, Ui.Messages)
+                Assert.Equal(1, f.dgvbilling.Rows.Count)
+                Assert.Equal(1200, Val(f.dgvbilling.Rows(0).Cells("billingAmt").Value))
+                Assert.Equal("1200", f.Label5.Text)
+            End Sub)
+        Dim line = Db.Query("select * from tblIpdBillingDetails where IPD_ID=" & id).Rows(0)
+        Assert.Equal({"BED " & m.Tag, "Room " & m.Tag, "Night " & m.Tag, "T-" & m.Tag}, {"head", "descrip", "headnote", "ipdihcode"}.Select(Function(c) CStr(line(c))).ToArray())
+        Assert.Equal({1.5D, 800D, 1200D}, {"qty", "rate", "amount"}.Select(Function(c) CDec(line(c))).ToArray())
+        Assert.Equal(Today.AddDays(-1).AddHours(16), CDate(line("outtime")))
+        Run(Sub()
+                Dim f = Forms.ipd_charges
+                ClickCell(f.dgvbilling, 0, 0)
+                Assert.Equal(CStr(line("bd_id")), f.txtchargesid.Text)
+                Assert.Equal(1.5, Val(f.txtqty.Text))
+                f.txtrate.Text = "900"
+                f.btnadd_billing.PerformClick()
+                Assert.Equal({"Data Updated Successfully"}, Ui.Messages)
+                Assert.Equal(1350, Val(f.dgvbilling.Rows(0).Cells("billingAmt").Value))
+            End Sub)
+        line = Db.Query("select * from tblIpdBillingDetails where IPD_ID=" & id).Rows(0)
+        Assert.Equal({1.5D, 900D, 1350D}, {"qty", "rate", "amount"}.Select(Function(c) CDec(line(c))).ToArray())
+        Run(Sub()
+                Dim f = Forms.ipd_charges
+                Ui.Answer = DialogResult.Yes
+                ClickCell(f.dgvbilling, 1, 0)
+                Assert.Equal({"Do You Want To Delete Data Permanently ?", "Data Deleted Successfully"}, Ui.Messages)
+                Assert.Equal(0, f.dgvbilling.Rows.Count)
+                f.Close()
+            End Sub)
+        Assert.Empty(Db.Query("select * from tblIpdBillingDetails where IPD_ID=" & id).Rows)
+    End Sub
+
+    <Fact>
+    Public Sub ReceiptTakesEditsAndPrintsThroughIpdreceipt()
+        Ready()
+        Dim m As New Masters
+        Dim id = m.Admit(Today.AddDays(-2).AddHours(10))
+        Dim rh As Integer
+        Run(Sub()
+                Hub(id).btnreceipt.PerformClick()
+                Dim f = Forms.ipd_receipt
+                Assert.Equal("IPD " & m.Tag, f.txtname.Text)
+                f.dgvpayment.Rows.Add(Nothing, "500", "Cash", "desk")
+                f.dgvpayment.Rows.Add(Nothing, "300", "Card", "visa")
+                f.txtpaymentdesc.Text = "Advance " & m.Tag
+                f.btnsaverec.PerformClick()
+                Assert.Empty(Ui.Messages)
+                Assert.True(Forms.Print.Visible)
+                Assert.IsType(Of ipdreceipt)(Forms.Print.crv.ReportSource)
+                Assert.Contains("IPD " & m.Tag, Page())
+                Assert.Equal(1, f.dgvreceipt.Rows.Count)
+                Assert.Equal(800, Val(f.dgvreceipt.Rows(0).Cells("rhamt").Value))
+                Assert.Equal("800", f.Label5.Text)
+                rh = CInt(f.dgvreceipt.Rows(0).Cells("rhid").Value)
+                Assert.Equal("", f.txtrhid.Text)
+            End Sub)
+        Dim h = Db.Query("select * from tblreceipt_header where rh_id=" & rh).Rows(0)
+        Assert.Equal({"IPD", CStr(id), CStr(m.Patient), "Advance " & m.Tag}, {"billing_from", "RefID", "patient_id", "paymentdesc"}.Select(Function(c) CStr(h(c))).ToArray())
+        Assert.StartsWith("R" & CInt(Now.ToString("yy")) & "/", CStr(h("Rec_SN")))
+        Assert.Equal(1, Db.Query("select * from tbluserlog where levent='IPD_REC_" & CStr(h("Rec_SN")) & "'").Rows.Count)
+        Run(Sub()
+                Dim f = Forms.ipd_receipt
+                ClickCell(f.dgvreceipt, 0, 0)
+                Assert.Equal(CStr(rh), f.txtrhid.Text)
+                Assert.Equal(CStr(h("Rec_SN")), f.txtRec_SN.Text)
+                Assert.Equal(2, f.dgvpayment.Rows.Count - 1)
+                f.dgvpayment.Rows(0).Cells("paymentamt").Value = "650"
+                f.btnsaverec.PerformClick()
+                Assert.Empty(Ui.Messages)
+                Assert.Equal(950, Val(f.dgvreceipt.Rows(0).Cells("rhamt").Value))
+                Forms.Print.Close()
+                ClickCell(f.dgvreceipt, 2, 0)
+                Assert.True(Forms.Print.Visible)
+                Assert.Contains(CStr(h("Rec_SN")), Page())
+                f.Close()
+            End Sub)
+        Assert.Equal(CStr(h("Rec_SN")), CStr(Scalar("select Rec_SN from tblreceipt_header where rh_id=" & rh)))
+        Assert.Equal(950D, CDec(Scalar("select sum(amount) from tblreceipt_PaymentMode where rh_id=" & rh)))
+        Assert.Equal(2, Db.Query("select * from tblreceipt_PaymentMode where rh_id=" & rh).Rows.Count)
+    End Sub
+
+    <Fact>
+    Public Sub RefundRecordsEditsAndPrintsTheVoucher()
+        Ready()
+        Dim m As New Masters
+        Dim id = m.Admit(Today.AddDays(-2).AddHours(10))
+        Dim no As String = Nothing
+        Run(Sub()
+                Hub(id).btnrefund.PerformClick()
+                Dim f = Forms.ipd_refund
+                f.txtrefundamt.Text = "120"
+                f.txtrefundmode.Text = "Cash"
+                f.Button11.PerformClick()
+                Assert.Equal({"Data Saved Successfully"}, Ui.Messages)
+                Assert.Equal(1, f.dgvrefund.Rows.Count)
+                Assert.Equal("120", f.Label5.Text)
+                no = CStr(f.dgvrefund.Rows(0).Cells("refundno").Value)
+                Assert.StartsWith("RF", no)
+                ClickCell(f.dgvrefund, 0, 0)
+                Assert.Equal(no, f.txtrefundno.Text)
+                f.txtrefundamt.Text = "150"
+                f.Button11.PerformClick()
+                Assert.Equal("Data Updated Successfully", Ui.Messages.Last())
+                Assert.Equal("150", f.Label5.Text)
+                ClickCell(f.dgvrefund, 1, 0)
+                Assert.True(Forms.Print.Visible)
+                Assert.IsType(Of cashbookvoucher)(Forms.Print.crv.ReportSource)
+                Assert.Contains(no, Page())
+                f.Close()
+            End Sub)
+        Dim r = Db.Query("select * from tblipdrefund where IPD_ID=" & id).Rows(0)
+        Assert.Equal(no, CStr(r("refundno")))
+        Assert.Equal(150D, CDec(r("refundamt")))
+        Assert.Equal(Today, CDate(r("refundedate")).Date)
+        Assert.Equal(1, Db.Query("select * from tbluserlog where levent='IPD_REFEDIT_" & no & "'").Rows.Count)
     End Sub
 End Class

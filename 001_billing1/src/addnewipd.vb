@@ -649,7 +649,7 @@ Public Class addnewipd
         ' Closing disposes the default instance, so Show opens a fresh docmaster with its data
         ' reloaded.
         docmaster.Close()
-        docmaster.Show()
+        MDIParent1.PP_Show(docmaster)
     End Sub
 
     Private Sub cmbward_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbward.SelectedIndexChanged

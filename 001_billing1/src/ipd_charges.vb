@@ -246,7 +246,7 @@ Public Class ipd_charges
             daH.InsertCommand.Parameters.AddWithValue("@qty", txtqty.Text)
             daH.InsertCommand.Parameters.AddWithValue("@unit", cmbunit.Text)
             daH.InsertCommand.Parameters.AddWithValue("@rate", txtrate.Text)
-            daH.InsertCommand.Parameters.AddWithValue("@amount", txtrate.Text)
+            daH.InsertCommand.Parameters.AddWithValue("@amount", Val(txtqty.Text) * Val(txtrate.Text))
             daH.InsertCommand.Parameters.AddWithValue("@intime", t1)
             daH.InsertCommand.Parameters.AddWithValue("@outtime", t2)
             daH.InsertCommand.Parameters.AddWithValue("@headnote", txtdescription.Text)
@@ -265,8 +265,8 @@ Public Class ipd_charges
             txtcategory.Clear()
             ' Both date resets fire calc_qty, so qty is set to "1" after them; otherwise it would
             ' keep what calc_qty derived from the two reset times.
-            txtindate.Text = DateTime.Now
-            txtoutdate.Text = DateTime.Now
+            txtindate.Value = DateTime.Now
+            txtoutdate.Value = DateTime.Now
             txtqty.Text = "1"
             cmbunit.ResetText()
             txtrate.Text = "0"
@@ -291,7 +291,7 @@ Public Class ipd_charges
             daH.UpdateCommand.Parameters.AddWithValue("@qty", txtqty.Text)
             daH.UpdateCommand.Parameters.AddWithValue("@unit", cmbunit.Text)
             daH.UpdateCommand.Parameters.AddWithValue("@rate", txtrate.Text)
-            daH.UpdateCommand.Parameters.AddWithValue("@amount", txtrate.Text)
+            daH.UpdateCommand.Parameters.AddWithValue("@amount", Val(txtqty.Text) * Val(txtrate.Text))
             daH.UpdateCommand.Parameters.AddWithValue("@intime", t1)
             daH.UpdateCommand.Parameters.AddWithValue("@outtime", t2)
             daH.UpdateCommand.Parameters.AddWithValue("@headnote", txtdescription.Text)
@@ -305,8 +305,8 @@ Public Class ipd_charges
             txtsortorder.Clear()
             txtproduct.Clear()
             txtcategory.Clear()
-            txtindate.Text = DateTime.Now
-            txtoutdate.Text = DateTime.Now
+            txtindate.Value = DateTime.Now
+            txtoutdate.Value = DateTime.Now
             txtqty.Text = "1"
             cmbunit.ResetText()
             txtrate.Text = "0"
@@ -364,15 +364,15 @@ Public Class ipd_charges
             txtdescription.Text = dgvbilling.Rows(e.RowIndex).Cells(5).Value
             ' Setting the dates fires calc_qty, so qty is assigned after them to keep the stored
             ' quantity instead of the derived one.
-            txtindate.Text = dgvbilling.Rows(e.RowIndex).Cells(6).Value
-            txtoutdate.Text = dgvbilling.Rows(e.RowIndex).Cells(7).Value
+            txtindate.Value = dgvbilling.Rows(e.RowIndex).Cells(6).Value
+            txtoutdate.Value = dgvbilling.Rows(e.RowIndex).Cells(7).Value
             txtcategory.Text = dgvbilling.Rows(e.RowIndex).Cells(8).Value
             txtqty.Text = dgvbilling.Rows(e.RowIndex).Cells(9).Value
             cmbunit.Text = dgvbilling.Rows(e.RowIndex).Cells(10).Value
             txtrate.Text = dgvbilling.Rows(e.RowIndex).Cells(11).Value
             txtipdcode.Text = dgvbilling.Rows(e.RowIndex).Cells(13).Value
         ElseIf e.ColumnIndex = 1 Then
-            If dgvbilling.Rows(e.RowIndex).Cells(13).Value = MDIParent1.Label2.Text Or MDIParent1.Label4.Text.Contains("admin") Then
+            If dgvbilling.Rows(e.RowIndex).Cells(15).Value = MDIParent1.Label2.Text Or MDIParent1.Label4.Text.Contains("admin") Then
                 Dim m As String
                 m = MsgBox("Do You Want To Delete Data Permanently ?", MsgBoxStyle.YesNo)
                 If m = MsgBoxResult.Yes Then
@@ -403,8 +403,8 @@ Public Class ipd_charges
         txtsortorder.Clear()
         txtproduct.Clear()
         txtcategory.Clear()
-        txtindate.Text = DateTime.Now
-        txtoutdate.Text = DateTime.Now
+        txtindate.Value = DateTime.Now
+        txtoutdate.Value = DateTime.Now
         txtqty.Text = "1"
         cmbunit.ResetText()
         txtrate.Text = "0"

@@ -206,11 +206,11 @@ Public Class ipd_receipt
             GlobalValues.PP_log("IPD_REC_" & txtRec_SN.Text & "")
             PP_filldetails_ipdred(txtid.Text, txtrhid.Text)
 
-            dgvpayment.RowCount = 1
+            dgvpayment.Rows.Clear()
             txtRec_SN.Clear()
             txtrhid.Clear()
             txtpaymentdesc.Clear()
-            txtrecdate.Text = DateTime.Now
+            txtrecdate.Value = DateTime.Now
 
             Fill_payment()
 
@@ -223,11 +223,11 @@ Public Class ipd_receipt
         Fill_payment()
     End Sub
     Private Sub btnrefreshpayment_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnrefreshpayment.Click
-        dgvpayment.RowCount = 1
+        dgvpayment.Rows.Clear()
         txtRec_SN.Clear()
         txtrhid.Clear()
         txtpaymentdesc.Clear()
-        txtrecdate.Text = DateTime.Now
+        txtrecdate.Value = DateTime.Now
 
         Fill_payment()
     End Sub
@@ -290,7 +290,7 @@ Public Class ipd_receipt
                     dgvpayment.AllowUserToAddRows = True
                     ' A non-empty txtrhid switches the next save to the update path.
                     txtrhid.Text = datatable.Rows(0)("rh_id").ToString
-                    txtrecdate.Text = datatable.Rows(0)("entrydate").ToString
+                    txtrecdate.Value = datatable.Rows(0)("entrydate")
                     txtRec_SN.Text = datatable.Rows(0)("Rec_SN").ToString
                 End If
 

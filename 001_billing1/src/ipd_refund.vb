@@ -71,13 +71,13 @@ Public Class ipd_refund
 
     End Sub
     ''' <summary>
-    ''' Cell indices follow the column order in the designer: 2 refundid, 3 refundno, 6 refundamt, 7
+    ''' Cell indices follow the column order in the designer: 2 refundid, 5 refundno, 6 refundamt, 7
     ''' refundmode. Reordering the columns breaks this handler and the print call.
     ''' </summary>
     Private Sub dgvrefund_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles dgvrefund.CellClick
         If e.ColumnIndex = 0 Then
             txtrefundid.Text = dgvrefund.Rows(e.RowIndex).Cells(2).Value
-            txtrefundno.Text = dgvrefund.Rows(e.RowIndex).Cells(3).Value
+            txtrefundno.Text = dgvrefund.Rows(e.RowIndex).Cells(5).Value
             txtrefundamt.Text = dgvrefund.Rows(e.RowIndex).Cells(6).Value
             txtrefundmode.Text = dgvrefund.Rows(e.RowIndex).Cells(7).Value
 
@@ -124,7 +124,7 @@ Public Class ipd_refund
             Dim da As New SqlDataAdapter
             Dim sqlstring As String
             Try
-                Dim n1 As Date = txtrefunddate.Text
+                Dim n1 As Date = txtrefunddate.Value
                 Dim d1 As String = n1.ToString("yyyy-MM-dd HH:mm:ss")
 
                 ' The values are positional, so they must match the column order of tblipdrefund.
@@ -141,7 +141,7 @@ Public Class ipd_refund
                 MsgBox("Data Saved Successfully")
                 Me.txtrefundid.Clear()
                 Me.txtrefundno.Clear()
-                Me.txtrefunddate.Text = Date.Now
+                Me.txtrefunddate.Value = Date.Now
                 Me.txtrefundamt.Text = "0"
                 Me.txtrefundmode.ResetText()
 
@@ -154,7 +154,7 @@ Public Class ipd_refund
             Dim da As New SqlDataAdapter
             Dim sqlstring As String
             Try
-                Dim n1 As Date = txtrefunddate.Text
+                Dim n1 As Date = txtrefunddate.Value
                 Dim d1 As String = n1.ToString("yyyy-MM-dd HH:mm:ss")
 
                 ' The update leaves IPD_ID, userid and refundno unchanged.
@@ -169,7 +169,7 @@ Public Class ipd_refund
                 MsgBox("Data Updated Successfully", MsgBoxStyle.Information)
                 Me.txtrefundno.Clear()
                 Me.txtrefundid.Clear()
-                Me.txtrefunddate.Text = Date.Now
+                Me.txtrefunddate.Value = Date.Now
                 Me.txtrefundamt.Text = "0"
                 Me.txtrefundmode.ResetText()
                 fill_refund()
