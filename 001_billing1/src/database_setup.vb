@@ -19,8 +19,7 @@ Public Class database_setup
         ' gets selected.
         cmbprinter.Text = My.Settings.printer
         ' Reads back the CheckState number stored by the Update button: 0 unchecked, 1 checked.
-        ' Val: under Mono, My.Settings.Save stores a setting not assigned in that run as "".
-        cbbackup.CheckState = CInt(Val(My.Settings.autobackup))
+        cbbackup.CheckState = CInt(My.Settings.autobackup)
         txtdatapath.Text = My.Settings.backuppath
         ' Only text matching an item such as "3 Hours" selects it; the box is editable, so other
         ' text is kept as typed.
