@@ -83,6 +83,21 @@ Public Class IpdTests
         Return id
     End Function
 
+    ''' <summary>
+    ''' Runs the steps with the letter-head space the Settings screen (database_setup) keeps in My.Settings.bp_top set
+    ''' to 0, as the reports with a letter-head picture need; the setting is given back afterwards.
+    ''' </summary>
+    Private Shared Sub WithLetterhead(action As Action)
+        Dim s = billing1.My.MySettings.Default
+        Dim top = s.bp_top
+        s.bp_top = "0"
+        Try
+            action()
+        Finally
+            s.bp_top = top
+        End Try
+    End Sub
+
     ''' <summary>The text the print viewer shows (report name, parameters, rows).</summary>
     Private Shared Function Page() As String
         Return Forms.Print.crv.Controls("txtpage").Text
@@ -455,5 +470,233 @@ Public Class IpdTests
         Assert.Equal(150D, CDec(r("refundamt")))
         Assert.Equal(Today, CDate(r("refundedate")).Date)
         Assert.Equal(1, Db.Query("select * from tbluserlog where levent='IPD_REFEDIT_" & no & "'").Rows.Count)
+    End Sub
+
+    <Fact>
+    Public Sub MedicationOrdersSaveAndReplaceTheirLines()
+        Ready()
+        Dim m As New Masters
+        Dim id = m.Admit(Today.AddDays(-2).AddHours(10))
+        Dim known = Insert("insert into tblmeddb (med,com,dose,unit,mor,aft,eve,freq,intake,duration) values ('Known " & m.Tag & "','Amox','1','Cap','1','0','1','O-----X-----X','After Meal','5 days')")
+        Dim header As Integer
+        Run(Sub()
+                Hub(id).btnpres.PerformClick()
+                Dim f = Forms.ipd_pres_entry
+                Assert.Equal("IPD " & m.Tag, f.txtname.Text)
+                f.txtrefno.Text = "RX" & m.Tag
+                f.txtmedicine.Text = "New " & m.Tag
+                f.txtcomposition.Text = "Para"
+                f.txtdosage.Text = "2"
+                f.cbmor.Checked = True
+                f.cbeve.Checked = True
+                f.txtduration.Text = "3 days"
+                f.btnadd.PerformClick()
+                f.txtmedicine.Text = "Known " & m.Tag
+                PickByEnter(f.lstproduct, CStr(known))
+                f.btnadd.PerformClick()
+                Assert.Equal(2, f.dgv.Rows.Count)
+                f.btnsave.PerformClick()
+                Assert.Equal({"Success ! " & vbNewLine & "Changes has been saved sucessfully."}, Ui.Messages)
+                header = CInt(f.txtheaderid.Text)
+            End Sub)
+        Dim h = Db.Query("select * from tblipdpresc_header where iphid=" & header).Rows(0)
+        Assert.Equal({"RX" & m.Tag, CStr(id)}, {CStr(h("prefno")), CStr(h("ipdid"))})
+        Dim lines = Db.Query("select * from tblipdpresc_details where headerid=" & header & " order by id")
+        Assert.Equal({"New " & m.Tag, "KNOWN " & m.Tag}, lines.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("med"))).ToArray())
+        Assert.Equal({"2", "1", "0", "1", "3 days"}, {"dose", "mor", "aft", "eve", "duration"}.Select(Function(c) CStr(lines.Rows(0)(c))).ToArray())
+        Assert.Equal(1, Db.Query("select * from tblmeddb where med='New " & m.Tag & "'").Rows.Count)
+        Assert.Equal(1, Db.Query("select * from tblmeddb where med like 'Known " & m.Tag & "'").Rows.Count)
+        'Removing a line and saving again replaces the order's lines.
+        Run(Sub()
+                Dim f = Forms.ipd_pres_entry
+                ClickCell(f.dgv, 0, 0)
+                f.btnsave.PerformClick()
+                Assert.Equal(CStr(header), f.txtheaderid.Text)
+                f.Close()
+            End Sub)
+        lines = Db.Query("select * from tblipdpresc_details where headerid=" & header)
+        Assert.Equal({"KNOWN " & m.Tag}, lines.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("med"))).ToArray())
+        Assert.Equal(1, Db.Query("select * from tblipdpresc_header where ipdid=" & id).Rows.Count)
+    End Sub
+
+    ''' <summary>The number the next discharge gets after the newest one (D yy/1 for the first).</summary>
+    Private Shared Function NextDischargeNo(Optional onlyThisYear As Boolean = False) As String
+        Dim yy = "D" & CInt(Now.ToString("yy"))
+        Dim last = Scalar("select top 1 disno from tblipddischarge " & If(onlyThisYear, "where disno like '%" & yy & "/%' ", "") & "order by disid desc")
+        If last Is Nothing Then Return yy & "/1"
+        Dim p = CStr(last).Split("/"c)
+        Return p(0) & "/" & (CInt(p(1)) + 1)
+    End Function
+
+    <Fact>
+    Public Sub DischargeTicketWritesTheDischargeMarksTheAdmissionAndPrints()
+        Ready()
+        Dim m As New Masters
+        Dim id = m.Admit(Today.AddDays(-4).AddHours(10))
+        Dim expected = NextDischargeNo()
+        Run(Sub()
+                Hub(id).btndischargeticket.PerformClick()
+                Dim f = Forms.dischargeticket
+                Assert.Equal(CStr(id), CStr(f.DataGridView1.Rows(0).Cells(0).Value))
+                f.cmbtype.Text = "Discharged"
+                f.txtdisdate.Value = Today.AddHours(11)
+                f.txt1.Text = "Fever " & m.Tag
+                f.txt4.Text = "Course " & m.Tag
+                f.txtdoctors.Text = "Dr " & m.Tag
+                f.TabControl2.SelectedTab = f.TabPage14
+                f.txtmedicine.Text = "Tmed " & m.Tag
+                f.txtdosage.Text = "1"
+                f.cbmor.Checked = True
+                f.btnadd.PerformClick()
+                Assert.Equal(1, f.dgv.Rows.Count)
+                f.Button1.PerformClick()
+                Assert.Equal({"Success ! " & Environment.NewLine & "Changes has been saved sucessfully."}, Ui.Messages)
+                Assert.True(Forms.Print.Visible)
+                Assert.IsType(Of dischargesummary)(Forms.Print.crv.ReportSource)
+            End Sub)
+        Dim d = Db.Query("select * from tblipddischarge where IPD_ID=" & id).Rows(0)
+        Assert.Equal({expected, "Fever " & m.Tag, "Course " & m.Tag, "Discharged", "Dr " & m.Tag}, {"disno", "txt1", "txt4", "distype", "doctors"}.Select(Function(c) CStr(d(c))).ToArray())
+        Dim h = Db.Query("select * from tblIPD_Header where IPD_ID=" & id).Rows(0)
+        Assert.Equal(expected, CStr(h("discharge")))
+        Assert.Equal(Today.AddHours(11), CDate(h("dischargedate")))
+        Assert.Equal({"Tmed " & m.Tag}, Db.Query("select med from tblipddischargemed where headerid=" & CInt(d("disid"))).Rows.Cast(Of DataRow).Select(Function(r) CStr(r(0))).ToArray())
+        'Opened again, the ticket shows the saved discharge and saving updates it.
+        Run(Sub()
+                Forms.Print.Close()
+                Hub(id).btndischargeticket.PerformClick()
+                Dim f = Forms.dischargeticket
+                Assert.Equal(CStr(d("disid")), f.txtheaderid.Text)
+                Assert.Equal("Fever " & m.Tag, f.txt1.Text)
+                Assert.Equal(1, f.dgv.Rows.Count)
+                f.txt1.Text = "Typhoid " & m.Tag
+                f.Button1.PerformClick()
+                Assert.Equal("Success ! " & Environment.NewLine & "Changes has been saved sucessfully.", Ui.Messages(0))
+                f.Close()
+            End Sub)
+        Assert.Equal(1, Db.Query("select * from tblipddischarge where IPD_ID=" & id).Rows.Count)
+        Assert.Equal("Typhoid " & m.Tag, CStr(Scalar("select txt1 from tblipddischarge where IPD_ID=" & id)))
+        Assert.Equal(expected, CStr(Scalar("select disno from tblipddischarge where IPD_ID=" & id)))
+        Assert.Equal(1, Db.Query("select * from tblipddischargemed where headerid=" & CInt(d("disid"))).Rows.Count)
+    End Sub
+
+    <Fact>
+    Public Sub DischargeSummaryWritesHeadsAndMedicinesDischargesAndPrints()
+        Ready()
+        Dim m As New Masters
+        Dim id = m.Admit(Today.AddDays(-4).AddHours(10))
+        Dim head = Insert("insert into tblds_head (dshead,dstemplete) values ('Diagnosis " & m.Tag & "','Template " & m.Tag & "')")
+        Dim expected = NextDischargeNo(onlyThisYear:=True)
+        WithLetterhead(Sub()
+            Run(Sub()
+                    Hub(id).btndischargesummary.PerformClick()
+                    Dim f = Forms.dischargesummary_new
+                    f.cmbtype.Text = "Discharged"
+                    f.txtdisdate.Value = Today.AddHours(12)
+                    f.cmbdoctor.SelectedValue = m.Doctor
+                    f.Button3.PerformClick()
+                    f.Button3.PerformClick()
+                    Assert.Equal("Dr " & m.Tag & ", Dr " & m.Tag, f.txtdoctors.Text)
+                    f.TabControl1.SelectedTab = f.TabPage1
+                    f.cmbhead.SelectedValue = head
+                    ClickLink(f.LinkLabel1)
+                    Assert.Equal("Template " & m.Tag, f.txtdiscription.Text)
+                    f.btnadd.PerformClick()
+                    Assert.Equal({"Data Saved Successfully"}, Ui.Messages)
+                    Assert.Equal(1, f.dgvds.Rows.Count)
+                    f.TabControl1.SelectedTab = f.TabPage3
+                    f.txtmedicine.Text = "Smed " & m.Tag
+                    f.txtdosage.Text = "1"
+                    f.cbeve.Checked = True
+                    f.Button2.PerformClick()
+                    Assert.Equal(1, f.dgv.Rows.Count)
+                    f.Button4.PerformClick()
+                    Assert.IsType(Of dischargesummary)(Forms.Print.crv.ReportSource)
+                    Assert.Contains("Template " & m.Tag, Page())
+                    Assert.Contains("Smed " & m.Tag, Page())
+                    Ui.Messages.Clear()
+                    Ui.Answer = DialogResult.Yes
+                    f.Button1.PerformClick()
+                    Assert.Equal({"Do You Want To Discharge Patient ?", "Success ! " & Environment.NewLine & "Changes has been saved sucessfully."}, Ui.Messages)
+                    Assert.Contains(expected, Page())
+                    Assert.Contains("Smed " & m.Tag, Page())
+                    f.Close()
+                End Sub)
+        End Sub)
+        Dim d = Db.Query("select * from tblipddischarge where IPD_ID=" & id).Rows(0)
+        Assert.Equal({expected, "Discharged", "Dr " & m.Tag & ", Dr " & m.Tag}, {"disno", "distype", "doctors"}.Select(Function(c) CStr(d(c))).ToArray())
+        Assert.Equal(Today.AddHours(12), CDate(d("entrydate")))
+        Dim hd = Db.Query("select * from tblipddischarge_heads where headerid=" & id).Rows(0)
+        Assert.Equal({"Diagnosis " & m.Tag, "Template " & m.Tag, "1"}, {"dsnhead", "dsndisc", "sno"}.Select(Function(c) CStr(hd(c))).ToArray())
+        Dim md = Db.Query("select * from tblipddischargemed where headerid=" & id).Rows(0)
+        Assert.Equal({"Smed " & m.Tag, "0", "1", "1"}, {"med", "mor", "eve", "f1"}.Select(Function(c) CStr(md(c))).ToArray())
+        Assert.Equal(1, Db.Query("select * from tbluserlog where levent='DISSUM_EDIT_" & CStr(d("disid")) & "'").Rows.Count)
+    End Sub
+
+    <Fact>
+    Public Sub HubPrintsAdmissionFormRiskBondsReceiptAndDischargeSummary()
+        Ready()
+        Dim m As New Masters
+        Dim id = m.Admit(Today.AddDays(-4).AddHours(10))
+        Money(id, m.Patient, {{1, 100}}, {100}, 0, 0)
+        Dim dis = Insert("insert into tblipddischarge values (1,getdate()," & id & ",'Dx " & m.Tag & "','','','','','','','','','','Discharged','" & NextDischargeNo() & "','')")
+        Db.Query("insert into tblipddischargemed (headerid,med,com,dose,unit,mor,aft,eve,freq,intake,duration) values (" & dis & ",'Pmed " & m.Tag & "','','1','',1,0,0,'','','')")
+        WithLetterhead(Sub()
+            Run(Sub()
+                    Dim u = Hub(id)
+                    For Each b In {u.btnprintadmission, u.btnprintriskbond1, u.btnprintriskbond2}
+                        b.PerformClick()
+                        Assert.True(Forms.Print.Visible)
+                        Assert.Contains("IPD " & m.Tag, Page())
+                    Next
+                    Assert.IsType(Of ipdriskbond2)(Forms.Print.crv.ReportSource)
+                    u.cmbreceipt.SelectedIndex = 0
+                    u.btnprintreceipt.PerformClick()
+                    Assert.IsType(Of ipdreceipt)(Forms.Print.crv.ReportSource)
+                    Assert.Contains("Z" & id, Page())
+                    u.btnprintdischarge.PerformClick()
+                    Assert.IsType(Of dischargesummary)(Forms.Print.crv.ReportSource)
+                    Assert.Contains("Pmed " & m.Tag, Page())
+                    Assert.Empty(Ui.Messages)
+                End Sub)
+        End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub TpaRatesForIpdHeadsAddEditListAndDelete()
+        Ready()
+        Dim m As New Masters
+        Run(Sub()
+                Forms.MDIParent1.mnutparateipd.PerformClick()
+                Dim f = Forms.frmtparateipdvb
+                f.cmbtpaadd.SelectedValue = m.Tpa
+                f.cmbtest.SelectedValue = m.Head
+                f.txtrate.Text = "750"
+                f.txtcode.Text = "C-" & m.Tag
+                f.btnadd_billing.PerformClick()
+                Assert.Equal({"Data Saved Successfully"}, Ui.Messages)
+                f.cmbtpa.SelectedValue = m.Tpa
+                f.Button1.PerformClick()
+                Assert.Equal(1, f.dgv1.Rows.Count)
+                Dim row = f.dgv1.Rows(0)
+                Assert.Equal({"TPA " & m.Tag, "Bed " & m.Tag, "C-" & m.Tag}, {CStr(row.Cells(3).Value), CStr(row.Cells(4).Value), CStr(row.Cells(6).Value)})
+                Assert.Equal(750, Val(row.Cells(5).Value))
+                ClickCell(f.dgv1, 0, 0)
+                f.txtrate.Text = "700"
+                f.btnadd_billing.PerformClick()
+                Assert.Equal("Data Updated Successfully", Ui.Messages.Last())
+                Assert.Equal(700, Val(f.dgv1.Rows(0).Cells(5).Value))
+            End Sub)
+        Dim r = Db.Query("select * from tbltparate_ipd where tpaid=" & m.Tpa).Rows
+        Assert.Equal(1, r.Count)
+        Assert.Equal({m.Head, 700}, {CInt(r(0)("itestid")), CInt(r(0)("irate"))})
+        Run(Sub()
+                Dim f = Forms.frmtparateipdvb
+                Ui.Answer = DialogResult.Yes
+                ClickCell(f.dgv1, 1, 0)
+                Assert.Equal({"Do You Want To Delete Data Permanently ?", "Data Deleted Successfully"}, Ui.Messages)
+                Assert.Equal(0, f.dgv1.Rows.Count)
+                f.Close()
+            End Sub)
+        Assert.Empty(Db.Query("select * from tbltparate_ipd where tpaid=" & m.Tpa).Rows)
     End Sub
 End Class

@@ -230,7 +230,7 @@ Public Class dischargesummary_new
         da.Fill(dt)
         If dt.Rows.Count <> 0 Then
             txtheaderid.Text = dt.Rows(0).Item("disid").ToString
-            txtdisdate.Text = dt.Rows(0).Item("entrydate").ToString
+            txtdisdate.Value = dt.Rows(0).Item("entrydate")
             cmbtype.Text = dt.Rows(0).Item("distype").ToString
             txtdoctors.Text = dt.Rows(0).Item("doctors").ToString
 

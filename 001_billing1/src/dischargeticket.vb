@@ -63,7 +63,7 @@ Public Class dischargeticket
         If dtSales.Rows.Count <> 0 Then
             ' A non-empty disid switches the save from insert to update.
             txtheaderid.Text = dtSales.Rows(0).Item("disid").ToString
-            txtdisdate.Text = dtSales.Rows(0).Item("dischargedate").ToString
+            txtdisdate.Value = dtSales.Rows(0).Item("dischargedate")
             cmbtype.Text = dtSales.Rows(0).Item("distype").ToString
             txt1.Text = dtSales.Rows(0).Item("txt1").ToString
             txt2.Text = dtSales.Rows(0).Item("txt2").ToString
@@ -199,7 +199,7 @@ Public Class dischargeticket
             If txtheaderid.Text = "" Then
                 Dim dtseq As New DataTable
                 ' Only the row with the highest disid is read to derive the next disno. If the
-                ' table is empty, rri stays Nothing and an empty disno is written to both tables.
+                ' table is empty, numbering starts at D<yy>/1, as in dischargesummary_new.
                 sql = "select top 1 disid,disno from tblipddischarge order by disid desc"
                 da.SelectCommand = New SqlCommand(sql, con, tran)
                 da.Fill(dtseq)
@@ -212,6 +212,8 @@ Public Class dischargeticket
                     ' becomes "A/42". A disno with no slash, or a non-numeric second part, throws
                     ' here and the whole save rolls back.
                     rri = sp(0) & "/" & sp(1) + 1
+                Else
+                    rri = "D" & Convert.ToInt32(Now.ToString("yy")) & "/1"
                 End If
                 ' The picker text is turned into a DateTime using the current culture, then sent
                 ' as text in yyyy-MM-dd HH:mm:ss layout. If the text cannot be parsed, the save
