@@ -6,6 +6,13 @@ Imports System.Data.SqlClient
 ''' </summary>
 Public Class ipdupdate
 
+    ' Its callers open it with a plain Show: it joins MDIParent1 before its window exists, since
+    ' Mono keeps painting a closed MDI child that got its parent only after being shown.
+    Public Sub New()
+        InitializeComponent()
+        Me.MdiParent = MDIParent1
+    End Sub
+
     Private Sub ipdupdate_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.MdiParent = MDIParent1
         Me.FormBorderStyle = Windows.Forms.FormBorderStyle.FixedDialog
@@ -67,54 +74,54 @@ Public Class ipdupdate
     End Function
 
     ' Each screen is closed first so it opens fresh for this admission (dischargeticket and
-    ' dischargesummary_new append the admission to their grid and read row 0), then shown (its Load
-    ' fills its lists) and filled.
+    ' dischargesummary_new append the admission to their grid and read row 0), then shown in
+    ' MDIParent1 (its Load fills its lists) and filled.
     Private Sub btncharges_Click(sender As Object, e As EventArgs) Handles btncharges.Click
         If PP_HasAdmission() = False Then Exit Sub
         ipd_charges.Close()
-        ipd_charges.Show()
+        MDIParent1.PP_Show(ipd_charges)
         ipd_charges.PP_Filldetails(txtid.Text)
     End Sub
 
     Private Sub btnreceipt_Click(sender As Object, e As EventArgs) Handles btnreceipt.Click
         If PP_HasAdmission() = False Then Exit Sub
         ipd_receipt.Close()
-        ipd_receipt.Show()
+        MDIParent1.PP_Show(ipd_receipt)
         ipd_receipt.PP_Filldetails(txtid.Text)
     End Sub
 
     Private Sub btnrefund_Click(sender As Object, e As EventArgs) Handles btnrefund.Click
         If PP_HasAdmission() = False Then Exit Sub
         ipd_refund.Close()
-        ipd_refund.Show()
+        MDIParent1.PP_Show(ipd_refund)
         ipd_refund.PP_Filldetails(txtid.Text)
     End Sub
 
     Private Sub btnpres_Click(sender As Object, e As EventArgs) Handles btnpres.Click
         If PP_HasAdmission() = False Then Exit Sub
         ipd_pres_entry.Close()
-        ipd_pres_entry.Show()
+        MDIParent1.PP_Show(ipd_pres_entry)
         ipd_pres_entry.PP_Filldetails(txtid.Text)
     End Sub
 
     Private Sub btndischargeticket_Click(sender As Object, e As EventArgs) Handles btndischargeticket.Click
         If PP_HasAdmission() = False Then Exit Sub
         dischargeticket.Close()
-        dischargeticket.Show()
+        MDIParent1.PP_Show(dischargeticket)
         dischargeticket.PP_Filldetails_ipddetails(txtid.Text)
     End Sub
 
     Private Sub btndischargesummary_Click(sender As Object, e As EventArgs) Handles btndischargesummary.Click
         If PP_HasAdmission() = False Then Exit Sub
         dischargesummary_new.Close()
-        dischargesummary_new.Show()
+        MDIParent1.PP_Show(dischargesummary_new)
         dischargesummary_new.PP_Filldetails_ipddetails(txtid.Text)
     End Sub
 
     Private Sub btnedit_Click(sender As Object, e As EventArgs) Handles btnedit.Click
         If PP_HasAdmission() = False Then Exit Sub
         addnewipd.Close()
-        addnewipd.Show()
+        MDIParent1.PP_Show(addnewipd)
         addnewipd.PP_Filldetails(txtid.Text)
     End Sub
 

@@ -8,6 +8,13 @@ Imports System.Data.SqlClient
 Public Class newpatiententry
     Dim daH As New SqlDataAdapter
 
+    ' Its callers open it with a plain Show: it joins MDIParent1 before its window exists, since
+    ' Mono keeps painting a closed MDI child that got its parent only after being shown.
+    Public Sub New()
+        InitializeComponent()
+        Me.MdiParent = MDIParent1
+    End Sub
+
     Private Sub newpatiententry_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.MdiParent = MDIParent1
         Me.FormBorderStyle = Windows.Forms.FormBorderStyle.FixedDialog
@@ -170,21 +177,21 @@ Public Class newpatiententry
 
     ''' <summary>
     ''' Each caller loads a patient when its txtpatientid changes (pp_filladds). The box is emptied
-    ''' first so that the same id loads again after an edit. Show reopens the caller if it was
-    ''' closed meanwhile (its Load clears the box, hence Show comes first).
+    ''' first so that the same id loads again after an edit. PP_Show reopens the caller if it was
+    ''' closed meanwhile (its Load clears the box, hence it comes first).
     ''' </summary>
     Private Sub PP_HandBack()
         Select Case txtsource.Text
             Case "OPD"
-                NewAppointment.Show()
+                MDIParent1.PP_Show(NewAppointment)
                 NewAppointment.txtpatientid.Text = ""
                 NewAppointment.txtpatientid.Text = txtid.Text
             Case "IPD"
-                addnewipd.Show()
+                MDIParent1.PP_Show(addnewipd)
                 addnewipd.txtpatientid.Text = ""
                 addnewipd.txtpatientid.Text = txtid.Text
             Case "TESTBILLING"
-                frmSalesInvoiceEntry.Show()
+                MDIParent1.PP_Show(frmSalesInvoiceEntry)
                 frmSalesInvoiceEntry.txtpatientid.Text = ""
                 frmSalesInvoiceEntry.txtpatientid.Text = txtid.Text
         End Select
