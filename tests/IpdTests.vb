@@ -71,17 +71,21 @@ Public Class IpdTests
         Return Forms.ipdupdate
     End Function
 
-    ''' <summary>A user with the admin's password ("admin") and the given role and level, logged in through login.pp_login.</summary>
-    Private Shared Function LoginAs(name As String, role As String, level As String) As Integer
-        Dim id = Insert("insert into tbluser (userid,pass,User_role,access,[level],docid) select '" & name & "',pass,'" & role & "','ipd_full','" & level & "',0 from tbluser where userid='admin'")
+    ''' <summary>A user with the admin's stored password ("admin"), the IPD module and the given role and level.</summary>
+    Private Shared Sub NewUser(name As String, role As String, level As String)
+        Dim pass = CStr(Scalar("select pass from tbluser where userid='admin'"))
+        Db.Query("insert into tbluser (userid,pass,User_role,access,[level],docid) values ('" & name & "','" & pass & "','" & role & "','ipd_full','" & level & "',0)")
+    End Sub
+
+    ''' <summary>Logs the user in through login.pp_login.</summary>
+    Private Shared Sub Login(name As String)
         Ui.Run(Sub()
                    Dim f = Forms.login
                    f.txtuser.Text = name
                    f.txtpassword.Text = "admin"
                    GetType(billing1.login).GetMethod("pp_login", Flags).Invoke(f, Nothing)
                End Sub)
-        Return id
-    End Function
+    End Sub
 
     ''' <summary>
     ''' Runs the steps with the letter-head space the Settings screen (database_setup) keeps in My.Settings.bp_top set
@@ -163,25 +167,31 @@ Public Class IpdTests
         End Function
     End Class
 
+    ''' <summary>New admission from the IPD menu: the masters' patient found by mobile, doctor, referrer, MLC, ward, bed and TPA.</summary>
+    Private Shared Function NewAdmission(m As Masters) As addnewipd
+        Forms.MDIParent1.mnunewipd.PerformClick()
+        Dim f = Forms.addnewipd
+        f.btnnew.PerformClick()
+        f.TextBox2.Text = m.Mobile
+        PickByEnter(f.lstproduct, CStr(m.Patient))
+        f.cmbdoctor.SelectedValue = m.Doctor
+        f.cmbrefby.SelectedValue = m.Referrer
+        f.cmbmlc.Text = "No"
+        f.cmbward.SelectedValue = m.Ward
+        Focus(f.cmbward, leave:=True)
+        f.cmbbed.SelectedValue = m.Bed
+        f.cmbtpa.SelectedValue = m.Tpa
+        Return f
+    End Function
+
     <Fact>
     Public Sub AdmissionOpensTheHubEditsAndAddsAReferringDoctor()
         Ready()
         Dim m As New Masters
         Dim id As Integer
         Run(Sub()
-                Forms.MDIParent1.mnunewipd.PerformClick()
-                Dim f = Forms.addnewipd
-                f.btnnew.PerformClick()
-                f.TextBox2.Text = m.Mobile
-                PickByEnter(f.lstproduct, CStr(m.Patient))
+                Dim f = NewAdmission(m)
                 Assert.Equal("IPD " & m.Tag, f.txtname.Text)
-                f.cmbdoctor.SelectedValue = m.Doctor
-                f.cmbrefby.SelectedValue = m.Referrer
-                f.cmbmlc.Text = "No"
-                f.cmbward.SelectedValue = m.Ward
-                Focus(f.cmbward, leave:=True)
-                f.cmbbed.SelectedValue = m.Bed
-                f.cmbtpa.SelectedValue = m.Tpa
                 f.txtarea.Text = "Area " & m.Tag
                 f.btnsave.PerformClick()
                 Assert.Empty(Ui.Messages)
@@ -382,6 +392,7 @@ Public Class IpdTests
                 ClickCell(f.dgvbilling, 1, 0)
                 Assert.Equal({"Do You Want To Delete Data Permanently ?", "Data Deleted Successfully"}, Ui.Messages)
                 Assert.Equal(0, f.dgvbilling.Rows.Count)
+                Assert.Equal("0.00", f.Label5.Text)
                 f.Close()
             End Sub)
         Assert.Empty(Db.Query("select * from tblIpdBillingDetails where IPD_ID=" & id).Rows)
@@ -698,5 +709,175 @@ Public Class IpdTests
                 f.Close()
             End Sub)
         Assert.Empty(Db.Query("select * from tbltparate_ipd where tpaid=" & m.Tpa).Rows)
+    End Sub
+
+    ''' <summary>A receipt of one cash amount taken from the hub; gives its number.</summary>
+    Private Shared Function TakeReceipt(id As Integer, amount As String) As String
+        Hub(id).btnreceipt.PerformClick()
+        Dim f = Forms.ipd_receipt
+        f.dgvpayment.Rows.Add(Nothing, amount, "Cash", "")
+        f.btnsaverec.PerformClick()
+        Return CStr(f.dgvreceipt.Rows(f.dgvreceipt.Rows.Count - 1).Cells("rhno").Value)
+    End Function
+
+    ''' <summary>A cash refund recorded from the hub; gives its number.</summary>
+    Private Shared Function GiveRefund(id As Integer, amount As String) As String
+        Hub(id).btnrefund.PerformClick()
+        Dim f = Forms.ipd_refund
+        f.txtrefundamt.Text = amount
+        f.txtrefundmode.Text = "Cash"
+        f.Button11.PerformClick()
+        Return CStr(f.dgvrefund.Rows(f.dgvrefund.Rows.Count - 1).Cells("refundno").Value)
+    End Function
+
+    ''' <summary>
+    ''' Numbers: admissions IPD yy/n from the newest IPD yy/ number, receipts R yy/n, refunds RF yy/n from the newest
+    ''' refund, discharges D yy/n whether written by the summary or by the ticket; an edit keeps its number.
+    ''' </summary>
+    <Fact>
+    Public Sub AdmissionReceiptRefundAndDischargeNumbersFollowOnEachOther()
+        Ready()
+        Dim m As New Masters
+        Dim yy = CInt(Now.ToString("yy"))
+        Dim sn As New List(Of String), ids As New List(Of Integer)
+        For i = 0 To 2
+            If i = 1 Then m.Admit(Today) 'an admission numbered otherwise (not IPD yy/) comes between
+            Run(Sub()
+                    NewAdmission(m).btnsave.PerformClick()
+                    ids.Add(CInt(Forms.ipdupdate.txtid.Text))
+                    sn.Add(Forms.ipdupdate.txtsn.Text)
+                End Sub)
+        Next
+        Dim n = CInt(sn(0).Split("/"c)(1))
+        Assert.Equal({"IPD" & yy & "/" & n, "IPD" & yy & "/" & (n + 1), "IPD" & yy & "/" & (n + 2)}, sn.ToArray())
+        Dim receipts As New List(Of String), refunds As New List(Of String)
+        Run(Sub()
+                For Each id In ids
+                    receipts.Add(TakeReceipt(id, "100"))
+                    refunds.Add(GiveRefund(id, "10"))
+                Next
+            End Sub)
+        Dim r = CInt(receipts(0).Split("/"c)(1))
+        Assert.Equal({"R" & yy & "/" & r, "R" & yy & "/" & (r + 1), "R" & yy & "/" & (r + 2)}, receipts.ToArray())
+        Dim p = refunds(0).Split("/"c)
+        Assert.Equal({refunds(0), p(0) & "/" & (CInt(p(1)) + 1), p(0) & "/" & (CInt(p(1)) + 2)}, refunds.ToArray())
+        Dim first = NextDischargeNo(onlyThisYear:=True)
+        Dim d = CInt(first.Split("/"c)(1))
+        WithLetterhead(Sub()
+            Run(Sub()
+                    Ui.Answer = DialogResult.Yes
+                    Hub(ids(0)).btndischargesummary.PerformClick()
+                    Forms.dischargesummary_new.Button1.PerformClick()
+                    Hub(ids(1)).btndischargeticket.PerformClick()
+                    Forms.dischargeticket.Button1.PerformClick()
+                    Hub(ids(2)).btndischargesummary.PerformClick()
+                    Forms.dischargesummary_new.Button1.PerformClick()
+                    'Saved again, a discharge keeps its number.
+                    Hub(ids(1)).btndischargeticket.PerformClick()
+                    Forms.dischargeticket.Button1.PerformClick()
+                    Forms.dischargeticket.Close()
+                    Forms.dischargesummary_new.Close()
+                End Sub)
+        End Sub)
+        Dim numbers = ids.Select(Function(i) CStr(Scalar("select disno from tblipddischarge where IPD_ID=" & i))).ToArray()
+        Assert.Equal({first, "D" & yy & "/" & (d + 1), "D" & yy & "/" & (d + 2)}, numbers)
+        Assert.Equal(numbers(1), CStr(Scalar("select discharge from tblIPD_Header where IPD_ID=" & ids(1))))
+    End Sub
+
+    ''' <summary>
+    ''' A head's rate and code come from the TPA's IPD rate when the admission's TPA has one, else from the head;
+    ''' the quantity is the stay in days rounded up to a half day; the stored amount is quantity times rate.
+    ''' </summary>
+    <Fact>
+    Public Sub ChargeRateComesFromTheAdmissionsTpaAndQuantityFromTheStay()
+        Ready()
+        Dim m As New Masters
+        Dim other = Insert("insert into tbltpacompany (tpaname) values ('Other " & m.Tag & "')")
+        Db.Query("insert into tbltparate_ipd (tpaid,itestid,irate,icode) values (" & other & "," & m.Head & ",600,'O-" & m.Tag & "')")
+        Dim plain = m.Admit(Today.AddDays(-1))
+        Dim covered = m.Admit(Today.AddDays(-1))
+        Db.Query("update tblIPD_Header set incco='" & other & "' where IPD_ID=" & covered)
+        Dim qty = Function(f As ipd_charges, inAt As Date, outAt As Date) As String
+                      f.txtindate.Value = inAt
+                      f.txtoutdate.Value = outAt
+                      Return f.txtqty.Text
+                  End Function
+        Run(Sub()
+                Dim f = Charges(plain, m)
+                Assert.Equal({1000.0, "H-" & m.Tag}, {Val(f.txtrate.Text), f.txtipdcode.Text})
+                Dim t = Today.AddHours(10)
+                Assert.Equal({"0", "0.5", "1", "1.5", "3"}, {qty(f, t, t), qty(f, t, t.AddHours(6)), qty(f, t, t.AddHours(18)), qty(f, t, t.AddDays(1).AddMinutes(1)), qty(f, t, t.AddDays(3))})
+                f.btnadd_billing.PerformClick()
+                f = Charges(covered, m)
+                Assert.Equal({600.0, "O-" & m.Tag}, {Val(f.txtrate.Text), f.txtipdcode.Text})
+                f.txtqty.Text = "2.5"
+                f.btnadd_billing.PerformClick()
+                Assert.Equal("1500", f.Label5.Text)
+                f.Close()
+            End Sub)
+        Assert.Equal({3D, 1000D, 3000D}, Db.Query("select qty,rate,amount from tblIpdBillingDetails where IPD_ID=" & plain).Rows(0).ItemArray.Select(Function(x) CDec(x)).ToArray())
+        Assert.Equal({2.5D, 600D, 1500D}, Db.Query("select qty,rate,amount from tblIpdBillingDetails where IPD_ID=" & covered).Rows(0).ItemArray.Select(Function(x) CDec(x)).ToArray())
+    End Sub
+
+    ''' <summary>
+    ''' Rights: a charge line is deleted and a receipt edited by the user who entered it or by an admin; the
+    ''' Edit and Delete columns show with EDIT and DELETE in the level, bulk delete with bulk_delete in the access.
+    ''' </summary>
+    <Fact>
+    Public Sub EditAndDeleteRightsFollowTheUserAndTheLevel()
+        Ready()
+        Dim m As New Masters
+        Dim id = m.Admit(Today.AddDays(-1))
+        For Each u In {"A", "B"}
+            NewUser("nurse" & u & m.Tag, "nurse", "EDIT,DELETE")
+        Next
+        NewUser("clerk" & m.Tag, "clerk", "VIEW")
+        Try
+            Login("nurseA" & m.Tag)
+            Run(Sub()
+                    Charges(id, m).btnadd_billing.PerformClick()
+                    TakeReceipt(id, "100")
+                End Sub)
+            Login("nurseB" & m.Tag)
+            Run(Sub()
+                    Dim c = Charges(id, m)
+                    Assert.True(c.dgvbilling.Columns(1).Visible)
+                    ClickCell(c.dgvbilling, 1, 0)
+                    Hub(id).btnreceipt.PerformClick()
+                    ClickCell(Forms.ipd_receipt.dgvreceipt, 0, 0)
+                    Assert.Equal({"Permission Not Available.", "Permission Not Available."}, Ui.Messages)
+                    Assert.Equal("", Forms.ipd_receipt.txtrhid.Text)
+                End Sub)
+            Login("nurseA" & m.Tag)
+            Run(Sub()
+                    Hub(id).btnreceipt.PerformClick()
+                    ClickCell(Forms.ipd_receipt.dgvreceipt, 0, 0)
+                    Assert.NotEqual("", Forms.ipd_receipt.txtrhid.Text)
+                    Ui.Answer = DialogResult.Yes
+                    Dim c = Charges(id, m)
+                    ClickCell(c.dgvbilling, 1, 0)
+                    Assert.Equal({"Do You Want To Delete Data Permanently ?", "Data Deleted Successfully"}, Ui.Messages)
+                End Sub)
+            Assert.Empty(Db.Query("select * from tblIpdBillingDetails where IPD_ID=" & id).Rows)
+            Login("clerk" & m.Tag)
+            Run(Sub()
+                    Dim c = Charges(id, m)
+                    Assert.Equal({False, False}, {c.dgvbilling.Columns(0).Visible, c.dgvbilling.Columns(1).Visible})
+                    Hub(id).btnreceipt.PerformClick()
+                    Assert.Equal({False, False}, {Forms.ipd_receipt.dgvreceipt.Columns(0).Visible, Forms.ipd_receipt.dgvreceipt.Columns(1).Visible})
+                    Forms.frmIPDreport.Close()
+                    Forms.MDIParent1.mnuipdreport.PerformClick()
+                    Assert.False(Forms.frmIPDreport.dgv.Columns(1).Visible)
+                    Forms.ipdreport_discharged.Close()
+                    Forms.MDIParent1.mnuipddischarged.PerformClick()
+                    Assert.Equal({False, False}, {Forms.ipdreport_discharged.dgv.Columns(1).Visible, Forms.ipdreport_discharged.Button1.Visible})
+                    Forms.frmIPDreport.Close()
+                    Forms.ipdreport_discharged.Close()
+                    Forms.ipd_receipt.Close()
+                    c.Close()
+                End Sub)
+        Finally
+            Db.LoginAsAdmin()
+        End Try
     End Sub
 End Class

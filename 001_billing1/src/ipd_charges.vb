@@ -212,7 +212,7 @@ Public Class ipd_charges
                 Label5.Text = sum
             Next
         Else
-
+            Label5.Text = "0.00"
 
         End If
     End Sub
