@@ -245,6 +245,8 @@ Public Class IpdTests
         Dim m As New Masters
         Dim id = m.Admit(Today.AddDays(-3).AddHours(10))
         Money(id, m.Patient, {{2, 500}, {1, 300}}, {400, 200}, 100, 50)
+        Dim empty = m.Admit(Today.AddDays(-2).AddHours(10))
+        m.Admit(Today.AddDays(-30).AddHours(10)) 'before the From date: not listed
         Run(Sub()
                 Forms.MDIParent1.mnuipdreport.PerformClick()
                 Dim f = Forms.frmIPDreport
@@ -256,13 +258,16 @@ Public Class IpdTests
                 PickByEnter(f.lstproduct, CStr(m.Patient))
                 f.cbdoctor.Checked = True
                 f.cmbdoctor.SelectedValue = m.Doctor
+                f.cbuser.Checked = True
+                f.cmbuser.SelectedValue = 1
                 f.btnSearch.PerformClick()
                 Assert.True(f.dgv.Visible)
-                Assert.Equal(1, f.dgv.Rows.Count)
-                Dim r = f.dgv.Rows(0)
-                Assert.Equal(CStr(id), CStr(r.Cells(5).Value))
+                Assert.Equal(2, f.dgv.Rows.Count)
+                Dim r = f.dgv.Rows(RowOf(f.dgv, 5, id))
                 Assert.Equal("Admitted", r.Cells(3).Value)
                 Assert.Equal({1300D, 600D, 100D, 50D, 650D}, {16, 17, 18, 19, 20}.Select(Function(c) CDec(r.Cells(c).Value)).ToArray())
+                r = f.dgv.Rows(RowOf(f.dgv, 5, empty))
+                Assert.Equal({0D, 0D, 0D, 0D, 0D}, {16, 17, 18, 19, 20}.Select(Function(c) CDec(r.Cells(c).Value)).ToArray())
                 Assert.Equal("TPA " & m.Tag, r.Cells(24).Value)
                 f.Button1.PerformClick()
                 Dim a = RowOf(f.dgv, 5, id)
