@@ -37,7 +37,7 @@ Public Class OpdTests
         Return Id("select id from tblpatient where name='" & name & "'")
     End Function
 
-    ''' <summary>The form's controls, as the user leaves one box for the next (its Leave handler re-prices).</summary>
+    ''' <summary>The user leaving a box for the next one (its Leave event; NewAppointment re-prices there).</summary>
     Private Shared Sub Leave(c As Control)
         GetType(Control).GetMethod("OnLeave", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
     End Sub
@@ -59,11 +59,73 @@ Public Class OpdTests
         Return n
     End Function
 
+    ''' <summary>An appointment row as NewAppointment writes one (input for the list's jobs).</summary>
+    Private Shared Function Appointment(pat As Integer, r As Input, day As Date, amount As Integer, regCharges As Integer, mode As String, user As Integer, Optional doc As Integer = 0) As Integer
+        Db.Query("insert into tblappointment (patient_id,adate,atime,notes,clinical_notes,bstatus,pstatus,amount,mode,d_status,bp,diabetes,arthritis,invno,paymentfor,thyroid,userid,dailyno,f1,f2) values (" &
+                 pat & ",'" & day.ToString("yyyy-MM-dd") & "','10:00','" & If(doc = 0, r.Doc, doc) & "','','Paid','New'," & amount & ",'" & mode & "'," & regCharges & ",'','','','X" & pat & "/" & amount & "','Consultation',''," & user & ",1," & r.Tpa & "," & r.Ref & ")")
+        Return Id("select max(id) from tblappointment")
+    End Function
+
+    Private Shared Function UserId(name As String) As Integer
+        Return Id("select id from tbluser where userid='" & name & "'")
+    End Function
+
+    ''' <summary>A program user as the user master stores one (password through User_Entry.pswd_en).</summary>
+    Private Shared Function AddUser(name As String, role As String, access As String, level As String) As Integer
+        Dim pass As String = Nothing
+        Ui.Run(Sub() pass = billing1.My.MyProject.Forms.User_Entry.pswd_en("pw-" & name))
+        Db.Query("insert into tbluser (userid,pass,User_role,access,[level],docid) values ('" & name & "','" & pass & "','" & role & "','" & access & "','" & level & "',0)")
+        Return UserId(name)
+    End Function
+
+    ''' <summary>What the login button does after the licence checks (login.pp_login) for that user.</summary>
+    Private Shared Sub LoginAs(name As String)
+        Ui.Run(Sub()
+                   Dim f = billing1.My.MyProject.Forms.login
+                   f.txtuser.Text = name
+                   f.txtpassword.Text = "pw-" & name
+                   GetType(billing1.login).GetMethod("pp_login", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, Nothing)
+               End Sub)
+    End Sub
+
+    ''' <summary>AppointmentMaster from the OPD menu, searched from the given day to today for the doctor.</summary>
+    Private Shared Function Search(from As Date, doc As Integer) As billing1.AppointmentMaster
+        Dim f = billing1.My.MyProject.Forms
+        f.MDIParent1.mnuappointmentmaster.PerformClick()
+        Dim m = f.AppointmentMaster
+        m.dtp1.Value = from
+        m.dtp2.Value = Today
+        m.CheckBox4.Checked = True
+        m.cmbdoctor.SelectedValue = doc
+        m.btnSearch.PerformClick()
+        Return m
+    End Function
+
+    Private Shared Function RowOf(g As DataGridView, appointmentId As Integer) As Integer
+        For Each row As DataGridViewRow In g.Rows
+            If row.Cells(5).Value.ToString = appointmentId.ToString Then Return row.Index
+        Next
+        Return -1
+    End Function
+
+    ''' <summary>A click on a cell of the list (the grid's CellClick).</summary>
+    Private Shared Sub ClickCell(g As DataGridView, column As Integer, row As Integer)
+        GetType(DataGridView).GetMethod("OnCellClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(g, {New DataGridViewCellEventArgs(column, row)})
+    End Sub
+
+    ''' <summary>A key pressed in a control (its KeyDown).</summary>
+    Private Shared Sub Press(c As Control, key As Keys)
+        GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {New KeyEventArgs(key)})
+    End Sub
+
+    Private Shared Function Totals(m As billing1.AppointmentMaster) As String()
+        Return {m.lbltotal.Text, m.lblcash.Text, m.lblcard.Text, m.lblcheque.Text, m.lblother.Text}
+    End Function
+
     <Fact>
     Public Sub NewAppointmentBooksANewPatientWithConsultationBillingAndPrintsTheReceipt()
         Db.Ready()
         Dim r = Arrange("OPDBOOK")
-        Dim before = Db.Query("select count(*) from tblappointment").Rows(0)(0)
         Ui.Run(Sub()
                    Dim f = billing1.My.MyProject.Forms
                    f.MDIParent1.mnunewappointment.PerformClick()
@@ -110,6 +172,8 @@ Public Class OpdTests
         Assert.Equal("Paid", row("bstatus"))
         Assert.Equal("New", row("pstatus"))
         Assert.Equal(150D, CDec(row("amount")))
+        'A patient new to the list pays the registration charges of the settings.
+        Assert.Equal(CDec(billing1.My.MySettings.Default.regcharges), CDec(row("d_status")))
         Assert.Equal("Cash", row("mode"))
         Assert.Equal("120/80", row("bp"))
         Assert.Equal("fever", row("clinical_notes"))
@@ -210,6 +274,223 @@ Public Class OpdTests
                    n.chkbilling.Checked = False
                    Assert.Equal({"Pending", "0", "0", ""}, {n.txtbillingstatus.Text, n.txtchallan.Text, n.txtamt.Text, n.cmbpayment.Text})
                    n.Close()
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub AppointmentMasterSearchesByDateDoctorAndPatientWithModeTotals()
+        Db.Ready()
+        Dim r = Arrange("OPDSRCH")
+        Dim one = Patient("OPDSRCH ONE", r.Tpa)
+        Dim two = Patient("OPDSRCH TWO", r.Tpa)
+        Dim admin = UserId("admin")
+        Appointment(one, r, Today, 200, 50, "Cash", admin)
+        Appointment(one, r, Today, 300, 0, "Card", admin)
+        Appointment(two, r, Today, 150, 0, "Online", admin)
+        Appointment(two, r, Today.AddDays(-1), 100, 0, "UPI", admin)
+        Appointment(one, r, Today.AddDays(-3), 500, 0, "Cash", admin)
+        Appointment(one, r, Today, 999, 0, "Cash", admin, doc:=r.Doc2)
+        Ui.Run(Sub()
+                   'Total, cash, card, online, other (amount + registration charges).
+                   Dim m = Search(Today.AddDays(-1), r.Doc)
+                   Assert.Equal(4, m.dgv.Rows.Count)
+                   Assert.Equal({"800", "250", "300", "150", "100"}, Totals(m))
+                   m.dtp1.Value = Today.AddDays(-3)
+                   m.btnSearch.PerformClick()
+                   Assert.Equal(5, m.dgv.Rows.Count)
+                   'Text search: UPID / name / mobile, picked from the list.
+                   m.txtname.Text = "OPDSRCH TWO"
+                   Assert.True(m.lstproduct.Visible)
+                   Assert.Equal(1, m.lstproduct.Items.Count)
+                   m.lstproduct.Items(0).Selected = True
+                   Press(m.lstproduct, Keys.Enter)
+                   Assert.Equal(two.ToString, m.txtpatientid.Text)
+                   m.CheckBox3.Checked = True
+                   m.btnSearch.PerformClick()
+                   Assert.Equal(2, m.dgv.Rows.Count)
+                   Assert.Equal({"250", "0", "0", "150", "100"}, Totals(m))
+                   'Another doctor; then an empty range: the list is hidden and the totals are nought.
+                   m.dtp1.Value = Today
+                   m.CheckBox3.Checked = False
+                   m.cmbdoctor.SelectedValue = r.Doc2
+                   m.btnSearch.PerformClick()
+                   Assert.Equal(1, m.dgv.Rows.Count)
+                   m.dtp2.Value = Today.AddDays(-1)
+                   m.btnSearch.PerformClick()
+                   Assert.False(m.dgv.Visible)
+                   Assert.Equal({"0", "0", "0", "0", "0"}, Totals(m))
+                   m.Close()
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub UpdateOpensTheAppointmentInNewAppointmentToEditAndReprint()
+        Db.Ready()
+        Dim r = Arrange("OPDEDIT")
+        Dim pat = Patient("OPDEDIT PATIENT", r.Tpa)
+        Ui.Run(Sub()
+                   Dim n = Book(pat, r.Doc, r.Tpa, r.Ref)
+                   n.cmbstatus.Text = "Old"
+                   Leave(n.cmbstatus)
+                   n.btnsave.PerformClick()
+                   n.Close()
+               End Sub)
+        Dim apptId = Id("select id from tblappointment where patient_id=" & pat)
+        Dim invno = Db.Query("select invno from tblappointment where id=" & apptId).Rows(0)(0).ToString
+        Ui.Run(Sub()
+                   Dim f = billing1.My.MyProject.Forms
+                   Dim m = Search(Today, r.Doc)
+                   ClickCell(m.dgv, 0, RowOf(m.dgv, apptId))
+                   Dim n = f.NewAppointment
+                   Assert.True(n.Visible)
+                   Assert.Equal({apptId.ToString, "Update", "OPDEDIT PATIENT", "OPDEDIT Dr1", "OPDEDIT Ref", invno, "Paid", "40.00"},
+                                {n.txtid.Text, n.btnsave.Text, n.txtname.Text, n.cmbdoctor.Text, n.cmbrefby.Text, n.txtchallan.Text, n.txtbillingstatus.Text, n.txtamt.Text})
+                   Assert.Equal({r.Doc, r.Ref, r.Tpa}, {n.cmbdoctor.SelectedValue, n.cmbrefby.SelectedValue, n.cmbtpa.SelectedValue})
+                   n.cmbdoctor.SelectedValue = r.Doc2
+                   n.cmbstatus.Text = "Emergency"
+                   Leave(n.cmbstatus)
+                   n.cmbpayment.Text = "Card"
+                   n.txtcnotes.Text = "review"
+                   Ui.Answer = DialogResult.Yes
+                   n.btnsave.PerformClick()
+                   Assert.Equal({"Do you want print receipt ?"}, Ui.Messages.ToArray)
+                   Assert.Contains("OPDEDIT PATIENT", Page(f.Print))
+                   Assert.Contains("OPDEDIT Dr2", Page(f.Print))
+                   f.Print.btnclose.PerformClick()
+                   n.Close()
+                   m.Close()
+               End Sub)
+        Dim a = Db.Query("select * from tblappointment where id=" & apptId).Rows(0)
+        Assert.Equal({r.Doc2.ToString, "Emergency", "310.00", "Card", "review", invno, "1"},
+                     {a("notes").ToString, a("pstatus").ToString, CDec(a("amount")).ToString("0.00"), a("mode").ToString, a("clinical_notes").ToString, a("invno").ToString, a("dailyno").ToString})
+        Assert.Equal(1, Db.Query("select * from tbluserlog where levent='OPD_EDIT_" & invno & "'").Rows.Count)
+    End Sub
+
+    <Fact>
+    Public Sub EditAndCancelNeedTheEditLevelAndTheBookingUserOrAdminRole()
+        Db.Ready()
+        Dim r = Arrange("OPDRIGHT")
+        Dim pat = Patient("OPDRIGHT PATIENT", r.Tpa)
+        Dim clerk = AddUser("opdclerk", "reception", "opd", "EDIT")
+        AddUser("opdviewer", "reception", "opd", "")
+        Dim byAdmin = Appointment(pat, r, Today, 200, 0, "Cash", UserId("admin"))
+        Dim byClerk = Appointment(pat, r, Today, 300, 0, "Cash", clerk)
+        Try
+            LoginAs("opdviewer")
+            Ui.Run(Sub()
+                       Dim m = Search(Today, r.Doc)
+                       Assert.Equal({False, False, False, False}, {m.dgv.Columns(0).Visible, m.dgv.Columns(1).Visible, m.dgv.Columns(2).Visible, m.Button1.Visible})
+                       m.Close()
+                   End Sub)
+            LoginAs("opdclerk")
+            Ui.Run(Sub()
+                       Dim m = Search(Today, r.Doc)
+                       Assert.Equal({True, True, False, False}, {m.dgv.Columns(0).Visible, m.dgv.Columns(1).Visible, m.dgv.Columns(2).Visible, m.Button1.Visible})
+                       'The clerk's list opens on the clerk's own bookings.
+                       Assert.Equal(1, m.dgv.Rows.Count)
+                       m.CheckBox2.Checked = False
+                       m.btnSearch.PerformClick()
+                       Assert.Equal(2, m.dgv.Rows.Count)
+                       ClickCell(m.dgv, 0, RowOf(m.dgv, byAdmin))
+                       ClickCell(m.dgv, 1, RowOf(m.dgv, byAdmin))
+                       Assert.Equal({"Permission Not Available.", "Permission Not Available."}, Ui.Messages.ToArray)
+                       Ui.Messages.Clear()
+                       ClickCell(m.dgv, 1, RowOf(m.dgv, byClerk))
+                       Assert.Equal({"Do You Want To Cancel ?"}, Ui.Messages.ToArray)
+                       ClickCell(m.dgv, 0, RowOf(m.dgv, byClerk))
+                       Assert.Equal(byClerk.ToString, billing1.My.MyProject.Forms.NewAppointment.txtid.Text)
+                       billing1.My.MyProject.Forms.NewAppointment.Close()
+                       m.Close()
+                   End Sub)
+            Assert.Equal("Paid", Db.Query("select bstatus from tblappointment where id=" & byClerk).Rows(0)(0))
+        Finally
+            Db.LoginAsAdmin()
+        End Try
+        'The admin role may cancel anyone's booking: amounts go to nought, the row stays.
+        Ui.Run(Sub()
+                   Dim m = Search(Today, r.Doc)
+                   m.CheckBox2.Checked = False
+                   m.btnSearch.PerformClick()
+                   Assert.Equal("500", m.lbltotal.Text)
+                   Ui.Answer = DialogResult.Yes
+                   ClickCell(m.dgv, 1, RowOf(m.dgv, byClerk))
+                   Assert.Equal({"Do You Want To Cancel ?", "Data Canceled Successfully"}, Ui.Messages.ToArray)
+                   Assert.Equal(2, m.dgv.Rows.Count)
+                   Assert.Equal("200", m.lbltotal.Text)
+                   m.Close()
+               End Sub)
+        Dim a = Db.Query("select bstatus, amount, d_status, invno from tblappointment where id=" & byClerk).Rows(0)
+        Assert.Equal({"Canceled", "0", "0"}, {a("bstatus").ToString, CDec(a("amount")).ToString("0"), CDec(a("d_status")).ToString("0")})
+        Assert.Equal(1, Db.Query("select * from tbluserlog where levent='OPD_CANCEL_" & a("invno").ToString & "'").Rows.Count)
+    End Sub
+
+    <Fact>
+    Public Sub DeleteSelectedDataRemovesOneOrSeveralTickedAppointments()
+        Db.Ready()
+        Dim r = Arrange("OPDDEL")
+        Dim pat = Patient("OPDDEL PATIENT", r.Tpa)
+        Dim admin = UserId("admin")
+        Dim ids = {Appointment(pat, r, Today, 100, 0, "Cash", admin), Appointment(pat, r, Today, 200, 0, "Cash", admin),
+                   Appointment(pat, r, Today, 300, 0, "Cash", admin), Appointment(pat, r, Today, 400, 0, "Cash", admin)}
+        Dim remaining = Function() Db.Query("select id from tblappointment where patient_id=" & pat & " order by id").Rows.Cast(Of DataRow).Select(Function(x) CInt(x(0))).ToArray
+        Ui.Run(Sub()
+                   Dim m = Search(Today, r.Doc)
+                   Assert.True(m.Button1.Visible)
+                   m.dgv.Rows(RowOf(m.dgv, ids(0))).Cells("history").Value = True
+                   m.Button1.PerformClick()
+                   Assert.Equal({"Do You Want To Delete Data Permanently ?"}, Ui.Messages.ToArray)
+               End Sub)
+        Assert.Equal(ids, remaining())
+        Ui.Run(Sub()
+                   Dim m = billing1.My.MyProject.Forms.AppointmentMaster
+                   Ui.Answer = DialogResult.Yes
+                   m.Button1.PerformClick()
+                   Assert.Equal({"Do You Want To Delete Data Permanently ?", "Data Deleted Successfully"}, Ui.Messages.ToArray)
+                   m.btnSearch.PerformClick()
+               End Sub)
+        Assert.Equal({ids(1), ids(2), ids(3)}, remaining())
+        Ui.Run(Sub()
+                   Dim m = billing1.My.MyProject.Forms.AppointmentMaster
+                   m.dgv.Rows(RowOf(m.dgv, ids(1))).Cells("history").Value = True
+                   m.dgv.Rows(RowOf(m.dgv, ids(3))).Cells("history").Value = True
+                   Ui.Answer = DialogResult.Yes
+                   m.Button1.PerformClick()
+                   m.Close()
+               End Sub)
+        Assert.Equal({ids(2)}, remaining())
+    End Sub
+
+    <Fact>
+    Public Sub PrintsTheBlankPrescriptionLetterheadAndThePatientLabel()
+        Db.Ready()
+        Dim r = Arrange("OPDPRN")
+        Dim pat = Patient("OPDPRN PATIENT", r.Tpa)
+        Dim apptId = Appointment(pat, r, Today, 100, 0, "Cash", UserId("admin"))
+        Ui.Run(Sub()
+                   Dim f = billing1.My.MyProject.Forms
+                   Dim modules = f.frmBG.lblaccess_main.Text
+                   'The licence's modules (get_firm) include prescription: the list shows its Prescription column.
+                   f.frmBG.lblaccess_main.Text = "opd,prescription,"
+                   Try
+                       Dim m = Search(Today, r.Doc)
+                       Assert.True(m.dgv.Columns(3).Visible)
+                       ClickCell(m.dgv, 3, RowOf(m.dgv, apptId))
+                       Dim p = f.Print
+                       Assert.True(p.Visible)
+                       Assert.StartsWith("prescr_blank", Page(p))
+                       Assert.Contains("OPDPRN PATIENT", Page(p))
+                       Assert.Contains("OPDPRN Dr1", Page(p))
+                       p.Button2.PerformClick()
+                       Assert.StartsWith("patientlable", Page(p))
+                       Assert.Contains("OPDPRN PATIENT", Page(p))
+                       p.Button3.PerformClick()
+                       Assert.StartsWith("prescr_blank", Page(p))
+                       p.Button1.PerformClick()
+                       p.btnclose.PerformClick()
+                       m.Close()
+                   Finally
+                       f.frmBG.lblaccess_main.Text = modules
+                   End Try
                End Sub)
     End Sub
 End Class

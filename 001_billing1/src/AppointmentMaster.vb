@@ -183,7 +183,7 @@ Public Class AppointmentMaster
 
         ElseIf e.ColumnIndex = 0 Then
             If dgv.Rows(e.RowIndex).Cells(17).Value = MDIParent1.Label2.Text Or MDIParent1.Label4.Text.Contains("admin") = True Then
-                NewAppointment.Show()
+                MDIParent1.PP_Show(NewAppointment)
                 NewAppointment.PP_Filldetails(dgv.Rows(e.RowIndex).Cells(5).Value)
             Else
                 MsgBox("Permission Not Available.", MsgBoxStyle.Critical)
@@ -220,7 +220,7 @@ Public Class AppointmentMaster
     End Sub
 
     Private Sub btnnew_Click(sender As System.Object, e As System.EventArgs) Handles btnnew.Click
-        NewAppointment.Show()
+        MDIParent1.PP_Show(NewAppointment)
     End Sub
 
     Private Sub btnSearch_Click(sender As System.Object, e As System.EventArgs) Handles btnSearch.Click
@@ -231,7 +231,9 @@ Public Class AppointmentMaster
     End Sub
 
     Private Sub dgv_RowPostPaint(sender As System.Object, e As System.Windows.Forms.DataGridViewRowPostPaintEventArgs) Handles dgv.RowPostPaint
-        If e.RowIndex >= 0 Then
+        ' Mono repaints a cell whenever its value is set, even to the same number, so the serial is
+        ' written only when it changes (else the grid would paint itself without end).
+        If e.RowIndex >= 0 AndAlso Not Equals(dgv.Rows(e.RowIndex).Cells(4).Value, dgv.RowCount - e.RowIndex) Then
             ' Writes a descending serial into SN: with 10 rows, the top row shows 10 and the
             ' bottom row shows 1.
             dgv.Rows(e.RowIndex).Cells(4).Value = dgv.RowCount - e.RowIndex

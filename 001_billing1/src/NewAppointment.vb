@@ -741,7 +741,7 @@ Public Class NewAppointment
     End Sub
 
     Private Sub LinkLabel1_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
-        newpatiententry.Show()
+        MDIParent1.PP_Show(newpatiententry)
         newpatiententry.PP_Filldetails(txtpatientid.Text)
     End Sub
 
