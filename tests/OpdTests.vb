@@ -71,10 +71,10 @@ Public Class OpdTests
     End Function
 
     ''' <summary>A program user as the user master stores one (password through User_Entry.pswd_en).</summary>
-    Private Shared Function AddUser(name As String, role As String, access As String, level As String) As Integer
+    Private Shared Function AddUser(name As String, role As String, access As String, level As String, Optional doc As Integer = 0) As Integer
         Dim pass As String = Nothing
         Ui.Run(Sub() pass = billing1.My.MyProject.Forms.User_Entry.pswd_en("pw-" & name))
-        Db.Query("insert into tbluser (userid,pass,User_role,access,[level],docid) values ('" & name & "','" & pass & "','" & role & "','" & access & "','" & level & "',0)")
+        Db.Query("insert into tbluser (userid,pass,User_role,access,[level],docid) values ('" & name & "','" & pass & "','" & role & "','" & access & "','" & level & "'," & doc & ")")
         Return UserId(name)
     End Function
 
@@ -372,13 +372,18 @@ Public Class OpdTests
         Dim r = Arrange("OPDRIGHT")
         Dim pat = Patient("OPDRIGHT PATIENT", r.Tpa)
         Dim clerk = AddUser("opdclerk", "reception", "opd", "EDIT")
-        AddUser("opdviewer", "reception", "opd", "")
+        AddUser("opddoctor", "doctor", "opd", "", r.Doc)
         Dim byAdmin = Appointment(pat, r, Today, 200, 0, "Cash", UserId("admin"))
         Dim byClerk = Appointment(pat, r, Today, 300, 0, "Cash", clerk)
         Try
-            LoginAs("opdviewer")
+            'A doctor's login without the EDIT level: the list opens on that doctor's visits of the day, without edit columns.
+            LoginAs("opddoctor")
             Ui.Run(Sub()
-                       Dim m = Search(Today, r.Doc)
+                       billing1.My.MyProject.Forms.MDIParent1.mnuappointmentmaster.PerformClick()
+                       Dim m = billing1.My.MyProject.Forms.AppointmentMaster
+                       Assert.Equal({True, False}, {m.CheckBox4.Checked, m.CheckBox2.Checked})
+                       Assert.Equal(r.Doc, m.cmbdoctor.SelectedValue)
+                       Assert.Equal(2, m.dgv.Rows.Count)
                        Assert.Equal({False, False, False, False}, {m.dgv.Columns(0).Visible, m.dgv.Columns(1).Visible, m.dgv.Columns(2).Visible, m.Button1.Visible})
                        m.Close()
                    End Sub)
