@@ -18,6 +18,7 @@ Public Module Db
         Port = CType(free.LocalEndpoint, Net.IPEndPoint).Port
         free.Stop()
         Dim data = Path.Combine(Path.GetTempPath(), "billing1-tests-" & Process.GetCurrentProcess().Id)
+        If Directory.Exists(data) Then Directory.Delete(data, True)
         Directory.CreateDirectory(data)
         Dim exe = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "SqlServer.exe")
         server = Process.Start(New ProcessStartInfo("mono", """" & exe & """ """ & data & """ " & Port) With {

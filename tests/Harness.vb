@@ -17,11 +17,8 @@ Public Module Ui
     ''' <summary>Counts the UI threads started; each has its own default instances of the program's forms.</summary>
     Public Generation As Integer
 
-    ''' <summary>Leaves the current UI thread, so that the next Run starts the program's forms afresh.</summary>
+    ''' <summary>Leaves the current UI thread (its forms stay as they are), so that the next Run starts the program's forms afresh.</summary>
     Public Sub Fresh()
-        If uiThread Is Nothing Then Return
-        host.Invoke(Sub() Application.ExitThread())
-        uiThread.Join()
         uiThread = Nothing
     End Sub
 
