@@ -31,6 +31,9 @@ Public Module Db
             If line Is Nothing Then Throw New Exception("the SQL Server stand-in did not start")
         Loop Until line.StartsWith("listening")
         Dim s = billing1.My.MySettings.Default
+        For Each p As Configuration.SettingsProperty In s.Properties 'what earlier runs saved is not this run's input
+            If Not p.IsReadOnly Then s(p.Name) = p.DefaultValue
+        Next
         s.server = "127.0.0.1," & Port
         s.database = Database
         s.user = "sa"

@@ -9,7 +9,6 @@ Imports System.Threading
 Public Module Ui
     Private uiThread As Thread
     Private host As Form
-    Private WithEvents watcher As System.Windows.Forms.Timer
     ''' <summary>The texts of the message boxes shown since the last Run.</summary>
     Public ReadOnly Messages As New List(Of String)
     ''' <summary>The answer given to every message box.</summary>
@@ -17,9 +16,21 @@ Public Module Ui
     ''' <summary>Counts the UI threads started; each has its own default instances of the program's forms.</summary>
     Public Generation As Integer
 
-    ''' <summary>Leaves the current UI thread (its forms stay as they are), so that the next Run starts the program's forms afresh.</summary>
+    ''' <summary>Runs the action on a new UI thread, where the program's forms start afresh, then goes back to the shared one.</summary>
     Public Sub Fresh()
         uiThread = Nothing
+    End Sub
+
+    Public Sub RunFresh(action As Action)
+        Dim saved = (uiThread, host, Generation)
+        uiThread = Nothing
+        Try
+            Run(action)
+        Finally
+            uiThread = saved.uiThread
+            host = saved.host
+            Generation = saved.Generation
+        End Try
     End Sub
 
     Private Sub Start()
@@ -28,11 +39,12 @@ Public Module Ui
         Dim ready As New ManualResetEvent(False)
         uiThread = New Thread(Sub()
                                   'Mono ends the application on an exception in a message handler (a paint that reaches a
-                                  'just-closed MDI child); the program's own start keeps running, so the tests do too.
+                                  'just-closed MDI child); the tests print it and go on.
                                   AddHandler Application.ThreadException, Sub(sender, e) Console.WriteLine("UI: " & e.Exception.Message)
                                   host = New Form With {.ShowInTaskbar = False}
                                   Dim h = host.Handle
-                                  watcher = New System.Windows.Forms.Timer With {.Interval = 100, .Enabled = True}
+                                  Dim watcher As New System.Windows.Forms.Timer With {.Interval = 100, .Enabled = True}
+                                  AddHandler watcher.Tick, AddressOf watcher_Tick
                                   ready.Set()
                                   Application.Run()
                               End Sub)
@@ -59,7 +71,7 @@ Public Module Ui
         If failure IsNot Nothing Then Throw New Exception("UI action failed", failure)
     End Sub
 
-    Private Sub watcher_Tick(sender As Object, e As EventArgs) Handles watcher.Tick
+    Private Sub watcher_Tick(sender As Object, e As EventArgs)
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
             If f.GetType().Name = "MessageBoxForm" Then
                 Dim field = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)

@@ -33,8 +33,8 @@ Public Class MisTests
         r.RefB = NewId("insert into tbldoctor (docname,docaddress,doccontact) values ('" & tag & " RefB','','')")
         r.TpaA = NewId("insert into tbltpacompany (tpaname) values ('" & tag & " TpaA')")
         r.TpaB = NewId("insert into tbltpacompany (tpaname) values ('" & tag & " TpaB')")
-        r.PatA = NewId("insert into tblpatient (edate,pid,name,mobile,gender,age,adress,title,dmy) values ('2033-01-01','M1','" & tag & " PatA','9811100001','Male',41,'1 Mis Road','Mr','Y')")
-        r.PatB = NewId("insert into tblpatient (edate,pid,name,mobile,gender,age,adress,title,dmy) values ('2033-01-01','M2','" & tag & " PatB','9811100002','Female',35,'2 Mis Road','Mrs','Y')")
+        r.PatA = NewId("insert into tblpatient (edate,pid,name,mobile,gender,age,adress,title,dmy) values ('2033-01-01','881','" & tag & " PatA','9811100001','Male',41,'1 Mis Road','Mr','Y')")
+        r.PatB = NewId("insert into tblpatient (edate,pid,name,mobile,gender,age,adress,title,dmy) values ('2033-01-01','882','" & tag & " PatB','9811100002','Female',35,'2 Mis Road','Mrs','Y')")
         r.Ward = NewId("insert into tblward (wname) values ('" & tag & "W')")
         r.Bed = NewId("insert into tblbed (wid,bname) values (" & r.Ward & ",'" & tag & "B')")
         Return r

@@ -48,7 +48,7 @@ Public Class PrintTests
     End Function
 
     Private Shared Function Patient(name As String) As String
-        Return NewId("insert into tblpatient (edate,pid,name,mobile,gender,age,adress,father) values ('2031-03-07','P90','" & name & "','9000000001','Male',40,'12 Print Lane','Sr " & name & "')")
+        Return NewId("insert into tblpatient (edate,pid,name,mobile,gender,age,adress,father) values ('2031-03-07','890','" & name & "','9000000001','Male',40,'12 Print Lane','Sr " & name & "')")
     End Function
 
     Private Shared Function Doctor(name As String) As String

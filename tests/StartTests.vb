@@ -3,8 +3,7 @@ Imports billing1
 Public Class StartTests
     <Fact>
     Public Sub StartOpensMdiParentWithLoginInside()
-        Ui.Fresh()
-        Ui.Run(Sub()
+        Ui.RunFresh(Sub()
                    Dim app = billing1.My.MyProject.Application
                    Dim flags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
                    app.GetType().GetMethod("OnCreateMainForm", flags).Invoke(app, Nothing)
@@ -16,6 +15,5 @@ Public Class StartTests
                    Assert.True(loginForm.Visible)
                    Assert.Same(main, loginForm.MdiParent)
                End Sub)
-        Ui.Fresh()
     End Sub
 End Class
