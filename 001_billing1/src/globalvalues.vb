@@ -48,7 +48,7 @@ Module GlobalValues
             End If
         Catch ex As SqlException
             Select Case ex.Number
-                Case -1, 53, 2
+                Case -1, 53, 2, 0 'Mono's SqlClient gives 0 where Windows gives these (server not reached)
                     MessageBox.Show("Please Check Network Connection..")
                     Exit Sub
                 Case Else
