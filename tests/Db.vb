@@ -44,8 +44,8 @@ Public Module Db
         If Not server.HasExited Then server.Kill()
     End Sub
 
-    ''' <summary>The database made by dbsetup's "Create" button, and the admin logged in (behind the licence).</summary>
-    Public Sub Ready()
+    ''' <summary>The database made by dbsetup's "Create" button, and the admin logged in (behind the licence) unless told not to.</summary>
+    Public Sub Ready(Optional login As Boolean = True)
         StartServer()
         Ui.Run(Sub() If shownIn <> Ui.Generation Then billing1.My.MyProject.Forms.MDIParent1.Show())
         If shownIn = Ui.Generation Then Return
@@ -59,8 +59,8 @@ Public Module Db
                    setup.Close()
                End Sub)
         If Ui.Messages.Count <> 1 Then Throw New Exception("dbsetup: " & String.Join(" | ", Ui.Messages))
-        LoginAsAdmin()
         installed = 1
+        If login Then LoginAsAdmin()
     End Sub
 
     ''' <summary>What login.pp_login does for the seeded admin, plus the validity date get_firm takes from a licence.</summary>

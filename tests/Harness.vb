@@ -17,10 +17,6 @@ Public Module Ui
     Public Generation As Integer
 
     ''' <summary>Runs the action on a new UI thread, where the program's forms start afresh, then goes back to the shared one.</summary>
-    Public Sub Fresh()
-        uiThread = Nothing
-    End Sub
-
     Public Sub RunFresh(action As Action)
         Dim saved = (uiThread, host, Generation)
         uiThread = Nothing

@@ -22,7 +22,7 @@ Public Class SetupTests
         Dim before = {s.server, s.database, s.user, s.password}
         Try
             Ui.Run(Sub()
-                       billing1.My.MyProject.Forms.MDIParent1.mnudbsetup.PerformClick()
+                       Links.Click(billing1.My.MyProject.Forms.login.LinkLabel2) '"Server Settings"
                        Dim setup = billing1.My.MyProject.Forms.dbsetup
                        Assert.Equal(before(0), setup.txtserver.Text)
                        setup.txtserver.Text = "127.0.0.1,1444"

@@ -39,12 +39,12 @@ Public Class login
         nextverifydate = frmBG.txtlastverify.Text
         If frmBG.lblstatus.Text <> "1" Then
             MsgBox("(Status-Inactive) Important updates are pending in software. Please contact admin and update immediately." + Environment.NewLine + "(सॉफ्टवेयर में महत्वपूर्ण अपडेट लंबित हैं। कृपया व्यवस्थापक से संपर्क करें और तुरंत अपडेट करें।)", MsgBoxStyle.OkOnly, "Update")
-            Registration.Show()
+            MDIParent1.PP_Show(Registration)
             Exit Sub
         End If
         If dt > validitydate Then
             MsgBox("Important updates are pending in software. Please contact admin and update immediately." + Environment.NewLine + "(सॉफ्टवेयर में महत्वपूर्ण अपडेट लंबित हैं। कृपया व्यवस्थापक से संपर्क करें और तुरंत अपडेट करें।)", MsgBoxStyle.OkOnly, "Update")
-            Registration.Show()
+            MDIParent1.PP_Show(Registration)
             Exit Sub
         End If
         If dt > nextverifydate Then
@@ -54,12 +54,12 @@ Public Class login
         End If
         If frmBG.lblmacid.Text <> MDIParent1.Text Then
             MsgBox("Invalid Activation Code, Please Contact Admin.")
-            Registration.Show()
+            MDIParent1.PP_Show(Registration)
             Exit Sub
         End If
         If frmBG.lblmacid.Text <> frmBG.lblnextvmacid.Text Then
             MsgBox("Invalid Verification Code, Please Contact Admin.")
-            Registration.Show()
+            MDIParent1.PP_Show(Registration)
             Exit Sub
         End If
         Dim diff_date As Integer
@@ -241,7 +241,7 @@ Public Class login
     End Sub
 
     Private Sub LinkLabel2_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles LinkLabel2.LinkClicked
-        dbsetup.Show()
+        MDIParent1.PP_Show(dbsetup)
     End Sub
 
     Private Sub LinkLabel3_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs)

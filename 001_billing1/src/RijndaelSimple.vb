@@ -139,7 +139,7 @@ Public Class RijndaelSimple
 
         Catch ex As Exception
             MsgBox("Activation Error")
-            Registration.Show()
+            MDIParent1.PP_Show(Registration)
             Exit Function
 
         End Try

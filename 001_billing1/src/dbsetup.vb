@@ -197,7 +197,7 @@ Public Class dbsetup
     ''' </summary>
     Private Sub LinkLabel2_LinkClicked(sender As System.Object, e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel2.LinkClicked
         Registration.Close()
-        Registration.Show()
+        MDIParent1.PP_Show(Registration)
     End Sub
 
     Private Sub txtquery_TextChanged(sender As System.Object, e As System.EventArgs) Handles txtquery.TextChanged

@@ -178,6 +178,7 @@ Partial Class frmBG
         '
         Me.lblvalidity.AutoSize = True
         Me.lblvalidity.Name = "lblvalidity"
+        Me.lblvalidity.Text = "2000-01-01"
         Me.lblvalidity.Visible = False
         '
         'lblmacid
@@ -201,6 +202,7 @@ Partial Class frmBG
         'txtlastverify
         '
         Me.txtlastverify.Name = "txtlastverify"
+        Me.txtlastverify.Text = "2000-01-01"
         Me.txtlastverify.Visible = False
         '
         'txtwainstance

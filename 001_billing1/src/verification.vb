@@ -59,6 +59,6 @@ Public Class verification
     End Sub
 
     Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles Button1.Click
-        Registration.Show()
+        MDIParent1.PP_Show(Registration)
     End Sub
 End Class
