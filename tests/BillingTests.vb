@@ -11,42 +11,6 @@ Public Class BillingTests
             Return billing1.My.MyProject.Forms
         End Get
     End Property
-    Private Shared ReadOnly Flags As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
-
-    ''' <summary>Inserts a row and gives back its identity.</summary>
-    Private Shared Function Insert(sql As String) As Integer
-        Return CInt(Db.Query(sql & " select scope_identity()").Rows(0)(0))
-    End Function
-
-    Private Shared Function Scalar(sql As String) As Object
-        Dim dt = Db.Query(sql)
-        Return If(dt.Rows.Count = 0, Nothing, dt.Rows(0)(0))
-    End Function
-
-    ''' <summary>A key pressed in a control, as the user presses it (its KeyDown handlers run).</summary>
-    Private Shared Sub Press(c As Control, key As Keys)
-        GetType(Control).GetMethod("OnKeyDown", Flags).Invoke(c, {New KeyEventArgs(key)})
-    End Sub
-
-    ''' <summary>Focus entering or leaving a control (its Enter or Leave handlers run).</summary>
-    Private Shared Sub Focus(c As Control, Optional leave As Boolean = False)
-        GetType(Control).GetMethod(If(leave, "OnLeave", "OnEnter"), Flags).Invoke(c, {EventArgs.Empty})
-    End Sub
-
-    ''' <summary>A click on a grid cell (its CellClick handlers run).</summary>
-    Private Shared Sub ClickCell(g As DataGridView, col As Integer, row As Integer)
-        GetType(DataGridView).GetMethod("OnCellClick", Flags).Invoke(g, {New DataGridViewCellEventArgs(col, row)})
-    End Sub
-
-    ''' <summary>Picks the list item whose sub-item text equals the given text and presses Enter on it.</summary>
-    Private Shared Sub PickByEnter(l As ListView, text As String)
-        Assert.True(l.Visible, l.Name & " is not shown")
-        l.CreateControl()
-        Dim item = l.Items.Cast(Of ListViewItem).First(Function(i) i.SubItems.Cast(Of ListViewItem.ListViewSubItem).Any(Function(s) s.Text = text))
-        item.Selected = True
-        item.Focused = True
-        Press(l, Keys.Enter)
-    End Sub
 
     ''' <summary>
     ''' Db.Ready, then the modules a licence naming "test_billing" and "ipd_full" enables: what login.get_firm

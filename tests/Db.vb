@@ -65,15 +65,36 @@ Public Module Db
 
     ''' <summary>What login.pp_login does for the seeded admin, plus the validity date get_firm takes from a licence.</summary>
     Public Sub LoginAsAdmin()
+        Ui.Run(Sub() billing1.PP_Create_Connection())
+        LogIn("admin", "admin")
+        Ui.Run(Sub() billing1.My.MyProject.Forms.frmBG.lblvalidity.Text = Today.AddYears(1).ToString("yyyy-MM-dd"))
+    End Sub
+
+    ''' <summary>What the login button does after the licence checks (login.pp_login) for that user and password.</summary>
+    Public Sub LogIn(user As String, password As String)
         Ui.Run(Sub()
-                   billing1.PP_Create_Connection()
                    Dim f = billing1.My.MyProject.Forms.login
-                   f.txtuser.Text = "admin"
-                   f.txtpassword.Text = "admin"
+                   f.txtuser.Text = user
+                   f.txtpassword.Text = password
                    GetType(billing1.login).GetMethod("pp_login", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, Nothing)
-                   billing1.My.MyProject.Forms.frmBG.lblvalidity.Text = Today.AddYears(1).ToString("yyyy-MM-dd")
                End Sub)
     End Sub
+
+    ''' <summary>Inserts a row and gives back its identity.</summary>
+    Public Function Insert(sql As String) As Integer
+        Return CInt(Query(sql & " select scope_identity()").Rows(0)(0))
+    End Function
+
+    ''' <summary>The new identity as text, as the screens' boxes and the SQL the tests build take it.</summary>
+    Public Function NewId(sql As String) As String
+        Return Insert(sql).ToString()
+    End Function
+
+    ''' <summary>The first value the query gives, or Nothing.</summary>
+    Public Function Scalar(sql As String) As Object
+        Dim dt = Query(sql)
+        Return If(dt.Rows.Count = 0, Nothing, dt.Rows(0)(0))
+    End Function
 
     ''' <summary>Runs a query on the program's own connection.</summary>
     Public Function Query(sql As String) As DataTable

@@ -77,3 +77,38 @@ Public Module Ui
         Next
     End Sub
 End Module
+
+''' <summary>What a user does to a control, raised as the control raises it (its handlers run).</summary>
+Public Module Gestures
+    Private Const Flags As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+
+    ''' <summary>A key pressed in a control (its KeyDown handlers run).</summary>
+    Public Sub Press(c As Control, key As Keys)
+        GetType(Control).GetMethod("OnKeyDown", Flags).Invoke(c, {New KeyEventArgs(key)})
+    End Sub
+
+    ''' <summary>Focus entering or leaving a control (its Enter or Leave handlers run).</summary>
+    Public Sub Focus(c As Control, Optional leave As Boolean = False)
+        GetType(Control).GetMethod(If(leave, "OnLeave", "OnEnter"), Flags).Invoke(c, {EventArgs.Empty})
+    End Sub
+
+    ''' <summary>A click on a grid cell (its CellClick handlers run).</summary>
+    Public Sub ClickCell(g As DataGridView, col As Integer, row As Integer)
+        GetType(DataGridView).GetMethod("OnCellClick", Flags).Invoke(g, {New DataGridViewCellEventArgs(col, row)})
+    End Sub
+
+    ''' <summary>A click on the link (LinkLabel has no PerformClick).</summary>
+    Public Sub ClickLink(l As LinkLabel)
+        GetType(LinkLabel).GetMethod("OnLinkClicked", Flags).Invoke(l, {New LinkLabelLinkClickedEventArgs(l.Links(0))})
+    End Sub
+
+    ''' <summary>Picks the list item whose text or sub-item text equals the given text and presses Enter on it.</summary>
+    Public Sub PickByEnter(l As ListView, text As String)
+        Assert.True(l.Visible, l.Name & " is not shown")
+        l.CreateControl()
+        Dim item = l.Items.Cast(Of ListViewItem).First(Function(i) i.SubItems.Cast(Of ListViewItem.ListViewSubItem).Any(Function(s) s.Text = text))
+        item.Selected = True
+        item.Focused = True
+        Press(l, Keys.Enter)
+    End Sub
+End Module

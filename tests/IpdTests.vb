@@ -12,7 +12,6 @@ Public Class IpdTests
             Return billing1.My.MyProject.Forms
         End Get
     End Property
-    Private Shared ReadOnly Flags As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
     Private Shared count As Integer
 
     ''' <summary>Ui.Run under the en-IN culture.</summary>
@@ -27,15 +26,6 @@ Public Class IpdTests
                    End Try
                End Sub)
     End Sub
-
-    Private Shared Function Insert(sql As String) As Integer
-        Return CInt(Db.Query(sql & " select scope_identity()").Rows(0)(0))
-    End Function
-
-    Private Shared Function Scalar(sql As String) As Object
-        Dim dt = Db.Query(sql)
-        Return If(dt.Rows.Count = 0, Nothing, dt.Rows(0)(0))
-    End Function
 
     Private Shared Function Sql(d As Date) As String
         Return d.ToString("yyyy-MM-dd HH:mm:ss", Globalization.CultureInfo.InvariantCulture)
@@ -77,16 +67,6 @@ Public Class IpdTests
         Db.Query("insert into tbluser (userid,pass,User_role,access,[level],docid) values ('" & name & "','" & pass & "','" & role & "','ipd_full','" & level & "',0)")
     End Sub
 
-    ''' <summary>Logs the user in through login.pp_login.</summary>
-    Private Shared Sub Login(name As String)
-        Ui.Run(Sub()
-                   Dim f = Forms.login
-                   f.txtuser.Text = name
-                   f.txtpassword.Text = "admin"
-                   GetType(billing1.login).GetMethod("pp_login", Flags).Invoke(f, Nothing)
-               End Sub)
-    End Sub
-
     ''' <summary>
     ''' Runs the steps with the letter-head space the Settings screen (database_setup) keeps in My.Settings.bp_top set
     ''' to 0, as the reports with a letter-head picture need; the setting is given back afterwards.
@@ -106,33 +86,6 @@ Public Class IpdTests
     Private Shared Function Page() As String
         Return Forms.Print.crv.Controls("txtpage").Text
     End Function
-
-    Private Shared Sub Press(c As Control, key As Keys)
-        GetType(Control).GetMethod("OnKeyDown", Flags).Invoke(c, {New KeyEventArgs(key)})
-    End Sub
-
-    ''' <summary>Focus entering or leaving a control (its Enter or Leave handlers run).</summary>
-    Private Shared Sub Focus(c As Control, Optional leave As Boolean = False)
-        GetType(Control).GetMethod(If(leave, "OnLeave", "OnEnter"), Flags).Invoke(c, {EventArgs.Empty})
-    End Sub
-
-    Private Shared Sub ClickCell(g As DataGridView, col As Integer, row As Integer)
-        GetType(DataGridView).GetMethod("OnCellClick", Flags).Invoke(g, {New DataGridViewCellEventArgs(col, row)})
-    End Sub
-
-    Private Shared Sub ClickLink(l As LinkLabel)
-        GetType(LinkLabel).GetMethod("OnLinkClicked", Flags).Invoke(l, {New LinkLabelLinkClickedEventArgs(l.Links(0))})
-    End Sub
-
-    ''' <summary>Picks the list item whose text or sub-item text equals the given text and presses Enter on it.</summary>
-    Private Shared Sub PickByEnter(l As ListView, text As String)
-        Assert.True(l.Visible, l.Name & " is not shown")
-        l.CreateControl()
-        Dim item = l.Items.Cast(Of ListViewItem).First(Function(i) i.SubItems.Cast(Of ListViewItem.ListViewSubItem).Any(Function(s) s.Text = text))
-        item.Selected = True
-        item.Focused = True
-        Press(l, Keys.Enter)
-    End Sub
 
     ''' <summary>Db.Ready, then the IPD module a licence naming "ipd_full" enables (what login.get_firm does).</summary>
     Private Shared Sub Ready()
@@ -838,12 +791,12 @@ Public Class IpdTests
         Next
         NewUser("clerk" & m.Tag, "clerk", "VIEW")
         Try
-            Login("nurseA" & m.Tag)
+            Db.LogIn("nurseA" & m.Tag, "admin")
             Run(Sub()
                     Charges(id, m).btnadd_billing.PerformClick()
                     TakeReceipt(id, "100")
                 End Sub)
-            Login("nurseB" & m.Tag)
+            Db.LogIn("nurseB" & m.Tag, "admin")
             Run(Sub()
                     Dim c = Charges(id, m)
                     Assert.True(c.dgvbilling.Columns(1).Visible)
@@ -853,7 +806,7 @@ Public Class IpdTests
                     Assert.Equal({"Permission Not Available.", "Permission Not Available."}, Ui.Messages)
                     Assert.Equal("", Forms.ipd_receipt.txtrhid.Text)
                 End Sub)
-            Login("nurseA" & m.Tag)
+            Db.LogIn("nurseA" & m.Tag, "admin")
             Run(Sub()
                     Hub(id).btnreceipt.PerformClick()
                     ClickCell(Forms.ipd_receipt.dgvreceipt, 0, 0)
@@ -864,7 +817,7 @@ Public Class IpdTests
                     Assert.Equal({"Do You Want To Delete Data Permanently ?", "Data Deleted Successfully"}, Ui.Messages)
                 End Sub)
             Assert.Empty(Db.Query("select * from tblIpdBillingDetails where IPD_ID=" & id).Rows)
-            Login("clerk" & m.Tag)
+            Db.LogIn("clerk" & m.Tag, "admin")
             Run(Sub()
                     Dim c = Charges(id, m)
                     Assert.Equal({False, False}, {c.dgvbilling.Columns(0).Visible, c.dgvbilling.Columns(1).Visible})

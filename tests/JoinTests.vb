@@ -47,15 +47,11 @@ Public Class JoinTests
     Private Shared Sub ClickCell(dgv As DataGridView, column As String, value As String)
         For Each r As DataGridViewRow In dgv.Rows
             If r.Cells(column).Value IsNot Nothing AndAlso r.Cells(column).Value.ToString = value Then
-                GetType(DataGridView).GetMethod("OnCellClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(dgv, {New DataGridViewCellEventArgs(dgv.Columns(column).Index, r.Index)})
+                Gestures.ClickCell(dgv, dgv.Columns(column).Index, r.Index)
                 Return
             End If
         Next
         Throw New Exception("no row with " & column & " = " & value)
-    End Sub
-
-    Private Shared Sub ClickLink(link As LinkLabel)
-        GetType(LinkLabel).GetMethod("OnLinkClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(link, {New LinkLabelLinkClickedEventArgs(link.Links(0))})
     End Sub
 
     <Fact>
@@ -275,15 +271,6 @@ Public Class JoinTests
         Assert.Equal("Side St", One("select accadress from tblaccount where accid=" & accid))
     End Sub
 
-    Private Shared Sub LogIn(user As String, password As String)
-        Ui.Run(Sub()
-                   Dim f = Forms.login
-                   f.txtuser.Text = user
-                   f.txtpassword.Text = password
-                   GetType(billing1.login).GetMethod("pp_login", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, Nothing)
-               End Sub)
-    End Sub
-
     <Fact>
     Public Sub ANewUserLogsInAndAnEditKeepsThePassword()
         Ready()
@@ -301,13 +288,13 @@ Public Class JoinTests
         Dim r = Db.Query("select id,pass,User_role,access,[level],docid from tbluser where userid='joinuser'").Rows(0)
         Assert.Equal({"user", "opd", "EDIT", "0"}, {r("User_role").ToString, r("access").ToString, r("level").ToString, r("docid").ToString})
         Try
-            LogIn("joinuser", "j0in pass")
+            Db.LogIn("joinuser", "j0in pass")
             Ui.Run(Sub()
                        Assert.Equal("joinuser", Forms.MDIParent1.Label2.Text)
                        Assert.True(Forms.MDIParent1.menu_opd.Visible)
                        Assert.False(Forms.MDIParent1.menu_user.Visible)
                    End Sub)
-            LogIn("joinuser", "wrong")
+            Db.LogIn("joinuser", "wrong")
             Assert.Equal({"Sorry, The Username or Password was incorrect."}, Ui.Messages)
         Finally
             Db.LoginAsAdmin()

@@ -41,7 +41,7 @@ Public Class LicenceTests
         Ui.Run(Sub()
                    billing1.My.MyProject.Forms.MDIParent1.mnuregistration.PerformClick()
                    r = billing1.My.MyProject.Forms.Registration
-                   Links.Click(r.LinkLabel1)
+                   ClickLink(r.LinkLabel1)
                    Assert.True(r.gbactivation.Visible)
                End Sub)
         Ui.Run(Sub()
@@ -83,11 +83,11 @@ Public Class LicenceTests
         Dim started As New List(Of Integer)
         Try
             Environment.CurrentDirectory = folder
-            Ui.Run(Sub() Links.Click(billing1.My.MyProject.Forms.login.LinkLabel3))
+            Ui.Run(Sub() ClickLink(billing1.My.MyProject.Forms.login.LinkLabel3))
             Assert.Empty(Ui.Messages)
             Dim until = Now.AddSeconds(20)
             Do
-                started = Links.Children("utility.exe")
+                started = Children("utility.exe")
                 If started.Count > 0 OrElse Now > until Then Exit Do
                 Threading.Thread.Sleep(200)
             Loop
@@ -102,31 +102,9 @@ Public Class LicenceTests
             Next
         End Try
     End Sub
-End Class
-
-''' <summary>Machine ids as the WMI stand-in billing1 loaded answers them (late bound: the tests don't reference it).</summary>
-Module Machine
-    Function Read(propertyName As String, Optional wmiClass As String = Nothing) As String
-        Dim wmi = AppDomain.CurrentDomain.GetAssemblies().First(Function(a) a.GetName().Name = "System.Management")
-        If wmiClass Is Nothing Then
-            Dim disk As Object = Activator.CreateInstance(wmi.GetType("System.Management.ManagementObject"), "win32_logicaldisk.deviceid=""C:""")
-            Return disk(propertyName).ToString()
-        End If
-        Dim searcher As Object = Activator.CreateInstance(wmi.GetType("System.Management.ManagementObjectSearcher"), "SELECT * FROM " & wmiClass)
-        Dim found As Object = searcher.Get().GetEnumerator()
-        found.MoveNext()
-        Return found.Current(propertyName).ToString()
-    End Function
-End Module
-
-Module Links
-    ''' <summary>A click on the link, as a user's (LinkLabel has no PerformClick).</summary>
-    Sub Click(l As LinkLabel)
-        GetType(LinkLabel).GetMethod("OnLinkClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(l, {New LinkLabelLinkClickedEventArgs(l.Links(0))})
-    End Sub
 
     ''' <summary>Processes this test run started (directly or through a shell) whose command line names the file.</summary>
-    Function Children(file As String) As List(Of Integer)
+    Private Shared Function Children(file As String) As List(Of Integer)
         Dim mine = Process.GetCurrentProcess().Id
         Dim found As New List(Of Integer)
         For Each d As String In IO.Directory.GetDirectories("/proc")
@@ -145,5 +123,20 @@ Module Links
             End Try
         Next
         Return found
+    End Function
+End Class
+
+''' <summary>Machine ids as the WMI stand-in billing1 loaded answers them (late bound: the tests don't reference it).</summary>
+Module Machine
+    Function Read(propertyName As String, Optional wmiClass As String = Nothing) As String
+        Dim wmi = AppDomain.CurrentDomain.GetAssemblies().First(Function(a) a.GetName().Name = "System.Management")
+        If wmiClass Is Nothing Then
+            Dim disk As Object = Activator.CreateInstance(wmi.GetType("System.Management.ManagementObject"), "win32_logicaldisk.deviceid=""C:""")
+            Return disk(propertyName).ToString()
+        End If
+        Dim searcher As Object = Activator.CreateInstance(wmi.GetType("System.Management.ManagementObjectSearcher"), "SELECT * FROM " & wmiClass)
+        Dim found As Object = searcher.Get().GetEnumerator()
+        found.MoveNext()
+        Return found.Current(propertyName).ToString()
     End Function
 End Module

@@ -13,10 +13,6 @@ Public Class MisTests
         Public Adm, Clerk, DocA, DocB, RefA, RefB, TpaA, TpaB, PatA, PatB, Ward, Bed As String
     End Class
 
-    Private Shared Function NewId(sql As String) As String
-        Return CInt(Db.Query(sql & "; select scope_identity()").Rows(0)(0)).ToString()
-    End Function
-
     Private Shared Function Sql(d As Date) As String
         Return d.ToString("yyyy-MM-dd")
     End Function
@@ -119,17 +115,8 @@ Public Class MisTests
         Return rows.Select(Function(x) x(name)).ToArray()
     End Function
 
-    ''' <summary>cups-pdf writes under the PDF folder of the home (from passwd) of the user the job runs as.</summary>
-    Private Shared Function PdfFolder() As String
-        For Each line In File.ReadAllLines("/etc/passwd")
-            Dim f = line.Split(":"c)
-            If f(0) = Environment.UserName Then Return Path.Combine(f(5), "PDF")
-        Next
-        Throw New Exception("no passwd entry for " & Environment.UserName)
-    End Function
-
     Private Shared Function PdfFiles() As String()
-        Dim folder = PdfFolder()
+        Dim folder = PrintTests.PdfFolder()
         Return If(Directory.Exists(folder), Directory.GetFiles(folder, "*.pdf"), New String() {})
     End Function
 
@@ -137,11 +124,8 @@ Public Class MisTests
     Private Shared Function Printed(before As String(), mark As String) As String
         For i = 1 To 60
             For Each file In PdfFiles().Except(before)
-                Dim gs = Process.Start(New ProcessStartInfo("gs", "-q -dNOPAUSE -dBATCH -dSAFER -sDEVICE=txtwrite -sOutputFile=- """ & file & """") With {
-                                           .UseShellExecute = False, .RedirectStandardOutput = True, .RedirectStandardError = True})
-                Dim text = gs.StandardOutput.ReadToEnd()
-                gs.WaitForExit()
-                If gs.ExitCode = 0 AndAlso text.Contains(mark) Then Return text
+                Dim text = PrintTests.PdfText(file)
+                If text.Contains(mark) Then Return text
             Next
             Threading.Thread.Sleep(500)
         Next
@@ -746,11 +730,6 @@ Public Class MisTests
         Return f.database_setup
     End Function
 
-    ''' <summary>The "Check" link beside the backup folder.</summary>
-    Private Shared Sub ClickCheck(s As billing1.database_setup)
-        GetType(LinkLabel).GetMethod("OnLinkClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(s.LinkLabel1, {New LinkLabelLinkClickedEventArgs(s.LinkLabel1.Links(0))})
-    End Sub
-
     <Fact>
     Public Sub SettingsListPrintersSaveToSettingsAndHospitalAndBackUpNow()
         Db.Ready()
@@ -800,7 +779,7 @@ Public Class MisTests
                        Assert.Equal("UserDefined", s.cmblptype.Text)
                        Assert.Equal("150", s.txttop.Text)
                        Assert.Equal("MisSet I know the risks.", s.txtrb2content.Text)
-                       ClickCheck(s)
+                       ClickLink(s.LinkLabel1) 'the "Check" link beside the backup folder
                        s.Close()
                    End Sub)
             Dim backups = Directory.GetFiles(folder, "hospital_*.bak")
@@ -837,7 +816,7 @@ Public Class MisTests
             ' "Check" with a folder that does not exist.
             Ui.Run(Sub()
                        Dim s = billing1.My.MyProject.Forms.database_setup
-                       ClickCheck(s)
+                       ClickLink(s.LinkLabel1) 'the "Check" link beside the backup folder
                        s.Close()
                    End Sub)
             Assert.Single(Ui.Messages)

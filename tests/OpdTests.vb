@@ -37,11 +37,6 @@ Public Class OpdTests
         Return Id("select id from tblpatient where name='" & name & "'")
     End Function
 
-    ''' <summary>The user leaving a box for the next one (its Leave event; NewAppointment re-prices there).</summary>
-    Private Shared Sub Leave(c As Control)
-        GetType(Control).GetMethod("OnLeave", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
-    End Sub
-
     Private Shared Function Page(p As billing1.Print) As String
         Return p.crv.Controls("txtpage").Text
     End Function
@@ -78,16 +73,6 @@ Public Class OpdTests
         Return UserId(name)
     End Function
 
-    ''' <summary>What the login button does after the licence checks (login.pp_login) for that user.</summary>
-    Private Shared Sub LoginAs(name As String)
-        Ui.Run(Sub()
-                   Dim f = billing1.My.MyProject.Forms.login
-                   f.txtuser.Text = name
-                   f.txtpassword.Text = "pw-" & name
-                   GetType(billing1.login).GetMethod("pp_login", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, Nothing)
-               End Sub)
-    End Sub
-
     ''' <summary>AppointmentMaster from the OPD menu, searched from the given day to today for the doctor.</summary>
     Private Shared Function Search(from As Date, doc As Integer) As billing1.AppointmentMaster
         Dim f = billing1.My.MyProject.Forms
@@ -107,16 +92,6 @@ Public Class OpdTests
         Next
         Return -1
     End Function
-
-    ''' <summary>A click on a cell of the list (the grid's CellClick).</summary>
-    Private Shared Sub ClickCell(g As DataGridView, column As Integer, row As Integer)
-        GetType(DataGridView).GetMethod("OnCellClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(g, {New DataGridViewCellEventArgs(column, row)})
-    End Sub
-
-    ''' <summary>A key pressed in a control (its KeyDown).</summary>
-    Private Shared Sub Press(c As Control, key As Keys)
-        GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {New KeyEventArgs(key)})
-    End Sub
 
     Private Shared Function Totals(m As billing1.AppointmentMaster) As String()
         Return {m.lbltotal.Text, m.lblcash.Text, m.lblcard.Text, m.lblcheque.Text, m.lblother.Text}
@@ -149,7 +124,7 @@ Public Class OpdTests
                    Assert.Equal("Paid", n.txtbillingstatus.Text)
                    Assert.Equal("Consultation", n.txtpaymentfor.Text)
                    n.cmbstatus.Text = "New"
-                   Leave(n.cmbstatus)
+                   Focus(n.cmbstatus, leave:=True)
                    Assert.Equal("150.00", n.txtamt.Text)
                    n.cmbbp.Text = "120/80"
                    n.txtcnotes.Text = "fever"
@@ -262,12 +237,12 @@ Public Class OpdTests
                    Dim n = Book(pat, r.Doc, r.Tpa, r.Ref)
                    Dim fee = Function(status As String) As String
                                  n.cmbstatus.Text = status
-                                 Leave(n.cmbstatus)
+                                 Focus(n.cmbstatus, leave:=True)
                                  Return n.txtamt.Text
                              End Function
                    Assert.Equal({"150.00", "40.00", "250.00", "0"}, {fee("New"), fee("Old"), fee("Emergency"), fee("FREE")})
                    n.cmbdoctor.SelectedValue = r.Doc2
-                   Leave(n.cmbdoctor)
+                   Focus(n.cmbdoctor, leave:=True)
                    Assert.Equal({"210.00", "110.00", "310.00"}, {fee("New"), fee("Old"), fee("Emergency")})
                    Assert.Equal("Cash", n.cmbpayment.Text)
                    'Unticking billing leaves the visit pending with nothing to pay.
@@ -331,7 +306,7 @@ Public Class OpdTests
         Ui.Run(Sub()
                    Dim n = Book(pat, r.Doc, r.Tpa, r.Ref)
                    n.cmbstatus.Text = "Old"
-                   Leave(n.cmbstatus)
+                   Focus(n.cmbstatus, leave:=True)
                    n.btnsave.PerformClick()
                    n.Close()
                End Sub)
@@ -348,7 +323,7 @@ Public Class OpdTests
                    Assert.Equal({r.Doc, r.Ref, r.Tpa}, {n.cmbdoctor.SelectedValue, n.cmbrefby.SelectedValue, n.cmbtpa.SelectedValue})
                    n.cmbdoctor.SelectedValue = r.Doc2
                    n.cmbstatus.Text = "Emergency"
-                   Leave(n.cmbstatus)
+                   Focus(n.cmbstatus, leave:=True)
                    n.cmbpayment.Text = "Card"
                    n.txtcnotes.Text = "review"
                    Ui.Answer = DialogResult.Yes
@@ -377,7 +352,7 @@ Public Class OpdTests
         Dim byClerk = Appointment(pat, r, Today, 300, 0, "Cash", clerk)
         Try
             'A doctor's login without the EDIT level: the list opens on that doctor's visits of the day, without edit columns.
-            LoginAs("opddoctor")
+            Db.LogIn("opddoctor", "pw-opddoctor")
             Ui.Run(Sub()
                        billing1.My.MyProject.Forms.MDIParent1.mnuappointmentmaster.PerformClick()
                        Dim m = billing1.My.MyProject.Forms.AppointmentMaster
@@ -387,7 +362,7 @@ Public Class OpdTests
                        Assert.Equal({False, False, False, False}, {m.dgv.Columns(0).Visible, m.dgv.Columns(1).Visible, m.dgv.Columns(2).Visible, m.Button1.Visible})
                        m.Close()
                    End Sub)
-            LoginAs("opdclerk")
+            Db.LogIn("opdclerk", "pw-opdclerk")
             Ui.Run(Sub()
                        Dim m = Search(Today, r.Doc)
                        Assert.Equal({True, True, False, False}, {m.dgv.Columns(0).Visible, m.dgv.Columns(1).Visible, m.dgv.Columns(2).Visible, m.Button1.Visible})

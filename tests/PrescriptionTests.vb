@@ -14,21 +14,6 @@ Public Class PrescriptionTests
         End Get
     End Property
 
-    ''' <summary>A key pressed in a control (raises its KeyDown as the keyboard does).</summary>
-    Private Shared Sub Press(c As Control, k As Keys)
-        GetType(Control).GetMethod("OnKeyDown", Flags).Invoke(c, {New KeyEventArgs(k)})
-    End Sub
-
-    ''' <summary>A click on a link label's link.</summary>
-    Private Shared Sub Follow(l As LinkLabel)
-        GetType(LinkLabel).GetMethod("OnLinkClicked", Flags).Invoke(l, {New LinkLabelLinkClickedEventArgs(l.Links(0))})
-    End Sub
-
-    ''' <summary>A click on a grid cell.</summary>
-    Private Shared Sub ClickCell(g As DataGridView, col As Integer, row As Integer)
-        GetType(DataGridView).GetMethod("OnCellClick", Flags).Invoke(g, {New DataGridViewCellEventArgs(col, row)})
-    End Sub
-
     ''' <summary>Brings the tab page holding c to the front, as the user does before using c.</summary>
     Private Shared Sub Reveal(c As Control)
         While c IsNot Nothing
@@ -178,7 +163,7 @@ Public Class PrescriptionTests
         Next
         Ui.Run(Sub()
                    Dim f = OpenAddPrescription("Lasto Pat", a.pat)
-                   Follow(f.LinkLabel8)
+                   ClickLink(f.LinkLabel8)
                    Assert.Equal("lasto new", f.txt1.Text)
                    Assert.Equal("Dr Lasto", f.cmbdoctor.Text)
                    Assert.Equal({"LASTOCIN"}, f.dgv.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells("medicine").Value.ToString))
@@ -198,7 +183,7 @@ Public Class PrescriptionTests
                    Reveal(f.txtadvice)
                    f.txtadvice.Text = "sugo rest"
                    Assert.False(f.dgvadvice.Visible)
-                   Follow(f.LinkLabel7)
+                   ClickLink(f.LinkLabel7)
                    Assert.True(f.dgvadvice.Visible)
                    ClickCell(f.dgvadvice, 5, 0)
                    f.Button5.PerformClick()
@@ -225,7 +210,7 @@ Public Class PrescriptionTests
         Dim a = Arrange("Edpat")
         Ui.Run(Sub()
                    Dim f = OpenAddPrescription("Edpat", a.pat)
-                   Follow(f.LinkLabel1)
+                   ClickLink(f.LinkLabel1)
                    Dim p = Forms.newpatiententry
                    Assert.Equal("Edpat Pat", p.txtname.Text)
                    p.txtaddress.Text = "New Street Edpat"

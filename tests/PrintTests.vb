@@ -8,11 +8,6 @@ Imports CrystalDecisions.Shared
 ''' </summary>
 Public Class PrintTests
 
-    ''' <summary>Runs the rows' inserts and returns the new identity.</summary>
-    Private Shared Function NewId(sql As String) As String
-        Return CInt(Db.Query(sql & "; select scope_identity()").Rows(0)(0)).ToString()
-    End Function
-
     ''' <summary>Calls a fill method and shows Print as the program's screens do; returns the viewer's page.</summary>
     Private Shared Function Shown(fill As Action(Of billing1.Print)) As String
         Dim text As String = Nothing
@@ -60,7 +55,7 @@ Public Class PrintTests
     End Function
 
     ''' <summary>cups-pdf writes under the PDF folder of the home (from passwd) of the user the job runs as.</summary>
-    Private Shared Function PdfFolder() As String
+    Friend Shared Function PdfFolder() As String
         For Each line In File.ReadAllLines("/etc/passwd")
             Dim f = line.Split(":"c)
             If f(0) = Environment.UserName Then Return Path.Combine(f(5), "PDF")
@@ -69,7 +64,7 @@ Public Class PrintTests
     End Function
 
     ''' <summary>The text of a PDF (Ghostscript, which cups-pdf prints with); "" while it is still being written.</summary>
-    Private Shared Function PdfText(file As String) As String
+    Friend Shared Function PdfText(file As String) As String
         Dim gs = Process.Start(New ProcessStartInfo("gs", "-q -dNOPAUSE -dBATCH -dSAFER -sDEVICE=txtwrite -sOutputFile=- """ & file & """") With {
                                    .UseShellExecute = False, .RedirectStandardOutput = True, .RedirectStandardError = True})
         Dim text = gs.StandardOutput.ReadToEnd()

@@ -22,7 +22,7 @@ Public Class SetupTests
         Dim before = {s.server, s.database, s.user, s.password}
         Try
             Ui.Run(Sub()
-                       Links.Click(billing1.My.MyProject.Forms.login.LinkLabel2) '"Server Settings"
+                       ClickLink(billing1.My.MyProject.Forms.login.LinkLabel2) '"Server Settings"
                        Dim setup = billing1.My.MyProject.Forms.dbsetup
                        Assert.Equal(before(0), setup.txtserver.Text)
                        setup.txtserver.Text = "127.0.0.1,1444"
@@ -120,20 +120,16 @@ Public Class SetupTests
         Return ds
     End Function
 
-    Private Function NewId(sql As String) As Integer
-        Return CInt(Db.Query(sql & "; select scope_identity() as id").Rows(0)("id"))
-    End Function
-
     <Fact>
     Public Sub StoredProceduresReturnTheirTypedResultSets()
         Db.Ready()
-        Dim patient = NewId("insert into tblpatient (edate, pid, name, mobile, gender, age, adress, title, dmy) values ('2024-03-01', '991', 'Setuplic Patient', '99', 'M', 40, 'Street', 'Mr', 'Y')")
-        Dim doctor = NewId("insert into tblhospital_doctors (hdname, department, degree) values ('Setuplic Doc', 'Med', 'MD')")
-        Dim tpa = NewId("insert into tbltpacompany (tpaname) values ('Setuplic TPA')")
-        Dim ward = NewId("insert into tblward (wname) values ('SLW')")
-        Dim bed = NewId("insert into tblbed (wid, bname) values (" & ward & ", 'SLB')")
-        Dim ipd = NewId("insert into tblIPD_Header (user_id, entrydate, SN, patient_id, admit, discharge, kp, refby, ward, bed, incco, mlc) values (1, '2024-03-01', 'SL-1', " & patient & ", '2024-03-01 10:30:00', 'NO', '" & doctor & "', 0, '" & ward & "', '" & bed & "', '" & tpa & "', 'N')")
-        Dim rh = NewId("insert into tblreceipt_header (user_id, entrydate, patient_id, Rec_SN, billing_from, RefID, paymentdesc) values (1, '2024-03-02', " & patient & ", 'R-SL', 'IPD', " & ipd & ", 'advance')")
+        Dim patient = Db.Insert("insert into tblpatient (edate, pid, name, mobile, gender, age, adress, title, dmy) values ('2024-03-01', '991', 'Setuplic Patient', '99', 'M', 40, 'Street', 'Mr', 'Y')")
+        Dim doctor = Db.Insert("insert into tblhospital_doctors (hdname, department, degree) values ('Setuplic Doc', 'Med', 'MD')")
+        Dim tpa = Db.Insert("insert into tbltpacompany (tpaname) values ('Setuplic TPA')")
+        Dim ward = Db.Insert("insert into tblward (wname) values ('SLW')")
+        Dim bed = Db.Insert("insert into tblbed (wid, bname) values (" & ward & ", 'SLB')")
+        Dim ipd = Db.Insert("insert into tblIPD_Header (user_id, entrydate, SN, patient_id, admit, discharge, kp, refby, ward, bed, incco, mlc) values (1, '2024-03-01', 'SL-1', " & patient & ", '2024-03-01 10:30:00', 'NO', '" & doctor & "', 0, '" & ward & "', '" & bed & "', '" & tpa & "', 'N')")
+        Dim rh = Db.Insert("insert into tblreceipt_header (user_id, entrydate, patient_id, Rec_SN, billing_from, RefID, paymentdesc) values (1, '2024-03-02', " & patient & ", 'R-SL', 'IPD', " & ipd & ", 'advance')")
         Db.Query("insert into tblreceipt_PaymentMode (rh_id, mode, amount, remarks) values (" & rh & ", 'CASH', 1500.50, 'x')")
         Db.Query("insert into tblipddischarge (user_id, entrydate, IPD_ID, txt1, distype, disno, doctors) values (1, '2024-03-05', " & ipd & ", 'course', 'Normal', 'D-SL', 'Dr')")
         Db.Query("insert into tblipddischarge_heads (headerid, dsnhead, dsndisc, sno) values (" & ipd & ", 'Diagnosis', 'fever', 2)")
