@@ -6,13 +6,6 @@ Imports System.Data.SqlClient
 ''' </summary>
 Public Class docmaster
 
-    ' addnewipd opens it with a plain Show: it joins MDIParent1 before its window exists, since
-    ' Mono keeps painting a closed MDI child that got its parent only after being shown.
-    Public Sub New()
-        InitializeComponent()
-        Me.MdiParent = MDIParent1
-    End Sub
-
     Private Sub docmaster_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.MdiParent = MDIParent1
         Me.FormBorderStyle = Windows.Forms.FormBorderStyle.FixedDialog
