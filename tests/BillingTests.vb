@@ -5,12 +5,6 @@ Imports billing1
 ''' the eye day-care discharge (DischargeEntry) and vouchers (frmvoucher, accounts from frmaccountmaster).
 ''' </summary>
 Public Class BillingTests
-    ''' <summary>The program's forms of the UI thread (each thread has its own).</summary>
-    Private Shared ReadOnly Property Forms As billing1.My.MyProject.MyForms
-        Get
-            Return billing1.My.MyProject.Forms
-        End Get
-    End Property
 
     ''' <summary>
     ''' Db.Ready, then the modules a licence naming "test_billing" and "ipd_full" enables: what login.get_firm

@@ -15,6 +15,12 @@ Public Module Ui
     Public Answer As DialogResult = DialogResult.No
     ''' <summary>Counts the UI threads started; each has its own default instances of the program's forms.</summary>
     Public Generation As Integer
+    ''' <summary>The program's forms of the UI thread (each thread has its own).</summary>
+    Friend ReadOnly Property Forms As billing1.My.MyProject.MyForms
+        Get
+            Return billing1.My.MyProject.Forms
+        End Get
+    End Property
 
     ''' <summary>Runs the action on a new UI thread, where the program's forms start afresh, then goes back to the shared one.</summary>
     Public Sub RunFresh(action As Action)

@@ -7,11 +7,6 @@ Imports billing1
 ''' on the Indian machines the program is written for, so each step runs under the en-IN culture.
 ''' </summary>
 Public Class IpdTests
-    Private Shared ReadOnly Property Forms As billing1.My.MyProject.MyForms
-        Get
-            Return billing1.My.MyProject.Forms
-        End Get
-    End Property
     Private Shared count As Integer
 
     ''' <summary>Ui.Run under the en-IN culture.</summary>

@@ -8,11 +8,6 @@ Public Class PrescriptionTests
     Private Const Flags As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
     Private Shared ReadOnly Saved As String = "Success ! " & Environment.NewLine & "Changes has been saved sucessfully."
 
-    Private Shared ReadOnly Property Forms As billing1.My.MyProject.MyForms
-        Get
-            Return billing1.My.MyProject.Forms
-        End Get
-    End Property
 
     ''' <summary>Brings the tab page holding c to the front, as the user does before using c.</summary>
     Private Shared Sub Reveal(c As Control)
