@@ -363,7 +363,7 @@ Partial Public Class AddPrescription
     Private Sub LinkLabel1_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
         ' Shows the patient entry form first, then loads the current patient into it by the
         ' database id.
-        MDIParent1.PP_Show(newpatiententry)
+        newpatiententry.Show()
         newpatiententry.PP_Filldetails(txtpatientid.Text)
     End Sub
 

@@ -684,7 +684,7 @@ Public Class NewAppointment
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
         ' Marks the patient entry form as opened from OPD.
         newpatiententry.txtsource.Text = "OPD"
-        MDIParent1.PP_Show(newpatiententry)
+        newpatiententry.Show()
     End Sub
 
     ''' <summary>
@@ -741,7 +741,7 @@ Public Class NewAppointment
     End Sub
 
     Private Sub LinkLabel1_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
-        MDIParent1.PP_Show(newpatiententry)
+        newpatiententry.Show()
         newpatiententry.PP_Filldetails(txtpatientid.Text)
     End Sub
 
