@@ -98,6 +98,14 @@ Public Module Gestures
         GetType(Control).GetMethod(If(leave, "OnLeave", "OnEnter"), Flags).Invoke(c, {EventArgs.Empty})
     End Sub
 
+    ''' <summary>The grid row whose cell col holds the value, or -1.</summary>
+    Public Function RowOf(g As DataGridView, col As Integer, value As Object) As Integer
+        For Each r As DataGridViewRow In g.Rows
+            If Convert.ToString(r.Cells(col).Value) = CStr(value) Then Return r.Index
+        Next
+        Return -1
+    End Function
+
     ''' <summary>A click on a grid cell (its CellClick handlers run).</summary>
     Public Sub ClickCell(g As DataGridView, col As Integer, row As Integer)
         GetType(DataGridView).GetMethod("OnCellClick", Flags).Invoke(g, {New DataGridViewCellEventArgs(col, row)})

@@ -41,14 +41,6 @@ Public Class IpdTests
         If refund <> 0 Then Db.Query("insert into tblipdrefund values (" & id & ",1,getdate(),'RF" & CInt(Now.ToString("yy")) & "/" & (500 + count) & "'," & refund & ",'Cash')")
     End Sub
 
-    ''' <summary>The grid row whose cell col holds the value.</summary>
-    Private Shared Function RowOf(g As DataGridView, col As Integer, value As Object) As Integer
-        For Each r As DataGridViewRow In g.Rows
-            If CStr(r.Cells(col).Value) = CStr(value) Then Return r.Index
-        Next
-        Return -1
-    End Function
-
     ''' <summary>The admission's hub, opened as the IPD lists open it.</summary>
     Private Shared Function Hub(id As Integer) As ipdupdate
         Forms.ipdupdate.PP_Filldetails(CStr(id))

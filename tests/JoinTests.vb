@@ -45,13 +45,9 @@ Public Class JoinTests
 
     ''' <summary>A click on a grid cell (the grids have no other way to raise CellClick).</summary>
     Private Shared Sub ClickCell(dgv As DataGridView, column As String, value As String)
-        For Each r As DataGridViewRow In dgv.Rows
-            If r.Cells(column).Value IsNot Nothing AndAlso r.Cells(column).Value.ToString = value Then
-                Gestures.ClickCell(dgv, dgv.Columns(column).Index, r.Index)
-                Return
-            End If
-        Next
-        Throw New Exception("no row with " & column & " = " & value)
+        Dim row = RowOf(dgv, dgv.Columns(column).Index, value)
+        If row < 0 Then Throw New Exception("no row with " & column & " = " & value)
+        Gestures.ClickCell(dgv, dgv.Columns(column).Index, row)
     End Sub
 
     <Fact>

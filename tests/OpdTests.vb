@@ -86,13 +86,6 @@ Public Class OpdTests
         Return m
     End Function
 
-    Private Shared Function RowOf(g As DataGridView, appointmentId As Integer) As Integer
-        For Each row As DataGridViewRow In g.Rows
-            If row.Cells(5).Value.ToString = appointmentId.ToString Then Return row.Index
-        Next
-        Return -1
-    End Function
-
     Private Shared Function Totals(m As billing1.AppointmentMaster) As String()
         Return {m.lbltotal.Text, m.lblcash.Text, m.lblcard.Text, m.lblcheque.Text, m.lblother.Text}
     End Function
@@ -315,7 +308,7 @@ Public Class OpdTests
         Ui.Run(Sub()
                    Dim f = billing1.My.MyProject.Forms
                    Dim m = Search(Today, r.Doc)
-                   ClickCell(m.dgv, 0, RowOf(m.dgv, apptId))
+                   ClickCell(m.dgv, 0, RowOf(m.dgv, 5, apptId))
                    Dim n = f.NewAppointment
                    Assert.True(n.Visible)
                    Assert.Equal({apptId.ToString, "Update", "OPDEDIT PATIENT", "OPDEDIT Dr1", "OPDEDIT Ref", invno, "Paid", "40.00"},
@@ -371,13 +364,13 @@ Public Class OpdTests
                        m.CheckBox2.Checked = False
                        m.btnSearch.PerformClick()
                        Assert.Equal(2, m.dgv.Rows.Count)
-                       ClickCell(m.dgv, 0, RowOf(m.dgv, byAdmin))
-                       ClickCell(m.dgv, 1, RowOf(m.dgv, byAdmin))
+                       ClickCell(m.dgv, 0, RowOf(m.dgv, 5, byAdmin))
+                       ClickCell(m.dgv, 1, RowOf(m.dgv, 5, byAdmin))
                        Assert.Equal({"Permission Not Available.", "Permission Not Available."}, Ui.Messages.ToArray)
                        Ui.Messages.Clear()
-                       ClickCell(m.dgv, 1, RowOf(m.dgv, byClerk))
+                       ClickCell(m.dgv, 1, RowOf(m.dgv, 5, byClerk))
                        Assert.Equal({"Do You Want To Cancel ?"}, Ui.Messages.ToArray)
-                       ClickCell(m.dgv, 0, RowOf(m.dgv, byClerk))
+                       ClickCell(m.dgv, 0, RowOf(m.dgv, 5, byClerk))
                        Assert.Equal(byClerk.ToString, billing1.My.MyProject.Forms.NewAppointment.txtid.Text)
                        billing1.My.MyProject.Forms.NewAppointment.Close()
                        m.Close()
@@ -393,7 +386,7 @@ Public Class OpdTests
                    m.btnSearch.PerformClick()
                    Assert.Equal("500", m.lbltotal.Text)
                    Ui.Answer = DialogResult.Yes
-                   ClickCell(m.dgv, 1, RowOf(m.dgv, byClerk))
+                   ClickCell(m.dgv, 1, RowOf(m.dgv, 5, byClerk))
                    Assert.Equal({"Do You Want To Cancel ?", "Data Canceled Successfully"}, Ui.Messages.ToArray)
                    Assert.Equal(2, m.dgv.Rows.Count)
                    Assert.Equal("200", m.lbltotal.Text)
@@ -416,7 +409,7 @@ Public Class OpdTests
         Ui.Run(Sub()
                    Dim m = Search(Today, r.Doc)
                    Assert.True(m.Button1.Visible)
-                   m.dgv.Rows(RowOf(m.dgv, ids(0))).Cells("history").Value = True
+                   m.dgv.Rows(RowOf(m.dgv, 5, ids(0))).Cells("history").Value = True
                    m.Button1.PerformClick()
                    Assert.Equal({"Do You Want To Delete Data Permanently ?"}, Ui.Messages.ToArray)
                End Sub)
@@ -431,8 +424,8 @@ Public Class OpdTests
         Assert.Equal({ids(1), ids(2), ids(3)}, remaining())
         Ui.Run(Sub()
                    Dim m = billing1.My.MyProject.Forms.AppointmentMaster
-                   m.dgv.Rows(RowOf(m.dgv, ids(1))).Cells("history").Value = True
-                   m.dgv.Rows(RowOf(m.dgv, ids(3))).Cells("history").Value = True
+                   m.dgv.Rows(RowOf(m.dgv, 5, ids(1))).Cells("history").Value = True
+                   m.dgv.Rows(RowOf(m.dgv, 5, ids(3))).Cells("history").Value = True
                    Ui.Answer = DialogResult.Yes
                    m.Button1.PerformClick()
                    m.Close()
@@ -454,7 +447,7 @@ Public Class OpdTests
                    Try
                        Dim m = Search(Today, r.Doc)
                        Assert.True(m.dgv.Columns(3).Visible)
-                       ClickCell(m.dgv, 3, RowOf(m.dgv, apptId))
+                       ClickCell(m.dgv, 3, RowOf(m.dgv, 5, apptId))
                        Dim p = f.Print
                        Assert.True(p.Visible)
                        Assert.StartsWith("prescr_blank", Page(p))

@@ -33,7 +33,7 @@ Public Class PrescriptionTests
     End Function
 
     Private Shared Function Scalar(sql As String) As String
-        Return Db.Query(sql).Rows(0)(0).ToString
+        Return Db.Scalar(sql).ToString
     End Function
 
     Private Shared Function Lines(sql As String) As String()
