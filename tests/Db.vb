@@ -96,6 +96,11 @@ Public Module Db
         Return If(dt.Rows.Count = 0, Nothing, dt.Rows(0)(0))
     End Function
 
+    ''' <summary>The first value the query gives, as text.</summary>
+    Public Function ScalarText(sql As String) As String
+        Return Scalar(sql).ToString()
+    End Function
+
     ''' <summary>Runs a query on the program's own connection.</summary>
     Public Function Query(sql As String) As DataTable
         Dim dt As New DataTable

@@ -32,12 +32,8 @@ Public Class JoinTests
         Db.Query("insert into tbldoctor (docname,docaddress,doccontact) values ('Dr Join Ref','Town','900')")
         Db.Query("insert into tbltpacompany (tpaname) values ('JOIN TPA')")
         Db.Query("insert into tblward (wname) values ('JW1')")
-        Db.Query("insert into tblbed (wid,bname) values (" & One("select wid from tblward where wname='JW1'") & ",'JB1')")
+        Db.Query("insert into tblbed (wid,bname) values (" & ScalarText("select wid from tblward where wname='JW1'") & ",'JB1')")
     End Sub
-
-    Private Shared Function One(sql As String) As String
-        Return Db.Query(sql).Rows(0)(0).ToString
-    End Function
 
     Private Shared Function IsOpen(f As Form) As Boolean
         Return f.Visible AndAlso f.MdiParent Is Forms.MDIParent1
@@ -137,7 +133,7 @@ Public Class JoinTests
     Public Sub APatientIsEditedFromTheAppointmentScreen()
         Ready()
         Db.Query("insert into tblpatient (edate,pid,name,mobile,gender,age,adress,f1) values (getdate(),'97001','JOIN EDIT ME','9200000000','Male',50,'Old Road','')")
-        Dim id = One("select id from tblpatient where name='JOIN EDIT ME'")
+        Dim id = ScalarText("select id from tblpatient where name='JOIN EDIT ME'")
         Ui.Run(Sub()
                    Forms.MDIParent1.mnunewappointment.PerformClick()
                    Forms.NewAppointment.txtpatientid.Text = id
@@ -159,14 +155,14 @@ Public Class JoinTests
     Public Sub TheIpdHubShowsTheAdmissionAndOpensEachScreenForIt()
         Ready()
         Db.Query("insert into tblpatient (edate,pid,name,mobile,gender,age,adress,f1) values (getdate(),'97002','JOIN IPD HUB','9300000000','Male',60,'Ward Road','')")
-        Dim pat = One("select id from tblpatient where name='JOIN IPD HUB'")
-        Dim hd = One("select hdid from tblhospital_doctors where hdname='Dr Join Hosp'")
-        Dim doc = One("select docid from tbldoctor where docname='Dr Join Ref'")
-        Dim tpa = One("select tpaid from tbltpacompany where tpaname='JOIN TPA'")
-        Dim ward = One("select wid from tblward where wname='JW1'")
-        Dim bed = One("select bedid from tblbed where bname='JB1'")
+        Dim pat = ScalarText("select id from tblpatient where name='JOIN IPD HUB'")
+        Dim hd = ScalarText("select hdid from tblhospital_doctors where hdname='Dr Join Hosp'")
+        Dim doc = ScalarText("select docid from tbldoctor where docname='Dr Join Ref'")
+        Dim tpa = ScalarText("select tpaid from tbltpacompany where tpaname='JOIN TPA'")
+        Dim ward = ScalarText("select wid from tblward where wname='JW1'")
+        Dim bed = ScalarText("select bedid from tblbed where bname='JB1'")
         Db.Query("insert into tblIPD_Header values (1,getdate(),'IPDJ/1'," & pat & ",getdate(),'No',0,0,0,0,'1900-01-01','" & hd & "'," & doc & ",'','','" & ward & "','" & bed & "','" & tpa & "','','','',getdate(),'No')")
-        Dim ipd = One("select IPD_ID from tblIPD_Header where SN='IPDJ/1'")
+        Dim ipd = ScalarText("select IPD_ID from tblIPD_Header where SN='IPDJ/1'")
         Ui.Run(Sub()
                    Dim h = Forms.ipdupdate
                    h.PP_Filldetails(ipd)
@@ -218,7 +214,7 @@ Public Class JoinTests
                    d.btnsave.PerformClick()
                End Sub)
         Assert.Equal({NoSave, "Data Saved Successfully"}, Ui.Messages)
-        Dim docid = One("select docid from tbldoctor where docname='Dr Join Master' and docaddress='Lane 1' and doccontact='911'")
+        Dim docid = ScalarText("select docid from tbldoctor where docname='Dr Join Master' and docaddress='Lane 1' and doccontact='911'")
         Ui.Run(Sub()
                    Dim d = Forms.docmaster
                    ClickCell(d.dgv, "docid", docid)
@@ -227,7 +223,7 @@ Public Class JoinTests
                    d.btnsave.PerformClick()
                    d.Close()
                End Sub)
-        Assert.Equal("912", One("select doccontact from tbldoctor where docid=" & docid))
+        Assert.Equal("912", ScalarText("select doccontact from tbldoctor where docid=" & docid))
         ' Suggestion
         Ui.Run(Sub()
                    Forms.MDIParent1.mnupresc_sugg.PerformClick()
@@ -236,7 +232,7 @@ Public Class JoinTests
                    s.txtsuggestion.Text = "JOIN REST TWO DAYS"
                    s.btnsave.PerformClick()
                End Sub)
-        Dim sid = One("select sid from tblpresc_suggest where suggestion='JOIN REST TWO DAYS' and stype='Advice'")
+        Dim sid = ScalarText("select sid from tblpresc_suggest where suggestion='JOIN REST TWO DAYS' and stype='Advice'")
         Ui.Run(Sub()
                    Dim s = Forms.frmpresc_sugg_master
                    ClickCell(s.dgv, "sid", sid)
@@ -245,7 +241,7 @@ Public Class JoinTests
                    s.btnsave.PerformClick()
                    s.Close()
                End Sub)
-        Assert.Equal("JOIN REST THREE DAYS", One("select suggestion from tblpresc_suggest where sid=" & sid))
+        Assert.Equal("JOIN REST THREE DAYS", ScalarText("select suggestion from tblpresc_suggest where sid=" & sid))
         ' Account
         Ui.Run(Sub()
                    Forms.MDIParent1.mnuaccountmaster.PerformClick()
@@ -255,7 +251,7 @@ Public Class JoinTests
                    a.txtaddress.Text = "Main St"
                    a.btnsave.PerformClick()
                End Sub)
-        Dim accid = One("select accid from tblaccount where accname='JOIN ACC' and accmobile='9400000000' and accadress='Main St'")
+        Dim accid = ScalarText("select accid from tblaccount where accname='JOIN ACC' and accmobile='9400000000' and accadress='Main St'")
         Ui.Run(Sub()
                    Dim a = Forms.frmaccountmaster
                    ClickCell(a.dgv, "accid", accid)
@@ -264,7 +260,7 @@ Public Class JoinTests
                    a.btnsave.PerformClick()
                    a.Close()
                End Sub)
-        Assert.Equal("Side St", One("select accadress from tblaccount where accid=" & accid))
+        Assert.Equal("Side St", ScalarText("select accadress from tblaccount where accid=" & accid))
     End Sub
 
     <Fact>

@@ -21,7 +21,7 @@ Public Class MisTests
     ''' two patients, a ward and a bed, all named after the tag.</summary>
     Private Shared Function Arrange(tag As String) As Input
         Dim r As New Input
-        r.Adm = Db.Query("select id from tbluser where userid='admin'").Rows(0)(0).ToString()
+        r.Adm = Db.ScalarText("select id from tbluser where userid='admin'")
         r.Clerk = NewId("insert into tbluser (userid,pass,User_role,access,[level]) values ('" & tag & "clerk','','User','','')")
         r.DocA = NewId("insert into tblhospital_doctors (hdname,department,degree,docregno) values ('" & tag & " DrA','General','MBBS','RA')")
         r.DocB = NewId("insert into tblhospital_doctors (hdname,department,degree,docregno) values ('" & tag & " DrB','Ortho','MS','RB')")

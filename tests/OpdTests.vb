@@ -304,7 +304,7 @@ Public Class OpdTests
                    n.Close()
                End Sub)
         Dim apptId = Id("select id from tblappointment where patient_id=" & pat)
-        Dim invno = Db.Query("select invno from tblappointment where id=" & apptId).Rows(0)(0).ToString
+        Dim invno = Db.ScalarText("select invno from tblappointment where id=" & apptId)
         Ui.Run(Sub()
                    Dim f = billing1.My.MyProject.Forms
                    Dim m = Search(Today, r.Doc)

@@ -32,10 +32,6 @@ Public Class PrescriptionTests
         Return (report.GetType().Name, CType(table.GetType().GetField("Data", Flags).GetValue(table), DataTable))
     End Function
 
-    Private Shared Function Scalar(sql As String) As String
-        Return Db.Scalar(sql).ToString
-    End Function
-
     Private Shared Function Lines(sql As String) As String()
         Return Db.Query(sql).Rows.Cast(Of DataRow).Select(Function(r) String.Join("|", r.ItemArray)).ToArray()
     End Function
@@ -45,9 +41,9 @@ Public Class PrescriptionTests
         Db.Query("insert into tblhospital_doctors (hdname,department,degree,docregno,reg,opd,emerg) values ('Dr " & tag & "','Gen','MD','R',0,0,0)")
         Db.Query("insert into tblpatient (edate,pid,name,mobile,gender,age,adress,father,dob,occupation,marital,religion,title,dmy,aadhar,f1,f2,f3) values ('2024-01-01','9','" & tag & " Pat','9812','Female',41,'Street " & tag & "','','1900-01-01','','','','','Y','','','','')")
         Db.Query("insert into tblmeddb (med,com,dose,unit,mor,aft,eve,freq,intake,duration) values ('" & tag & "cin','" & tag & " comp','500','mg','1','0','1','BD','After food','5 days')")
-        Return (Scalar("select hdid from tblhospital_doctors where hdname='Dr " & tag & "'"),
-                Scalar("select id from tblpatient where name='" & tag & " Pat'"),
-                Scalar("select id from tblmeddb where med='" & tag & "cin'"))
+        Return (ScalarText("select hdid from tblhospital_doctors where hdname='Dr " & tag & "'"),
+                ScalarText("select id from tblpatient where name='" & tag & " Pat'"),
+                ScalarText("select id from tblmeddb where med='" & tag & "cin'"))
     End Function
 
     ''' <summary>
@@ -94,7 +90,7 @@ Public Class PrescriptionTests
         Assert.Equal(Today, CDate(h.Rows(0)("rdate")).Date)
         Dim preid = h.Rows(0)("preid").ToString
         Assert.Equal({"ZORPACIN|500|BD|1|0|1", "Zorpanew|1||0|0|0"}, Lines("select med,dose,freq,mor,aft,eve from tblpremed where headerid=" & preid & " order by id"))
-        Assert.Equal("1", Scalar("select count(*) from tblmeddb where med='Zorpanew'"))
+        Assert.Equal("1", ScalarText("select count(*) from tblmeddb where med='Zorpanew'"))
         Ui.Run(Sub()
                    Dim f = Forms.AddPrescription
                    Assert.Equal(preid, f.txtheaderid.Text)
@@ -103,9 +99,9 @@ Public Class PrescriptionTests
                    f.btnsave.PerformClick()
                End Sub)
         Assert.Equal({Saved}, Ui.Messages)
-        Assert.Equal("zorpa history 2", Scalar("select txt1 from tblprescription_new where preid=" & preid))
+        Assert.Equal("zorpa history 2", ScalarText("select txt1 from tblprescription_new where preid=" & preid))
         Assert.Equal({"ZORPACIN"}, Lines("select med from tblpremed where headerid=" & preid))
-        Assert.Equal("1", Scalar("select count(*) from tblprescription_new where patientid=" & a.pat))
+        Assert.Equal("1", ScalarText("select count(*) from tblprescription_new where patientid=" & a.pat))
     End Sub
 
     <Fact>
@@ -134,12 +130,12 @@ Public Class PrescriptionTests
         billing1.My.MySettings.Default.bp_top = top
         Assert.Equal({Saved, Saved, Saved}, Ui.Messages)
         Assert.Equal({"prescr_new", "prescr_part1", "prescr_part2"}, reports.Select(Function(r) r.name))
-        Dim preid = Scalar("select preid from tblprescription_new where patientid=" & a.pat)
+        Dim preid = ScalarText("select preid from tblprescription_new where patientid=" & a.pat)
         For Each r In reports
             Assert.Equal(1, r.rows.Rows.Count)
             Assert.Equal({preid, "Prinzo Pat", "PRINZOCIN", "prinzo complaint"}, {r.rows.Rows(0)("preid").ToString, r.rows.Rows(0)("name"), r.rows.Rows(0)("med"), r.rows.Rows(0)("txt5")})
         Next
-        Assert.Equal("1", Scalar("select count(*) from tblprescription_new where patientid=" & a.pat))
+        Assert.Equal("1", ScalarText("select count(*) from tblprescription_new where patientid=" & a.pat))
     End Sub
 
     <Fact>
@@ -213,7 +209,7 @@ Public Class PrescriptionTests
                    Assert.True(p.IsDisposed)
                End Sub)
         Assert.Empty(Ui.Messages)
-        Assert.Equal("New Street Edpat", Scalar("select adress from tblpatient where id=" & a.pat))
+        Assert.Equal("New Street Edpat", ScalarText("select adress from tblpatient where id=" & a.pat))
     End Sub
 
     <Fact>
@@ -235,7 +231,7 @@ Public Class PrescriptionTests
                    f.btnsave.PerformClick()
                End Sub)
         Assert.StartsWith("Data Not Saved..,", Assert.Single(Ui.Messages))
-        Assert.Equal("0", Scalar("select count(*) from tblprescription_new where patientid=" & a.pat))
+        Assert.Equal("0", ScalarText("select count(*) from tblprescription_new where patientid=" & a.pat))
         Ui.Run(Sub()
                    Dim f = Forms.AddPrescription
                    Reveal(f.btnadd)
@@ -258,7 +254,7 @@ Public Class PrescriptionTests
         Dim a = Arrange("Okulo")
         ' The eye form keys its tblpremed lines by tblprescription.id, AddPrescription by tblprescription_new.preid: lines
         ' under the same number belong to both. The test reads only the lines it wrote and removes them at its end.
-        Dim before = Scalar("select isnull(max(id),0) from tblpremed")
+        Dim before = ScalarText("select isnull(max(id),0) from tblpremed")
         Dim top = billing1.My.MySettings.Default.bp_top
         billing1.My.MySettings.Default.bp_top = "0"
         Ui.Run(Sub()
@@ -277,10 +273,10 @@ Public Class PrescriptionTests
                    f.btnsave.PerformClick()
                End Sub)
         Assert.Equal({Saved}, Ui.Messages)
-        Dim id = Scalar("select id from tblprescription where patient_id=" & a.pat)
-        Assert.Equal("okulo redness", Scalar("select complaints from tblprescription where id=" & id))
+        Dim id = ScalarText("select id from tblprescription where patient_id=" & a.pat)
+        Assert.Equal("okulo redness", ScalarText("select complaints from tblprescription where id=" & id))
         Assert.Equal({"Okulodrop||0|0", "OKULOCIN|500|1|1"}, Lines("select med,dose,mor,eve from tblpremed where headerid=" & id & " and id>" & before & " order by id"))
-        Assert.Equal("1", Scalar("select count(*) from tblmeddb where med='Okulodrop'"))
+        Assert.Equal("1", ScalarText("select count(*) from tblmeddb where med='Okulodrop'"))
         Ui.Run(Sub()
                    Dim f = Forms.PrescriptionEntry
                    f.txtcomplaints.Text = "okulo itching"
@@ -296,9 +292,9 @@ Public Class PrescriptionTests
                End Sub)
         billing1.My.MySettings.Default.bp_top = top
         Assert.Equal({Saved, Saved}, Ui.Messages)
-        Assert.Equal("okulo itching", Scalar("select complaints from tblprescription where id=" & id))
+        Assert.Equal("okulo itching", ScalarText("select complaints from tblprescription where id=" & id))
         Assert.Equal({"Okulodrop"}, Lines("select med from tblpremed where headerid=" & id))
-        Assert.Equal("1", Scalar("select count(*) from tblprescription where patient_id=" & a.pat))
+        Assert.Equal("1", ScalarText("select count(*) from tblprescription where patient_id=" & a.pat))
         Db.Query("delete from tblpremed where headerid=" & id & " and id>" & before)
     End Sub
 
@@ -306,7 +302,7 @@ Public Class PrescriptionTests
     Public Sub EyePrescriptionKeysRefusalsAndNew()
         Db.Ready()
         Dim a = Arrange("Okey")
-        Dim before = Scalar("select isnull(max(id),0) from tblpremed")
+        Dim before = ScalarText("select isnull(max(id),0) from tblpremed")
         Ui.Run(Sub()
                    Forms.MDIParent1.mnuprescriptionentry.PerformClick()
                    Dim f = Forms.PrescriptionEntry
@@ -328,8 +324,8 @@ Public Class PrescriptionTests
                    Assert.False(f.Visible)
                End Sub)
         Assert.Equal({"Patient Deatils Not Found..", "Not Product Found..", Saved, "Do You Want Close", "Do You Want Close"}, Ui.Messages)
-        Dim id = Scalar("select id from tblprescription where patient_id=" & a.pat)
-        Assert.Equal("okey pain", Scalar("select complaints from tblprescription where id=" & id))
+        Dim id = ScalarText("select id from tblprescription where patient_id=" & a.pat)
+        Assert.Equal("okey pain", ScalarText("select complaints from tblprescription where id=" & id))
         ' New leaves one blank medicine line in the grid, and Save stores it.
         Assert.Equal({"|"}, Lines("select med,dose from tblpremed where headerid=" & id & " and id>" & before))
         Db.Query("delete from tblpremed where headerid=" & id & " and id>" & before)
@@ -350,7 +346,7 @@ Public Class PrescriptionTests
                    Assert.Equal("", f.txtmedicine.Text)
                End Sub)
         Assert.Equal({"Data Saved Successfully"}, Ui.Messages)
-        Dim id = Scalar("select id from tblmeddb where med='Medaddol'")
+        Dim id = ScalarText("select id from tblmeddb where med='Medaddol'")
         Assert.Equal({"medaddol comp|250|1|0|OD"}, Lines("select com,dose,mor,eve,freq from tblmeddb where id=" & id))
         Ui.Run(Sub()
                    Dim f = Forms.frmMedicineAdd

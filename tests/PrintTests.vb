@@ -51,7 +51,7 @@ Public Class PrintTests
     End Function
 
     Private Shared Function Admin() As String
-        Return Db.Query("select id from tbluser where userid='admin'").Rows(0)(0).ToString()
+        Return Db.ScalarText("select id from tbluser where userid='admin'")
     End Function
 
     ''' <summary>cups-pdf writes under the PDF folder of the home (from passwd) of the user the job runs as.</summary>
@@ -79,7 +79,7 @@ Public Class PrintTests
         Dim doc = Doctor("Dr PrnOpd Mehta")
         Dim tpa = NewId("insert into tbltpacompany (tpaname) values ('PrnOpd TPA')")
         Dim appt = NewId("insert into tblappointment (patient_id,adate,atime,notes,amount,mode,userid,dailyno,f1,f2,invno) values (" & pat & ",'2031-03-07','10:30','" & doc & "',350,'Cash'," & Admin() & ",1," & tpa & ",0,'PRN-OPD-1')")
-        Dim hospital = Db.Query("select hospitalname from tblhospital").Rows(0)(0).ToString()
+        Dim hospital = Db.ScalarText("select hospitalname from tblhospital")
 
         ' NewAppointment's print: TextBox1 gets the appointment id, then the receipt.
         Dim page = Shown(Sub(p)
