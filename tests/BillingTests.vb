@@ -115,7 +115,7 @@ Public Class BillingTests
                    Forms.frmSalesInvoiceEntry.Button4.PerformClick()
                    Assert.Equal({"Do you want print receipt ?"}, Ui.Messages)
                    Assert.True(Forms.Print.Visible)
-                   Assert.Contains("CBC " & tag, Forms.Print.crv.Controls("txtpage").Text)
+                   Assert.Contains("CBC " & tag, Page(Forms.Print.crv))
                    Forms.Print.Close()
                    Forms.frmSalesInvoiceEntry.Close()
                End Sub)
@@ -190,7 +190,7 @@ Public Class BillingTests
                    Ui.Answer = DialogResult.Yes
                    f.btnsave.PerformClick()
                    Assert.Equal({"Data Saved", "Do you want print receipt ?"}, Ui.Messages)
-                   Assert.Contains("Theatre", Forms.Print.crv.Controls("txtpage").Text)
+                   Assert.Contains("Theatre", Page(Forms.Print.crv))
                    Forms.Print.Close()
                    Assert.Equal(CStr(invno + 1), f.txtchallan.Text)
                End Sub)
@@ -218,7 +218,7 @@ Public Class BillingTests
                    Ui.Answer = DialogResult.Yes
                    f.btnsave.PerformClick()
                    Assert.Equal({"Data Saved Successfully", "Do you want print receipt ?"}, Ui.Messages)
-                   Assert.Contains("Phaco " & tag, Forms.Print.crv.Controls("txtpage").Text)
+                   Assert.Contains("Phaco " & tag, Page(Forms.Print.crv))
                    Forms.Print.Close()
                    Assert.Equal("", f.txtname.Text)
                End Sub)
@@ -256,7 +256,7 @@ Public Class BillingTests
                    Ui.Answer = DialogResult.Yes
                    f.btnsave.PerformClick()
                    Assert.Equal({"Do you want print receipt ?"}, Ui.Messages)
-                   Assert.Contains("rent " & tag, Forms.Print.crv.Controls("txtpage").Text)
+                   Assert.Contains("rent " & tag, Page(Forms.Print.crv))
                    cbid = Forms.Print.TextBox1.Text
                    Forms.Print.Close()
                End Sub)

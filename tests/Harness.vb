@@ -22,6 +22,11 @@ Public Module Ui
         End Get
     End Property
 
+    ''' <summary>The text a print viewer shows (report name, parameters, rows).</summary>
+    Public Function Page(crv As CrystalDecisions.Windows.Forms.CrystalReportViewer) As String
+        Return crv.Controls("txtpage").Text
+    End Function
+
     ''' <summary>Runs the action on a new UI thread, where the program's forms start afresh, then goes back to the shared one.</summary>
     Public Sub RunFresh(action As Action)
         Dim saved = (uiThread, host, Generation)

@@ -69,11 +69,6 @@ Public Class IpdTests
         End Try
     End Sub
 
-    ''' <summary>The text the print viewer shows (report name, parameters, rows).</summary>
-    Private Shared Function Page() As String
-        Return Forms.Print.crv.Controls("txtpage").Text
-    End Function
-
     ''' <summary>Db.Ready, then the IPD module a licence naming "ipd_full" enables (what login.get_firm does).</summary>
     Private Shared Sub Ready()
         Db.Ready()
@@ -360,7 +355,7 @@ Public Class IpdTests
                 Assert.Empty(Ui.Messages)
                 Assert.True(Forms.Print.Visible)
                 Assert.IsType(Of ipdreceipt)(Forms.Print.crv.ReportSource)
-                Assert.Contains("IPD " & m.Tag, Page())
+                Assert.Contains("IPD " & m.Tag, Page(Forms.Print.crv))
                 Assert.Equal(1, f.dgvreceipt.Rows.Count)
                 Assert.Equal(800, Val(f.dgvreceipt.Rows(0).Cells("rhamt").Value))
                 Assert.Equal("800", f.Label5.Text)
@@ -384,7 +379,7 @@ Public Class IpdTests
                 Forms.Print.Close()
                 ClickCell(f.dgvreceipt, 2, 0)
                 Assert.True(Forms.Print.Visible)
-                Assert.Contains(CStr(h("Rec_SN")), Page())
+                Assert.Contains(CStr(h("Rec_SN")), Page(Forms.Print.crv))
                 f.Close()
             End Sub)
         Assert.Equal(CStr(h("Rec_SN")), CStr(Scalar("select Rec_SN from tblreceipt_header where rh_id=" & rh)))
@@ -418,7 +413,7 @@ Public Class IpdTests
                 ClickCell(f.dgvrefund, 1, 0)
                 Assert.True(Forms.Print.Visible)
                 Assert.IsType(Of cashbookvoucher)(Forms.Print.crv.ReportSource)
-                Assert.Contains(no, Page())
+                Assert.Contains(no, Page(Forms.Print.crv))
                 f.Close()
             End Sub)
         Dim r = Db.Query("select * from tblipdrefund where IPD_ID=" & id).Rows(0)
@@ -567,14 +562,14 @@ Public Class IpdTests
                     Assert.Equal(1, f.dgv.Rows.Count)
                     f.Button4.PerformClick()
                     Assert.IsType(Of dischargesummary)(Forms.Print.crv.ReportSource)
-                    Assert.Contains("Template " & m.Tag, Page())
-                    Assert.Contains("Smed " & m.Tag, Page())
+                    Assert.Contains("Template " & m.Tag, Page(Forms.Print.crv))
+                    Assert.Contains("Smed " & m.Tag, Page(Forms.Print.crv))
                     Ui.Messages.Clear()
                     Ui.Answer = DialogResult.Yes
                     f.Button1.PerformClick()
                     Assert.Equal({"Do You Want To Discharge Patient ?", "Success ! " & Environment.NewLine & "Changes has been saved sucessfully."}, Ui.Messages)
-                    Assert.Contains(expected, Page())
-                    Assert.Contains("Smed " & m.Tag, Page())
+                    Assert.Contains(expected, Page(Forms.Print.crv))
+                    Assert.Contains("Smed " & m.Tag, Page(Forms.Print.crv))
                     f.Close()
                 End Sub)
         End Sub)
@@ -602,16 +597,16 @@ Public Class IpdTests
                     For Each b In {u.btnprintadmission, u.btnprintriskbond1, u.btnprintriskbond2}
                         b.PerformClick()
                         Assert.True(Forms.Print.Visible)
-                        Assert.Contains("IPD " & m.Tag, Page())
+                        Assert.Contains("IPD " & m.Tag, Page(Forms.Print.crv))
                     Next
                     Assert.IsType(Of ipdriskbond2)(Forms.Print.crv.ReportSource)
                     u.cmbreceipt.SelectedIndex = 0
                     u.btnprintreceipt.PerformClick()
                     Assert.IsType(Of ipdreceipt)(Forms.Print.crv.ReportSource)
-                    Assert.Contains("Z" & id, Page())
+                    Assert.Contains("Z" & id, Page(Forms.Print.crv))
                     u.btnprintdischarge.PerformClick()
                     Assert.IsType(Of dischargesummary)(Forms.Print.crv.ReportSource)
-                    Assert.Contains("Pmed " & m.Tag, Page())
+                    Assert.Contains("Pmed " & m.Tag, Page(Forms.Print.crv))
                     Assert.Empty(Ui.Messages)
                 End Sub)
         End Sub)

@@ -65,10 +65,6 @@ Public Class MisTests
     End Function
 
     ''' <summary>The viewer's page.</summary>
-    Private Shared Function Page(crv As CrystalDecisions.Windows.Forms.CrystalReportViewer) As String
-        Return crv.Controls("txtpage").Text
-    End Function
-
     ''' <summary>The rows of the page's first table, as column name to cell text (grid or row-by-row layout).</summary>
     Private Shared Function RowsOf(text As String) As List(Of Dictionary(Of String, String))
         Dim lines = text.Split({vbCrLf}, StringSplitOptions.None)

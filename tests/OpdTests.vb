@@ -37,10 +37,6 @@ Public Class OpdTests
         Return Id("select id from tblpatient where name='" & name & "'")
     End Function
 
-    Private Shared Function Page(p As billing1.Print) As String
-        Return p.crv.Controls("txtpage").Text
-    End Function
-
     ''' <summary>NewAppointment from the OPD menu, filled for the patient, doctor, category and referring doctor given.</summary>
     Private Shared Function Book(patientId As Integer, doc As Integer, tpa As Integer, ref As Integer, Optional billing As Boolean = True) As billing1.NewAppointment
         Dim f = billing1.My.MyProject.Forms
@@ -126,8 +122,8 @@ Public Class OpdTests
                    Assert.Equal({"Do you want print receipt ?"}, Ui.Messages.ToArray)
                    'The form is cleared for the next patient; the receipt is shown.
                    Assert.Equal("", n.txtid.Text)
-                   Assert.Contains("opdreceipt_new", Page(f.Print))
-                   Assert.Contains("OPDBOOK PATIENT", Page(f.Print))
+                   Assert.Contains("opdreceipt_new", Page(f.Print.crv))
+                   Assert.Contains("OPDBOOK PATIENT", Page(f.Print.crv))
                    f.Print.Button1.PerformClick()
                    f.Print.btnclose.PerformClick()
                    n.Close()
@@ -322,8 +318,8 @@ Public Class OpdTests
                    Ui.Answer = DialogResult.Yes
                    n.btnsave.PerformClick()
                    Assert.Equal({"Do you want print receipt ?"}, Ui.Messages.ToArray)
-                   Assert.Contains("OPDEDIT PATIENT", Page(f.Print))
-                   Assert.Contains("OPDEDIT Dr2", Page(f.Print))
+                   Assert.Contains("OPDEDIT PATIENT", Page(f.Print.crv))
+                   Assert.Contains("OPDEDIT Dr2", Page(f.Print.crv))
                    f.Print.btnclose.PerformClick()
                    n.Close()
                    m.Close()
@@ -450,14 +446,14 @@ Public Class OpdTests
                        ClickCell(m.dgv, 3, RowOf(m.dgv, 5, apptId))
                        Dim p = f.Print
                        Assert.True(p.Visible)
-                       Assert.StartsWith("prescr_blank", Page(p))
-                       Assert.Contains("OPDPRN PATIENT", Page(p))
-                       Assert.Contains("OPDPRN Dr1", Page(p))
+                       Assert.StartsWith("prescr_blank", Page(p.crv))
+                       Assert.Contains("OPDPRN PATIENT", Page(p.crv))
+                       Assert.Contains("OPDPRN Dr1", Page(p.crv))
                        p.Button2.PerformClick()
-                       Assert.StartsWith("patientlable", Page(p))
-                       Assert.Contains("OPDPRN PATIENT", Page(p))
+                       Assert.StartsWith("patientlable", Page(p.crv))
+                       Assert.Contains("OPDPRN PATIENT", Page(p.crv))
                        p.Button3.PerformClick()
-                       Assert.StartsWith("prescr_blank", Page(p))
+                       Assert.StartsWith("prescr_blank", Page(p.crv))
                        p.Button1.PerformClick()
                        p.btnclose.PerformClick()
                        m.Close()

@@ -15,7 +15,7 @@ Public Class PrintTests
                    Dim p = billing1.My.MyProject.Forms.Print
                    fill(p)
                    p.Show()
-                   text = p.crv.Controls("txtpage").Text
+                   text = Page(p.crv)
                End Sub)
         Return text
     End Function
