@@ -12,29 +12,24 @@ Public Class OpdTests
     End Class
 
     Private Shared Function Id(sql As String) As Integer
-        Return CInt(Db.Query(sql).Rows(0)(0))
+        Return CInt(Db.Scalar(sql))
     End Function
 
     ''' <summary>Doctor "tag Dr1" (fees reg 100, opd 200, emerg 300) with TPA "tag TPA" rates (reg 40, opd 150, emerg 250),
     ''' doctor "tag Dr2" (reg 110, opd 210, emerg 310) with no TPA rate, and referring doctor "tag Ref".</summary>
     Private Shared Function Arrange(tag As String) As Input
         Dim r As New Input
-        Db.Query("insert into tblhospital_doctors (hdname,department,degree,docregno,reg,opd,emerg) values ('" & tag & " Dr1','General','MBBS','R-" & tag & "',100,200,300)")
-        Db.Query("insert into tblhospital_doctors (hdname,department,degree,docregno,reg,opd,emerg) values ('" & tag & " Dr2','Ortho','MS','R2-" & tag & "',110,210,310)")
-        Db.Query("insert into tbltpacompany (tpaname) values ('" & tag & " TPA')")
-        Db.Query("insert into tbldoctor (docname,docaddress,doccontact) values ('" & tag & " Ref','','')")
-        r.Doc = Id("select hdid from tblhospital_doctors where hdname='" & tag & " Dr1'")
-        r.Doc2 = Id("select hdid from tblhospital_doctors where hdname='" & tag & " Dr2'")
-        r.Tpa = Id("select tpaid from tbltpacompany where tpaname='" & tag & " TPA'")
-        r.Ref = Id("select docid from tbldoctor where docname='" & tag & " Ref'")
+        r.Doc = Db.Insert("insert into tblhospital_doctors (hdname,department,degree,docregno,reg,opd,emerg) values ('" & tag & " Dr1','General','MBBS','R-" & tag & "',100,200,300)")
+        r.Doc2 = Db.Insert("insert into tblhospital_doctors (hdname,department,degree,docregno,reg,opd,emerg) values ('" & tag & " Dr2','Ortho','MS','R2-" & tag & "',110,210,310)")
+        r.Tpa = Db.Insert("insert into tbltpacompany (tpaname) values ('" & tag & " TPA')")
+        r.Ref = Db.Insert("insert into tbldoctor (docname,docaddress,doccontact) values ('" & tag & " Ref','','')")
         Db.Query("insert into tbltparate_opd (hdid,tpaid,reg,opd,emerg) values (" & r.Doc & "," & r.Tpa & ",40,150,250)")
         Return r
     End Function
 
     ''' <summary>A registered patient (as newpatiententry stores one), with the TPA company as its category.</summary>
     Private Shared Function Patient(name As String, tpa As Integer) As Integer
-        Db.Query("insert into tblpatient (edate,pid,name,mobile,gender,age,adress,father,dob,occupation,marital,religion,title,dmy,aadhar,f1,f2,f3) values (getdate(),'9','" & name & "','9800000000','Male',30,'Main Road','','1900-01-01','','','','','Y','','" & tpa & "','','')")
-        Return Id("select id from tblpatient where name='" & name & "'")
+        Return Db.Insert("insert into tblpatient (edate,pid,name,mobile,gender,age,adress,father,dob,occupation,marital,religion,title,dmy,aadhar,f1,f2,f3) values (getdate(),'9','" & name & "','9800000000','Male',30,'Main Road','','1900-01-01','','','','','Y','','" & tpa & "','','')")
     End Function
 
     ''' <summary>NewAppointment from the OPD menu, filled for the patient, doctor, category and referring doctor given.</summary>
