@@ -38,12 +38,9 @@ Public Class PrescriptionTests
 
     ''' <summary>A doctor, a patient and a catalogue medicine of the test's own, named by a distinctive tag.</summary>
     Private Shared Function Arrange(tag As String) As (doc As String, pat As String, med As String)
-        Db.Query("insert into tblhospital_doctors (hdname,department,degree,docregno,reg,opd,emerg) values ('Dr " & tag & "','Gen','MD','R',0,0,0)")
-        Db.Query("insert into tblpatient (edate,pid,name,mobile,gender,age,adress,father,dob,occupation,marital,religion,title,dmy,aadhar,f1,f2,f3) values ('2024-01-01','9','" & tag & " Pat','9812','Female',41,'Street " & tag & "','','1900-01-01','','','','','Y','','','','')")
-        Db.Query("insert into tblmeddb (med,com,dose,unit,mor,aft,eve,freq,intake,duration) values ('" & tag & "cin','" & tag & " comp','500','mg','1','0','1','BD','After food','5 days')")
-        Return (ScalarText("select hdid from tblhospital_doctors where hdname='Dr " & tag & "'"),
-                ScalarText("select id from tblpatient where name='" & tag & " Pat'"),
-                ScalarText("select id from tblmeddb where med='" & tag & "cin'"))
+        Return (NewId("insert into tblhospital_doctors (hdname,department,degree,docregno,reg,opd,emerg) values ('Dr " & tag & "','Gen','MD','R',0,0,0)"),
+                NewId("insert into tblpatient (edate,pid,name,mobile,gender,age,adress,father,dob,occupation,marital,religion,title,dmy,aadhar,f1,f2,f3) values ('2024-01-01','9','" & tag & " Pat','9812','Female',41,'Street " & tag & "','','1900-01-01','','','','','Y','','','','')"),
+                NewId("insert into tblmeddb (med,com,dose,unit,mor,aft,eve,freq,intake,duration) values ('" & tag & "cin','" & tag & " comp','500','mg','1','0','1','BD','After food','5 days')"))
     End Function
 
     ''' <summary>
