@@ -27,12 +27,8 @@ Public Class JoinTests
                        g.Enabled = True
                    Next
                End Sub)
-        If Db.Query("select wid from tblward where wname='JW1'").Rows.Count > 0 Then Return
-        Db.Query("insert into tblhospital_doctors (hdname,department,degree,docregno,reg,opd,emerg) values ('Dr Join Hosp','General','MBBS','JR1',100,200,300)")
+        If Db.Query("select docid from tbldoctor where docname='Dr Join Ref'").Rows.Count > 0 Then Return
         Db.Query("insert into tbldoctor (docname,docaddress,doccontact) values ('Dr Join Ref','Town','900')")
-        Db.Query("insert into tbltpacompany (tpaname) values ('JOIN TPA')")
-        Db.Query("insert into tblward (wname) values ('JW1')")
-        Db.Query("insert into tblbed (wid,bname) values (" & ScalarText("select wid from tblward where wname='JW1'") & ",'JB1')")
     End Sub
 
     Private Shared Function IsOpen(f As Form) As Boolean
@@ -156,18 +152,15 @@ Public Class JoinTests
         Ready()
         Db.Query("insert into tblpatient (edate,pid,name,mobile,gender,age,adress,f1) values (getdate(),'97002','JOIN IPD HUB','9300000000','Male',60,'Ward Road','')")
         Dim pat = ScalarText("select id from tblpatient where name='JOIN IPD HUB'")
-        Dim hd = ScalarText("select hdid from tblhospital_doctors where hdname='Dr Join Hosp'")
         Dim doc = ScalarText("select docid from tbldoctor where docname='Dr Join Ref'")
-        Dim tpa = ScalarText("select tpaid from tbltpacompany where tpaname='JOIN TPA'")
-        Dim ward = ScalarText("select wid from tblward where wname='JW1'")
-        Dim bed = ScalarText("select bedid from tblbed where bname='JB1'")
-        Db.Query("insert into tblIPD_Header values (1,getdate(),'IPDJ/1'," & pat & ",getdate(),'No',0,0,0,0,'1900-01-01','" & hd & "'," & doc & ",'','','" & ward & "','" & bed & "','" & tpa & "','','','',getdate(),'No')")
+        ' Create DB's first doctor, ward, bed and TPA.
+        Db.Query("insert into tblIPD_Header values (1,getdate(),'IPDJ/1'," & pat & ",getdate(),'No',0,0,0,0,'1900-01-01','1'," & doc & ",'','','1','1','1','','','',getdate(),'No')")
         Dim ipd = ScalarText("select IPD_ID from tblIPD_Header where SN='IPDJ/1'")
         Ui.Run(Sub()
                    Dim h = Forms.ipdupdate
                    h.PP_Filldetails(ipd)
                    Forms.MDIParent1.PP_Show(h)
-                   Assert.Equal({"IPDJ/1", "JOIN IPD HUB", "JW1", "JB1", "Dr Join Hosp", "JOIN TPA", tpa},
+                   Assert.Equal({"IPDJ/1", "JOIN IPD HUB", "General", "Bed 1", "Doctor One", "Self Pay", "1"},
                                 {h.txtsn.Text, h.txtname.Text, h.txtward.Text, h.txtbed.Text, h.txtdoctor.Text, h.txttpa.Text, h.txttpaid.Text})
                    h.btncharges.PerformClick()
                    Assert.True(IsOpen(Forms.ipd_charges))

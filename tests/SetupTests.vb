@@ -6,6 +6,14 @@ Public Class SetupTests
         Db.Ready()
         Assert.Equal(1, Db.Query("select * from tblhospital").Rows.Count)
         Assert.Equal(1, Db.Query("select * from tbluser where userid='admin'").Rows.Count)
+        ' The lookup rows no screen fills, each with what its screens read.
+        Assert.Equal(2, Db.Query("select * from tbltpacompany where tpaid<=2").Rows.Count)
+        Assert.Equal(2, Db.Query("select * from tblhospital_doctors where hdid<=2 and reg>0 and opd>0 and emerg>0").Rows.Count)
+        Assert.Equal(2, Db.Query("select * from tblbed a, tblward b where a.wid=b.wid and b.wid=1").Rows.Count)
+        Assert.Equal(3, Db.Query("select * from tblipdhead a, tblipdheadcategory b where a.ihcid=b.ihcid and a.ihid<=3 and a.ihrate>0").Rows.Count)
+        Assert.Equal(3, Db.Query("select * from tblds_head where id<=3 and dstemplete<>''").Rows.Count)
+        Assert.Equal(2, Db.Query("select * from tblparticular a, tblparticular_category b where a.category=b.pcid and a.id<=2 and a.rate>0").Rows.Count)
+        Assert.Equal(3, Db.Query("select * from tblpackage where grp='General Package' and amount>0").Rows.Count)
         Ui.Run(Sub()
                    Dim setup As New billing1.dbsetup With {.MdiParent = billing1.My.MyProject.Forms.MDIParent1}
                    setup.Show()
