@@ -175,29 +175,42 @@ Public Class BillingTests
         Ready()
         Dim tag = "O" & Now.ToString("HHmmss")
         Dim patient = AppointedPatient(tag)
-        Db.Query("insert into tblpackage (grp,particular,amount) values ('Pkg " & tag & "','Surgeon',15000)")
-        Db.Query("insert into tblpackage (grp,particular,amount) values ('Pkg " & tag & "','Theatre',5000)")
         Dim invno As Integer
         Ui.Run(Sub()
                    Dim f = Open(Of OTBillingEntry)(Forms.MDIParent1.mnuotbilling)
                    invno = CInt(f.txtchallan.Text)
                    f.txtname.Text = "Pat " & tag
                    Assert.Equal(CStr(patient), f.txtpatientid.Text)
-                   f.cmbitem.Text = "Pkg " & tag
+                   f.cmbitem.Text = "General Package" 'Create DB's
                    f.btnadd.PerformClick()
-                   Assert.Equal("20000", f.txtgtotal.Text)
+                   Assert.Equal("18000", f.txtgtotal.Text)
                    f.cmbpayment.Text = "Cash"
                    Ui.Answer = DialogResult.Yes
                    f.btnsave.PerformClick()
                    Assert.Equal({"Data Saved", "Do you want print receipt ?"}, Ui.Messages)
-                   Assert.Contains("Theatre", Page(Forms.Print.crv))
+                   Assert.Contains("Anaesthesia", Page(Forms.Print.crv))
                    Forms.Print.Close()
                    Assert.Equal(CStr(invno + 1), f.txtchallan.Text)
                End Sub)
         Dim h = Db.Query("select * from tblbillingheader where patientid=" & patient).Rows(0)
-        Assert.Equal({invno, 20000}, {CInt(h("invno")), CInt(h("total"))})
+        Assert.Equal({invno, 18000}, {CInt(h("invno")), CInt(h("total"))})
         Assert.Equal(Today, CDate(h("edate")).Date)
-        Assert.Equal(2, Db.Query("select * from tblbillingdetails where headerid=" & CInt(h("id"))).Rows.Count)
+        Assert.Equal(3, Db.Query("select * from tblbillingdetails where headerid=" & CInt(h("id"))).Rows.Count)
+
+        ' The bill by id (PP_Filldetails) loads with its date and saves back over itself.
+        Db.Query("update tblbillingheader set edate='2024-01-05' where id=" & CInt(h("id")))
+        Ui.Run(Sub()
+                   Dim f = Forms.OTBillingEntry
+                   f.PP_Filldetails(CStr(h("id")))
+                   Assert.Equal({CStr(invno), "18000", "2024-01-05"}, {f.txtchallan.Text, f.txtgtotal.Text, f.DateTime1.Value.ToString("yyyy-MM-dd")})
+                   f.txtremarks.Text = "redone " & tag
+                   Ui.Answer = DialogResult.No
+                   f.btnsave.PerformClick()
+                   Assert.Equal({"Data Saved", "Do you want print receipt ?"}, Ui.Messages)
+               End Sub)
+        h = Db.Query("select * from tblbillingheader where patientid=" & patient).Rows(0)
+        Assert.Equal({"redone " & tag, "2024-01-05"}, {CStr(h("remarks")), CDate(h("edate")).ToString("yyyy-MM-dd")})
+        Assert.Equal(3, Db.Query("select * from tblbillingdetails where headerid=" & CInt(h("id"))).Rows.Count)
     End Sub
 
     <Fact>
@@ -226,6 +239,20 @@ Public Class BillingTests
         Assert.Equal(CStr(refno), d("refno"))
         Assert.Equal({"Day-Care", "Cataract " & tag, "PCIOL 21D"}, {d("atype"), d("diagnosis_re"), d("iol_re")})
         Assert.Equal(Today, CDate(d("adate")).Date)
+
+        ' The discharge by id (PP_Filldetails) loads with its dates and saves back over itself.
+        Db.Query("update tbldischarge set adate='2024-01-03', sdate='2024-01-04' where id=" & CInt(d("id")))
+        Ui.Run(Sub()
+                   Dim f = Forms.DischargeEntry
+                   f.PP_Filldetails(CStr(d("id")))
+                   Assert.Equal({"2024-01-03", "2024-01-04"}, {f.txtadate.Value.ToString("yyyy-MM-dd"), f.txtsdate.Value.ToString("yyyy-MM-dd")})
+                   f.txtprocedure_re.Text = "Redo " & tag
+                   Ui.Answer = DialogResult.No
+                   f.btnsave.PerformClick()
+                   Assert.Equal({"Data Updated Successfully", "Do you want print receipt ?"}, Ui.Messages)
+               End Sub)
+        d = Db.Query("select * from tbldischarge where patientid=" & patient).Rows(0)
+        Assert.Equal({"Redo " & tag, "2024-01-03", "2024-01-04"}, {CStr(d("procedure_re")), CDate(d("adate")).ToString("yyyy-MM-dd"), CDate(d("sdate")).ToString("yyyy-MM-dd")})
     End Sub
 
     <Fact>

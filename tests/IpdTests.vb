@@ -361,6 +361,10 @@ Public Class IpdTests
                 Assert.Equal("800", f.Label5.Text)
                 rh = CInt(f.dgvreceipt.Rows(0).Cells("rhid").Value)
                 Assert.Equal("", f.txtrhid.Text)
+                Forms.Print.Close()
+                Forms.ipdupdate.btnprintreceipt.PerformClick() 'the hub's list was filled before this receipt
+                Assert.Empty(Ui.Messages)
+                Assert.Contains("Advance " & m.Tag, Page(Forms.Print.crv))
             End Sub)
         Dim h = Db.Query("select * from tblreceipt_header where rh_id=" & rh).Rows(0)
         Assert.Equal({"IPD", CStr(id), CStr(m.Patient), "Advance " & m.Tag}, {"billing_from", "RefID", "patient_id", "paymentdesc"}.Select(Function(c) CStr(h(c))).ToArray())

@@ -518,14 +518,13 @@ Public Class MisTests
     Private Shared Function ArrangeTests(r As Input, tag As String, day As Date) As String()
         Dim haem = NewId("insert into tblparticular_category (pcname) values ('" & tag & " Haem')")
         Dim bio = NewId("insert into tblparticular_category (pcname) values ('" & tag & " Bio')")
-        Dim cbc = NewId("insert into tblparticular (name,rate,unit,category) values ('" & tag & " CBC',400,'Test'," & haem & ")")
-        Dim lft = NewId("insert into tblparticular (name,rate,unit,category) values ('" & tag & " LFT',800,'Test'," & bio & ")")
-        Dim line = Sub(inv As String, test As String, name As String, amount As Decimal) Db.Query("insert into tblOPDInvoiceDetails (headerid,productid,productname,description,unit,qty,price,amount) values (" & inv & "," & test & ",'" & tag & " " & name & "','','Test',1," & amount & "," & amount & ")")
+        ' Test Billing (frmSalesInvoiceEntry.PP_add) saves a line's category id as its productid.
+        Dim line = Sub(inv As String, category As String, name As String, amount As Decimal) Db.Query("insert into tblOPDInvoiceDetails (headerid,productid,productname,description,unit,qty,price,amount) values (" & inv & "," & category & ",'" & tag & " " & name & "','','Test',1," & amount & "," & amount & ")")
         Dim i1 = Invoice(day, r.PatA, r.DocA, r.TpaA, r.Adm, tag & "-1", 1200, 500)
-        line(i1, cbc, "CBC", 400)
-        line(i1, lft, "LFT", 800)
+        line(i1, haem, "CBC", 400)
+        line(i1, bio, "LFT", 800)
         Dim i2 = Invoice(day.AddDays(1), r.PatB, r.DocB, r.TpaB, r.Clerk, tag & "-2", 300, 300)
-        line(i2, cbc, "CBC", 300)
+        line(i2, haem, "CBC", 300)
         Return {haem, bio}
     End Function
 

@@ -73,7 +73,7 @@ Public Class PrintTests
     End Function
 
     <Fact>
-    Public Sub OpdReceiptLabelBlankPrescriptionAndPrintButton()
+    Public Sub OpdReceiptLabelAndBlankPrescription()
         Db.Ready()
         Dim pat = Patient("PrnOpd Ravi")
         Dim doc = Doctor("Dr PrnOpd Mehta")
@@ -115,19 +115,6 @@ Public Class PrintTests
         Assert.StartsWith("prescr_blank" & vbCrLf, page)
         Has(page, "Table Table1: 1 row", "PrnOpd Ravi", "Dr PrnOpd Mehta", hospital)
         Assert.Equal(720, Report().ReportDefinition.ReportObjects("Picture1").Height)
-
-        ' Print button: the page shown goes to the default printer (CUPS PDF): a new PDF holding that page.
-        Dim folder = PdfFolder()
-        Dim before = If(Directory.Exists(folder), Directory.GetFiles(folder, "*.pdf"), New String() {})
-        Ui.Run(Sub() billing1.My.MyProject.Forms.Print.Button1.PerformClick())
-        Dim printed As String = Nothing
-        For i = 1 To 60
-            If Directory.Exists(folder) Then printed = Directory.GetFiles(folder, "*.pdf").Except(before).Select(AddressOf PdfText).FirstOrDefault(Function(t) t.Contains("PRN-OPD-1"))
-            If printed IsNot Nothing Then Exit For
-            Threading.Thread.Sleep(500)
-        Next
-        Assert.NotNull(printed)
-        Has(printed, "prescr_blank", "PrnOpd Ravi", "Dr PrnOpd Mehta")
 
         ' Close: the screen and its reports go; the next print opens it afresh.
         Dim closed As billing1.Print = Nothing
@@ -300,7 +287,7 @@ Public Class PrintTests
     End Sub
 
     <Fact>
-    Public Sub DayWiseAndProductWiseStock()
+    Public Sub DayWiseAndProductWiseStockAndPrintButton()
         Db.Ready()
         Dim item = NewId("insert into tblinventory_items (itmname) values ('PrnStockGauze')")
         Db.Query("insert into tblinventory_trans (proid,edate,itmin,itmout,remark) values (" & item & ",'2031-03-01',10,0,'PrnStock opening'); insert into tblinventory_trans (proid,edate,itmin,itmout,remark) values (" & item & ",'2031-03-07',5,2,'PrnStock day'); insert into tblinventory_trans (proid,edate,itmin,itmout,remark) values (" & item & ",'2031-03-09',0,4,'PrnStock later')")
@@ -314,9 +301,25 @@ Public Class PrintTests
         Assert.Equal({item, "PrnStockGauze", "10", "5", "2"}, line.Split({" "c}, StringSplitOptions.RemoveEmptyEntries))
 
         ' Product-wise: every transaction of the product.
+        Db.Query(String.Join("; ", Enumerable.Range(1, 90).Select(Function(i) "insert into tblinventory_trans (proid,edate,itmin,itmout,remark) values (" & item & ",'2031-03-10',1,0,'PrnStock r" & i & "')")))
         page = Shown(Sub(p) p.pp_prowisestockreport(item))
         Assert.StartsWith("prowisestockreport" & vbCrLf, page)
-        Has(page, "Table Table1: 3 rows", "PrnStock opening", "PrnStock day", "PrnStock later")
+        Has(page, "Table Table1: 93 rows", "PrnStock opening", "PrnStock day", "PrnStock later", "PrnStock r90")
+
+        ' Print button: the page shown goes to the default printer (CUPS PDF): a new PDF holding all of that page
+        ' over more than one sheet, its long lines wrapped.
+        Dim folder = PdfFolder()
+        Dim before = If(Directory.Exists(folder), Directory.GetFiles(folder, "*.pdf"), New String() {})
+        Ui.Run(Sub() billing1.My.MyProject.Forms.Print.Button1.PerformClick())
+        Dim printed As String = Nothing
+        For i = 1 To 60
+            If Directory.Exists(folder) Then printed = Directory.GetFiles(folder, "*.pdf").Except(before).Select(AddressOf PdfText).FirstOrDefault(Function(t) t.Contains("prowisestockreport"))
+            If printed IsNot Nothing Then Exit For
+            Threading.Thread.Sleep(500)
+        Next
+        Assert.NotNull(printed)
+        Dim squeezed = Function(s As String) String.Concat(s.Where(Function(c) Not Char.IsWhiteSpace(c)))
+        Assert.Equal(squeezed(page), squeezed(printed))
         Assert.Equal(page, Shown(Sub(p) p.pp_prowisestockreport("999999")))
     End Sub
 End Class

@@ -257,13 +257,13 @@ Public Class DischargeEntry
         da.Fill(dt)
         If dt.Rows.Count <> 0 Then
             txtheaderid.Text = dt.Rows(0)("id").ToString
-            txtedate.Text = dt.Rows(0)("edate").ToString
+            txtedate.Value = dt.Rows(0)("edate")
             txtchallan.Text = dt.Rows(0)("refno").ToString
             txtpatientid.Text = dt.Rows(0)("patientid").ToString
-            txtadate.Text = dt.Rows(0)("adate").ToString
+            txtadate.Value = dt.Rows(0)("adate")
             cmbatype.Text = dt.Rows(0)("atype").ToString
-            txtsdate.Text = dt.Rows(0)("sdate").ToString
-            txtddate.Text = dt.Rows(0)("ddate").ToString
+            txtsdate.Value = dt.Rows(0)("sdate")
+            txtddate.Value = Date.ParseExact(dt.Rows(0)("ddate"), "M/d/yyyy", Globalization.CultureInfo.InvariantCulture) 'text, as the save writes it
             txtpid.Text = dt.Rows(0)("pid").ToString
             ' Setting txtname fires the name lookup. On a match, that lookup replaces
             ' txtpatientid, set above. pid, age and gender are assigned after this line, so they

@@ -63,7 +63,7 @@ Public Class OTBillingEntry
             ' does not choose the path.
             Me.txtheaderid.Text = dtstr.Rows(0)("id").ToString
             Me.txtchallan.Text = dtstr.Rows(0)("invno").ToString
-            DateTime1.Text = dtstr.Rows(0)("edate").ToString
+            DateTime1.Value = dtstr.Rows(0)("edate")
             Me.txtpatientid.Text = dtstr.Rows(0)("patientid").ToString
             Me.txtpid.Text = dtstr.Rows(0)("pid").ToString
             Me.txtname.Text = dtstr.Rows(0)("name").ToString

@@ -145,6 +145,7 @@ Public Class ipdupdate
 
     Private Sub btnprintreceipt_Click(sender As Object, e As EventArgs) Handles btnprintreceipt.Click
         If PP_HasAdmission() = False Then Exit Sub
+        If cmbreceipt.SelectedValue Is Nothing Then PP_FillReceipts() 'a receipt saved since the hub was filled
         If cmbreceipt.SelectedValue Is Nothing Then
             MsgBox("No Data Found.")
             Exit Sub

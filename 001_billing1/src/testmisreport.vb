@@ -122,8 +122,9 @@ Public Class testmisreport
             cmd.Parameters.AddWithValue("@user", cmbuser.SelectedValue.ToString)
         End If
         If cbcat.Checked = True Then
-            ' A line's category is its test's category in tblparticular.
-            type7 = "and p.category=@category "
+            ' Here productid is matched against category ids, both in this filter and in the join
+            ' to f.
+            type7 = "and b.productid=@category "
             cmd.Parameters.AddWithValue("@category", cmbcategory.SelectedValue.ToString)
         End If
         If cbtest.Checked = True Then
@@ -132,7 +133,7 @@ Public Class testmisreport
             cmd.Parameters.AddWithValue("@test", txttest.Text)
         End If
         ' One row per invoice detail line, so an invoice repeats once per line.
-        strsql = "select a.id,a.invno,a.clientid,a.edate,d.userid,d.id,a.remarks,c.pid,c.name,c.adress,c.mobile,c.age,c.gender,b.productname,f.pcname,b.amount,e.hdname,g.tpaname from tblopdinvoiceheader a,tblOPDInvoiceDetails b,tblpatient c, tbluser d,tblhospital_doctors e,tblparticular_category f,tbltpacompany g,tblparticular p where a.f3=g.tpaid and b.productid=p.id and p.category=f.pcid and a.id=b.headerid and a.clientid=c.id and a.f1=e.hdid and a.userid=d.id and CONVERT(date,a.edate,111) between '" & sd & "' and '" & ed & "' " & type1 & type2 & type3 & type4 & type7 & type8 & " order by a.id"
+        strsql = "select a.id,a.invno,a.clientid,a.edate,d.userid,d.id,a.remarks,c.pid,c.name,c.adress,c.mobile,c.age,c.gender,b.productname,f.pcname,b.amount,e.hdname,g.tpaname from tblopdinvoiceheader a,tblOPDInvoiceDetails b,tblpatient c, tbluser d,tblhospital_doctors e,tblparticular_category f,tbltpacompany g where a.f3=g.tpaid and b.productid=f.pcid and a.id=b.headerid and a.clientid=c.id and a.f1=e.hdid and a.userid=d.id and CONVERT(date,a.edate,111) between '" & sd & "' and '" & ed & "' " & type1 & type2 & type3 & type4 & type7 & type8 & " order by a.id"
         cmd.CommandText = strsql
         cmd.Connection = con
         da.SelectCommand = cmd

@@ -126,15 +126,20 @@ Namespace CrystalDecisions.Windows.Forms
                 Dim nextLine As Integer = 0
                 AddHandler doc.PrintPage,
                     Sub(sender As Object, e As PrintPageEventArgs)
+                        ' Drawn in points, the unit Mono's printer surface takes whatever the page unit
+                        ' says; MarginBounds is in hundredths of an inch.
+                        e.Graphics.PageUnit = GraphicsUnit.Point
+                        Dim m As Rectangle = e.MarginBounds
+                        Dim area As New RectangleF(m.X * 0.72F, m.Y * 0.72F, m.Width * 0.72F, m.Height * 0.72F)
                         Dim format As StringFormat = StringFormat.GenericTypographic
                         Dim lineHeight As Single = font.GetHeight(e.Graphics)
                         If wrapped Is Nothing Then
                             Dim charWidth As Single = e.Graphics.MeasureString(New String("M"c, 20), font, PointF.Empty, format).Width / 20
-                            wrapped = Wrap(source, Math.Max(20, CInt(Math.Floor(e.MarginBounds.Width / charWidth))))
+                            wrapped = Wrap(source, Math.Max(20, CInt(Math.Floor(area.Width / charWidth))))
                         End If
-                        Dim y As Single = e.MarginBounds.Top
-                        While nextLine < wrapped.Count AndAlso y + lineHeight <= e.MarginBounds.Bottom
-                            e.Graphics.DrawString(wrapped(nextLine), font, Brushes.Black, e.MarginBounds.Left, y, format)
+                        Dim y As Single = area.Top
+                        While nextLine < wrapped.Count AndAlso y + lineHeight <= area.Bottom
+                            e.Graphics.DrawString(wrapped(nextLine), font, Brushes.Black, area.Left, y, format)
                             y += lineHeight
                             nextLine += 1
                         End While
