@@ -145,6 +145,7 @@ Partial Public Class AddPrescription
         ' Every command in this save must be built with tran on the same con, or it fails or runs
         ' outside the transaction. con must already be open.
         Dim tran As SqlTransaction = con.BeginTransaction
+        Dim isNew As Boolean = (txtheaderid.Text = "")
 
         Dim da As New SqlDataAdapter
         Try
@@ -283,6 +284,7 @@ Partial Public Class AddPrescription
         Catch ex As Exception
             ' Undoes the header insert or update and the detail delete together.
             tran.Rollback()
+            If isNew Then txtheaderid.Text = ""
             MsgBox("Data Not Saved..," & Err.Description.ToCharArray & "", MsgBoxStyle.Critical)
 
         End Try
