@@ -58,8 +58,8 @@ Public Class AppointmentMaster
 
     ''' <summary>
     ''' Reloads the grid and the payment-mode totals for the inclusive date range and the ticked
-    ''' filters. If the query returns no rows, the grid is hidden but its DataSource is not
-    ''' replaced.
+    ''' filters. If the query returns no rows, the grid is hidden and its DataSource is
+    ''' cleared.
     ''' </summary>
     Sub pp_Filldetails_date()
         Dim dt As New DataTable
@@ -124,6 +124,7 @@ Public Class AppointmentMaster
             PP_DGVAutoResize_Global(dgv)
             dgv.Visible = True
         Else
+            dgv.DataSource = Nothing
             dgv.Visible = False
         End If
         ' Totals come from whatever rows the grid holds.
@@ -166,6 +167,7 @@ Public Class AppointmentMaster
 
     Private Sub dgv_CellClick(sender As Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgv.CellClick
         Dim str As String
+        If e.RowIndex < 0 Then Exit Sub
         ' Clicking a Select tick box does nothing here; Button1_Click reads the ticks.
         If e.ColumnIndex = 2 Then
         ElseIf e.ColumnIndex = 1 Then
@@ -375,6 +377,7 @@ Public Class AppointmentMaster
             dae.DeleteCommand.CommandText = query
             dae.DeleteCommand.ExecuteNonQuery()
             MsgBox("Data Deleted Successfully", MsgBoxStyle.OkOnly)
+            pp_Filldetails_date()
         Catch ex As Exception
             MsgBox("Data Not Deleted !", MsgBoxStyle.OkOnly)
         End Try
