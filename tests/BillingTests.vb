@@ -240,8 +240,10 @@ Public Class BillingTests
         Assert.Equal({"Day-Care", "Cataract " & tag, "PCIOL 21D"}, {d("atype"), d("diagnosis_re"), d("iol_re")})
         Assert.Equal(Today, CDate(d("adate")).Date)
 
-        ' The discharge by id (PP_Filldetails) loads with its dates and saves back over itself.
-        Db.Query("update tbldischarge set adate='2024-01-03', sdate='2024-01-04' where id=" & CInt(d("id")))
+        ' The discharge by id (PP_Filldetails) loads with its dates and its patient, though another patient of the
+        ' same name has an appointment, and saves back over itself.
+        Dim namesake = AppointedPatient(tag)
+        Db.Query("update tbldischarge set adate='2024-01-03', sdate='2024-01-04', patientid=" & namesake & " where id=" & CInt(d("id")))
         Ui.Run(Sub()
                    Dim f = Forms.DischargeEntry
                    f.PP_Filldetails(CStr(d("id")))
@@ -251,8 +253,9 @@ Public Class BillingTests
                    f.btnsave.PerformClick()
                    Assert.Equal({"Data Updated Successfully", "Do you want print receipt ?"}, Ui.Messages)
                End Sub)
-        d = Db.Query("select * from tbldischarge where patientid=" & patient).Rows(0)
+        d = Db.Query("select * from tbldischarge where id=" & CInt(d("id"))).Rows(0)
         Assert.Equal({"Redo " & tag, "2024-01-03", "2024-01-04"}, {CStr(d("procedure_re")), CDate(d("adate")).ToString("yyyy-MM-dd"), CDate(d("sdate")).ToString("yyyy-MM-dd")})
+        Assert.Equal(namesake, CInt(d("patientid")))
     End Sub
 
     <Fact>

@@ -264,11 +264,12 @@ Public Class DischargeEntry
             cmbatype.Text = dt.Rows(0)("atype").ToString
             txtsdate.Value = dt.Rows(0)("sdate")
             txtddate.Value = Date.ParseExact(dt.Rows(0)("ddate"), "M/d/yyyy", Globalization.CultureInfo.InvariantCulture) 'text, as the save writes it
-            txtpid.Text = dt.Rows(0)("pid").ToString
-            ' Setting txtname fires the name lookup. On a match, that lookup replaces
-            ' txtpatientid, set above. pid, age and gender are assigned after this line, so they
-            ' come from this record.
+            ' Setting txtname fires the name lookup. On a match, that lookup replaces the patient
+            ' fields, so patient id, pid, age and gender are assigned after this line and come
+            ' from this record.
             txtname.Text = dt.Rows(0)("name").ToString
+            txtpatientid.Text = dt.Rows(0)("patientid").ToString
+            txtpid.Text = dt.Rows(0)("pid").ToString
             txtage.Text = dt.Rows(0)("age").ToString
             txtgender.Text = dt.Rows(0)("gender").ToString
             txtdiagnosis_re.Text = dt.Rows(0)("diagnosis_re").ToString
