@@ -14,6 +14,7 @@ Public Class login
         Try
             PP_FillCombo(txtuser, "select userid, id from tbluser", "userid", "id")
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Information")
 
         End Try
 
@@ -249,7 +250,7 @@ Public Class login
     End Sub
 
     Private Sub LinkLabel3_LinkClicked_1(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles LinkLabel3.LinkClicked
-        Dim shortcuts_ As Process() = Process.GetProcessesByName("utility_installer")
+        Dim shortcuts_ As Process() = Process.GetProcessesByName("utility")
         If (shortcuts_.Count > 0) Then
             MsgBox("Already Running")
             Exit Sub
@@ -263,7 +264,11 @@ Public Class login
             .Verb = "runas"
         End With
 
-        appProcess = Process.Start(procinfo)
+        Try
+            appProcess = Process.Start(procinfo)
+        Catch ex As System.ComponentModel.Win32Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Information")
+        End Try
     End Sub
 
     Private Sub Panel1_Paint(sender As Object, e As PaintEventArgs) Handles Panel1.Paint
