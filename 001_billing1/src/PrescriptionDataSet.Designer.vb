@@ -246,7 +246,7 @@ Partial Public Class pres
             Me.columnid.AutoIncrementStep = -1
             Me.columnid.AllowDBNull = false
             Me.columnid.ReadOnly = true
-            Me.columnpid.Unique = true
+            Me.columnpid.Unique = false
             Me.columnname.MaxLength = 50
             Me.columnmobile.MaxLength = 20
             Me.columngender.MaxLength = 10
