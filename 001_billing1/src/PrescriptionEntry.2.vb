@@ -10,7 +10,7 @@ Partial Public Class PrescriptionEntry
         ' Both tables have an id column, so the appointment's id is aliased as aid to keep it
         ' apart from the patient's id in the result. The filter is on the patient id, so a patient
         ' with several appointments returns several rows.
-        Dim str As String = "select a.id as[aid],* from tblappointment a, tblpatient b where a.patient_id=b.id and b.id=@id"
+        Dim str As String = "select a.id as[aid],* from tblappointment a, tblpatient b where a.patient_id=b.id and b.id=@id order by a.id desc"
 
         da.SelectCommand = New SqlCommand(str, con)
         PP_AddParam(da.SelectCommand, "@id", id)
@@ -95,11 +95,14 @@ Partial Public Class PrescriptionEntry
     End Sub
 
     Private Sub btnsave_Click(sender As System.Object, e As System.EventArgs) Handles btnsave.Click
-        Call PP_SaveHeader_And_Details()
+        Try
+            Call PP_SaveHeader_And_Details()
+        Catch ex As Exception
+        End Try
     End Sub
     ''' <summary>
-    ''' Errors are rolled back and shown in a message box, not rethrown, so a caller's Try around
-    ''' this call never catches a failed save.
+    ''' Errors are rolled back, shown in a message box and rethrown, so a caller's Try around
+    ''' this call catches a failed save.
     ''' </summary>
     Private Sub PP_SaveHeader_And_Details()
         ' Checked before the transaction starts, so this exit leaves no transaction open.
@@ -112,6 +115,7 @@ Partial Public Class PrescriptionEntry
 
         Dim str As String
         Dim hdrid As String
+        Dim isFirstSave As Boolean = (txtheaderid.Text = "")
         Try
             ' An empty header id means a first save, which inserts. Later saves of the same form
             ' update that row instead of adding a new one.
@@ -222,7 +226,9 @@ Partial Public Class PrescriptionEntry
             MsgBox("Success ! " & Environment.NewLine & "Changes has been saved sucessfully.", MsgBoxStyle.Information)
         Catch ex As Exception
             tran.Rollback()
+            If isFirstSave Then Me.txtheaderid.Text = ""
             MsgBox("Data Not Saved..," & New [String](Err.Description.ToCharArray()) & "", MsgBoxStyle.Critical)
+            Throw
         End Try
     End Sub
     Private Sub PP_delete(ByVal tran As SqlTransaction)
@@ -397,7 +403,8 @@ Partial Public Class PrescriptionEntry
 
         'Remove blank row
         Dim IsEmptyRow As Boolean = True
-        For Each row As DataGridViewRow In dgv.Rows
+        For rowIndex As Integer = dgv.Rows.Count - 1 To 0 Step -1
+            Dim row As DataGridViewRow = dgv.Rows(rowIndex)
             ' Initialize variable to True.
             IsEmptyRow = True
             ' Loop through the row's cells and check if they're empty.
@@ -458,7 +465,12 @@ Partial Public Class PrescriptionEntry
     End Sub
     Private Sub PrescriptionEntry_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
         ' Ctrl+S saves.
-        If e.Control = True And e.KeyCode = 83 Then Call PP_SaveHeader_And_Details()
+        If e.Control = True And e.KeyCode = 83 Then
+            Try
+                Call PP_SaveHeader_And_Details()
+            Catch ex As Exception
+            End Try
+        End If
 
         ' Ctrl+N clears the form.
         If e.Control = True And e.KeyCode = 78 Then Call PP_ClearAll()
