@@ -292,6 +292,7 @@ Partial Public Class PrescriptionEntry
             Dim intRowCount As Integer = .Rows.Count
 
             ' store the selected row index
+            If .SelectedCells.Count = 0 Then Exit Sub
             Dim intSelectedRowIndex As Integer = .SelectedCells(0).OwningRow.Index
 
             ' if the user selects the last row, we will not be able to move down
