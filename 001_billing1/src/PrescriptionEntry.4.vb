@@ -19,9 +19,8 @@ Partial Public Class PrescriptionEntry
         ' "--Select--" counts as an empty box, so it lists patients unfiltered.
         If txtname.Text <> "" And txtname.Text <> "--Select--" Then
             ' The three columns are joined before matching, so a search can match across their
-            ' boundary. In SQL Server a NULL in any of them makes the whole value NULL, so that
-            ' row never matches.
-            where = "where mobile + name + pid  LIKE @search"
+            ' boundary. A NULL in any of them is treated as empty text so that row can still match.
+            where = "where ISNULL(mobile, '') + ISNULL(name, '') + ISNULL(pid, '')  LIKE @search"
             cmdstr = "Select top 20 id,pid,name,age,mobile from tblpatient  " & where & "  order by ID"
             daH.SelectCommand = New SqlCommand(cmdstr, GlobalValues.con)
             ' Typing "98" becomes "%98%" and matches any row whose joined text contains 98.
@@ -33,10 +32,10 @@ Partial Public Class PrescriptionEntry
                     ' The item text holds id and the sub-items follow in pid, name, age, mobile
                     ' order; the selection handlers read indexes 1 and 2, so keep this order.
                     lstitems.Items.Add(dt.Rows(i).Item("id"), 0)
-                    lstitems.Items(lstitems.Items.Count - 1).SubItems.Add(UCase(dt.Rows(i).Item("pid")))
-                    lstitems.Items(lstitems.Items.Count - 1).SubItems.Add(UCase(dt.Rows(i).Item("name")))
-                    lstitems.Items(lstitems.Items.Count - 1).SubItems.Add(UCase(dt.Rows(i).Item("age")))
-                    lstitems.Items(lstitems.Items.Count - 1).SubItems.Add(UCase(dt.Rows(i).Item("mobile")))
+                    lstitems.Items(lstitems.Items.Count - 1).SubItems.Add(UCase(dt.Rows(i).Item("pid").ToString()))
+                    lstitems.Items(lstitems.Items.Count - 1).SubItems.Add(UCase(dt.Rows(i).Item("name").ToString()))
+                    lstitems.Items(lstitems.Items.Count - 1).SubItems.Add(UCase(dt.Rows(i).Item("age").ToString()))
+                    lstitems.Items(lstitems.Items.Count - 1).SubItems.Add(UCase(dt.Rows(i).Item("mobile").ToString()))
                 Next
                 lstitems = Nothing
                 lstpatient.Visible = True
@@ -51,10 +50,10 @@ Partial Public Class PrescriptionEntry
                 lstitems = lstpatient
                 For i = 0 To dt.Rows.Count - 1
                     lstitems.Items.Add(dt.Rows(i).Item("id"), 0)
-                    lstitems.Items(lstitems.Items.Count - 1).SubItems.Add(UCase(dt.Rows(i).Item("pid")))
-                    lstitems.Items(lstitems.Items.Count - 1).SubItems.Add(UCase(dt.Rows(i).Item("name")))
-                    lstitems.Items(lstitems.Items.Count - 1).SubItems.Add(UCase(dt.Rows(i).Item("age")))
-                    lstitems.Items(lstitems.Items.Count - 1).SubItems.Add(UCase(dt.Rows(i).Item("mobile")))
+                    lstitems.Items(lstitems.Items.Count - 1).SubItems.Add(UCase(dt.Rows(i).Item("pid").ToString()))
+                    lstitems.Items(lstitems.Items.Count - 1).SubItems.Add(UCase(dt.Rows(i).Item("name").ToString()))
+                    lstitems.Items(lstitems.Items.Count - 1).SubItems.Add(UCase(dt.Rows(i).Item("age").ToString()))
+                    lstitems.Items(lstitems.Items.Count - 1).SubItems.Add(UCase(dt.Rows(i).Item("mobile").ToString()))
                 Next
                 lstitems = Nothing
                 lstpatient.Visible = True
