@@ -127,6 +127,13 @@ Public Class IpdTests
         Run(Sub()
                 Dim f = NewAdmission(m)
                 Assert.Equal("IPD " & m.Tag, f.txtname.Text)
+                ' A new search without a pick leaves no patient to save the admission for.
+                f.TextBox2.Text = "9"
+                f.btnsave.PerformClick()
+                Assert.Equal({"Chould Not Save ,Pls Check The Colored Values."}, Ui.Messages)
+                Ui.Messages.Clear()
+                f.TextBox2.Text = m.Mobile
+                PickByEnter(f.lstproduct, CStr(m.Patient))
                 f.txtarea.Text = "Area " & m.Tag
                 f.btnsave.PerformClick()
                 Assert.Empty(Ui.Messages)

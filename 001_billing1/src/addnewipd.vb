@@ -109,9 +109,9 @@ Public Class addnewipd
         Dim entrytime As String = currenttime.ToString("yyyy-MM-dd HH:mm:ss")
         Dim wef As Date = CDate(txtadate.Text)
         Dim u As String = wef.ToString("yyyy-MM-dd HH:mm:ss")
-        Dim letterd As Date = CDate(txtletterdate.Text)
-        Dim k As String = letterd.ToString("yyyy-MM-dd HH:mm:ss")
         Try
+            Dim letterd As Date = CDate(txtletterdate.Text)
+            Dim k As String = letterd.ToString("yyyy-MM-dd HH:mm:ss")
             Dim scopeid As String = ""
 
             Dim scopeidstring As Object
@@ -573,8 +573,8 @@ Public Class addnewipd
             End If
 
             ' Every keystroke clears mobile, age and address and recomputes txtpid. txtpatientid
-            ' is not cleared, so a previously picked patient stays the one saved until another is
-            ' picked.
+            ' is cleared too, so a patient must be picked again before saving.
+            txtpatientid.Clear()
             txtmobile.ReadOnly = False
             txtage.ReadOnly = False
             txtaddress.ReadOnly = False
@@ -640,8 +640,11 @@ Public Class addnewipd
     End Sub
 
     Private Sub cmbward_Leave(sender As Object, e As EventArgs) Handles cmbward.Leave
-        ' The bed list reloads with the chosen ward's beds. If no ward item is selected,
-        ' SelectedValue is Nothing and ToString throws.
+        ' The bed list reloads with the chosen ward's beds. If no ward item is selected, the bed
+        ' list is left as it is.
+        If cmbward.SelectedValue Is Nothing Then
+            Exit Sub
+        End If
         GlobalValues.PP_FillCombo(cmbbed, "SELECT bedid,wid,bname FROM tblbed where wid='" & cmbward.SelectedValue.ToString & "'", "bname", "bedid")
     End Sub
 
