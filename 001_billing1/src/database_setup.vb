@@ -9,7 +9,7 @@ Public Class database_setup
         For Each printer As String In System.Drawing.Printing.PrinterSettings.InstalledPrinters
             cmbprinter.Items.Add(printer)
         Next
-        cmbprinter.SelectedIndex = 0
+        If cmbprinter.Items.Count > 0 Then cmbprinter.SelectedIndex = 0
         'Read Values
         txtserver.Text = My.Settings.server
         txtdatabase.Text = My.Settings.database
