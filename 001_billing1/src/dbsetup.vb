@@ -30,11 +30,13 @@ Public Class dbsetup
             ' Every exception from the CREATE lands here, whatever its cause. The server's
             ' description is appended to the message.
             MsgBox("Already installed database," & New String(Err.Description) & "", MsgBoxStyle.Critical)
+        Finally
+            conn.Close()
         End Try
 
         'create table in my database'
         Try
-            Dim connection2 As SqlConnection = New SqlConnection("Data Source='" & txtserver.Text & "';Initial Catalog='" & txtdatabase.Text & "';Integrated Security=True;Pooling=False")
+            Using connection2 As SqlConnection = New SqlConnection("Data Source='" & txtserver.Text & "';Initial Catalog='" & txtdatabase.Text & "';Integrated Security=True;Pooling=False")
             ' The script comes from the hidden, read-only query box loaded from the form
             ' resources. It runs as one batch through one ExecuteNonQuery, so it cannot contain GO
             ' separators.
@@ -43,6 +45,7 @@ Public Class dbsetup
             cmd2.Connection.Open()
             cmd2.ExecuteNonQuery()
             cmd2.Connection.Close()
+            End Using
 
 
         Catch
@@ -61,7 +64,7 @@ Public Class dbsetup
         ' own command.
         Try
             'create stored procedures'
-            Dim scon As SqlConnection = New SqlConnection("Data Source='" & txtserver.Text & "';Initial Catalog='" & txtdatabase.Text & "';Integrated Security=True;Pooling=False")
+            Using scon As SqlConnection = New SqlConnection("Data Source='" & txtserver.Text & "';Initial Catalog='" & txtdatabase.Text & "';Integrated Security=True;Pooling=False")
             ' This returns five result sets in order: receipts, the admission header, the billing
             ' lines one per row ordered by intime, the refund total (0 when there are no refunds),
             ' and the discharge rows. The header query uses inner joins only, so an admission
@@ -103,6 +106,7 @@ Public Class dbsetup
             scon4.ExecuteNonQuery()
             scon5.ExecuteNonQuery()
             scon3.Connection.Close()
+            End Using
 
         Catch
             MsgBox("Error :" & New String(Err.Description) & "", MsgBoxStyle.Critical)
