@@ -92,10 +92,9 @@ Public Class dischargesummary_new
         da.SelectCommand = New SqlClient.SqlCommand(sql, con)
         da.SelectCommand.Parameters.AddWithValue("@headerid", Convert.ToString(DataGridView1.Rows(0).Cells(0).Value))
         da.Fill(dt)
-        ' The grid is cleared and refilled only when rows come back. An empty result leaves the
-        ' rows already shown.
+        ' The grid is cleared first and refilled only when rows come back.
+        dgvds.RowCount = 0
         If dt.Rows.Count <> 0 Then
-            dgvds.RowCount = 0
             For Each r As DataRow In dt.Rows
                 With dgvds
                     .Rows.Add()
@@ -120,8 +119,8 @@ Public Class dischargesummary_new
         da.SelectCommand.Parameters.AddWithValue("@headerid", Convert.ToString(DataGridView1.Rows(0).Cells(0).Value))
         da.Fill(dt)
         Dim eve, aft, mor As Integer
+        dgv.RowCount = 0
         If dt.Rows.Count <> 0 Then
-            dgv.RowCount = 0
             For Each r As DataRow In dt.Rows
                 With dgv
                     .Rows.Add()
@@ -172,6 +171,7 @@ Public Class dischargesummary_new
         Dim sqlD As String
         sqlD = "SELECT dstemplete FROM tblds_head where id = @id"
         daH.SelectCommand = New SqlClient.SqlCommand(sqlD, con)
+        If cmbhead.SelectedValue Is Nothing Then Exit Sub
         daH.SelectCommand.Parameters.AddWithValue("@id", cmbhead.SelectedValue.ToString())
         daH.Fill(dtd)
         If dtd.Rows.Count <> 0 Then
@@ -343,6 +343,7 @@ Public Class dischargesummary_new
         Catch ex As Exception
             tran.Rollback()
             MsgBox("Data Not Saved..," & Err.Description.ToCharArray() & "UnSaved", MsgBoxStyle.Critical)
+            Throw
         End Try
 
 
@@ -478,6 +479,7 @@ Public Class dischargesummary_new
         repo.SetParameterValue("address", MDIParent1.Address.Text)
         ' The logo is read from logo.jpg in the application's folder.
         repo.SetParameterValue("logopath", appPath & "\logo.jpg")
+        PP_ReleaseReport(repo)
         Print.crv.ReportSource = repo
         Print.crv.Show()
 
@@ -738,7 +740,19 @@ Public Class dischargesummary_new
     End Sub
 
     Private Sub TabPage1_Click(sender As Object, e As EventArgs) Handles TabPage1.Click
-        MsgBox("")
+    End Sub
+
+    Dim shownReport As ReportDocument
+    ''' <summary>
+    ''' Closes the summary this form last gave Print before the next one takes its place. Print's
+    ''' own reports are not touched, because Print reuses them until it closes.
+    ''' </summary>
+    Private Sub PP_ReleaseReport(ByVal repo As ReportDocument)
+        If shownReport IsNot Nothing Then
+            shownReport.Close()
+            shownReport.Dispose()
+        End If
+        shownReport = repo
     End Sub
 
     Private Sub dgvds_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles dgvds.CellClick
@@ -831,6 +845,7 @@ Public Class dischargesummary_new
         repo.SetParameterValue("lab", MDIParent1.Hospital.Text)
         repo.SetParameterValue("address", MDIParent1.Address.Text)
         repo.SetParameterValue("logopath", appPath & "\logo.jpg")
+        PP_ReleaseReport(repo)
         Print.crv.ReportSource = repo
         Print.crv.Show()
 
