@@ -170,7 +170,7 @@ Public Class dischargeticket
     ''' <summary>
     ''' This saves the discharge record, the tblIPD_Header change and the medicine rows in one
     ''' transaction on con, so con must already be open. Exceptions are caught and reported here and
-    ''' are not rethrown to the caller.
+    ''' are then rethrown to the caller.
     ''' </summary>
     Private Sub PP_SaveHeader_And_Details()
         Dim tran As System.Data.SqlClient.SqlTransaction = con.BeginTransaction()
@@ -193,6 +193,7 @@ Public Class dischargeticket
         Dim rmedicine As String
         Dim rheaderid As String
         Dim rri As String
+        Dim oldheaderid As String = txtheaderid.Text
         Try
             ' An empty txtheaderid means no tblipddischarge row exists yet for this stay, so a new
             ' row is inserted. Otherwise the row with that disid is updated.
@@ -353,7 +354,9 @@ Public Class dischargeticket
             MsgBox("Success ! " & Environment.NewLine & "Changes has been saved sucessfully.", MsgBoxStyle.Information)
         Catch ex As Exception
             tran.Rollback()
+            txtheaderid.Text = oldheaderid
             MsgBox("Data Not Saved..," & New String(Err.Description.ToCharArray()) & "", MsgBoxStyle.Critical)
+            Throw
         End Try
     End Sub
     ''' <summary>
@@ -868,6 +871,6 @@ Public Class dischargeticket
     End Sub
 
     Private Sub txtmid_TextChanged_1(sender As Object, e As EventArgs) Handles txtmid.TextChanged
-
+        txtmid_TextChanged(sender, e)
     End Sub
 End Class
