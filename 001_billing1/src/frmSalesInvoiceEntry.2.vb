@@ -140,7 +140,7 @@ Partial Public Class frmSalesInvoiceEntry
         ' This is an inner join, so it returns one row per item line with the header fields
         ' repeated. If the invoice has no lines, or no matching patient, doctor or user, no rows
         ' come back and the form is left as it was.
-        squery = "select a.invno,a.clientid,a.edate,a.disper,a.othercharges,d.userid,d.id,a.f1,a.f3,a.paidamount,a.paymenttype,a.remarks,a.subtotal,a.discount,a.total,a.balance,a.status,a.due,a.f2,b.id,b.headerid,b.productid,b.productname,b.description,b.qty, b.unit, b.price,b.amount,c.id,c.pid,c.name,c.adress,c.mobile,c.age,c.gender,a.updatedate,e.hdname from tblopdinvoiceheader a,tblopdinvoicedetails b, tblpatient c, tbluser d,tblhospital_doctors e where a.clientid=c.id and a.id=b.headerid and a.f1=e.hdid and a.userid=d.id and a.id=@id"
+        squery = "select a.invno,a.clientid,a.edate,a.disper,a.othercharges,d.userid,d.id,a.f1,a.f3,a.paidamount,a.paymenttype,a.remarks,a.subtotal,a.discount,a.total,a.balance,a.status,a.due,a.f2,b.id as did,b.headerid,b.productid,b.productname,b.description,b.qty, b.unit, b.price,b.amount,c.id,c.pid,c.name,c.adress,c.mobile,c.age,c.gender,a.updatedate,e.hdname from tblopdinvoiceheader a,tblopdinvoicedetails b, tblpatient c, tbluser d,tblhospital_doctors e where a.clientid=c.id and a.id=b.headerid and a.f1=e.hdid and a.userid=d.id and a.id=@id"
         da.SelectCommand = New SqlClient.SqlCommand(squery, con)
         da.SelectCommand.Parameters.AddWithValue("@id", If(id, ""))
         da.Fill(dat)
@@ -185,7 +185,7 @@ Partial Public Class frmSalesInvoiceEntry
                     .Rows(.RowCount - 1).Cells("quantity").Value = dtrow.Item("qty")
                     .Rows(.RowCount - 1).Cells("price").Value = dtrow.Item("price")
                     .Rows(.RowCount - 1).Cells("amount").Value = dtrow.Item("amount")
-                    .Rows(.RowCount - 1).Cells("did").Value = dtrow.Item("id")
+                    .Rows(.RowCount - 1).Cells("did").Value = dtrow.Item("did")
                 End With
             Next
             btnsave.Text = "Update"
