@@ -236,8 +236,11 @@ Partial Public Class frmSalesInvoiceEntry
     End Sub
     Private Sub lstdoctor_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles lstdoctor.KeyDown
         If e.KeyCode = Keys.Enter Then
+            If lstdoctor.SelectedItems.Count = 0 Then
+                Exit Sub
+            End If
             txtdocid.Text = lstdoctor.SelectedItems(0).SubItems(0).Text
-            txtdoctor.Text = lstdoctor.FocusedItem.SubItems(1).Text
+            txtdoctor.Text = lstdoctor.SelectedItems(0).SubItems(1).Text
             txtdoctor.Focus()
         End If
     End Sub
