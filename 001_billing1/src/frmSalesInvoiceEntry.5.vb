@@ -319,7 +319,8 @@ Partial Public Class frmSalesInvoiceEntry
             PP_log("TEST_REC_DELETE_" & id & "")
             MsgBox("Data Deleted Successfully")
             ' Refilling the grid recomputes the paid total shown on screen from the receipts that
-            ' remain.
+            ' remain, or 0 when none remains.
+            txtpaidamount_main.Text = 0
             Call Fill_dgvbilling()
         Catch ex As Exception
             MsgBox("Data Not Deleted !")
