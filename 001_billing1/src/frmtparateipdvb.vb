@@ -144,6 +144,7 @@ Public Class frmtparateipdvb
                     ' The log reads the clicked row, so it must come before Fill_dgvbilling
                     ' empties the grid.
                     PP_log("tbltparate_ipd_DELETE_" & dgv1.Rows(e.RowIndex).Cells(2).Value & "")
+                    If txtheaderid.Text = CStr(dgv1.Rows(e.RowIndex).Cells(2).Value) Then txtheaderid.Clear()
                     MsgBox("Data Deleted Successfully")
                     Fill_dgvbilling()
                 Catch ex As Exception
