@@ -97,6 +97,9 @@ Public Class frmtparatetest
         Dim str As String
         str = "select a.ttparid,b.tpaname,c.name,a.trate,a.tcode from tbltparate_test a,tbltpacompany b,tblparticular c where a.tpaid=b.tpaid and a.testid=c.id and b.tpaid=@tpaid order by c.name asc"
         da.SelectCommand = New SqlCommand(str, GlobalValues.con)
+        If cmbtpa.SelectedValue Is Nothing Then
+            Exit Sub
+        End If
         ' Only rows for the payer chosen in cmbtpa are listed. There is no Try here.
         da.SelectCommand.Parameters.AddWithValue("@tpaid", cmbtpa.SelectedValue.ToString())
         da.Fill(dt)
