@@ -303,6 +303,8 @@ Public Class BillingTests
                    f.txtamt.Text = "800"
                    f.btnsave.PerformClick()
                    Assert.Equal({"Data Updated Successfully", "Do you want print receipt ?"}, Ui.Messages)
+                   f.btnnew.PerformClick()
+                   Assert.True(f.txtpaymentfor.Enabled)
                    f.Close()
                End Sub)
         Assert.Equal(800, CInt(Scalar("select cr from tblcbheader where cbid=" & cbid)))

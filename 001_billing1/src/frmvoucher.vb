@@ -131,6 +131,7 @@ Public Class frmvoucher
         Catch ex As Exception
             tr.Rollback()
             MsgBox("Data Not Saved..," + Err.Description + "", MsgBoxStyle.Critical)
+            Exit Sub
         End Try
         '============================================
         Try
@@ -193,6 +194,7 @@ Public Class frmvoucher
             MsgBox("Data Updated Successfully", MsgBoxStyle.Information)
         Catch ex As Exception
             MsgBox("Data Not Saved..," + Err.Description + "", MsgBoxStyle.Critical)
+            Exit Sub
         End Try
         '============================================
         Try
@@ -253,6 +255,7 @@ Public Class frmvoucher
         ' "0" is a placeholder. PP_InvNo replaces it when a new voucher is saved.
         txtchallan.Text = "0"
         txtpaymentfor.Text = ""
+        txtpaymentfor.Enabled = True
         txtamt.Text = "0"
         cmbpayment.SelectedIndex = 0
         ' Mobile and address stay read-only until txtname_Leave finds no matching account.
