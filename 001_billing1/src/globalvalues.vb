@@ -151,7 +151,7 @@ Module GlobalValues
         sDa.SelectCommand = New SqlCommand("Select max (" & Sfield & ") " & " from " & sTable & "", con)
         sDa.Fill(sDs)
         If sDs.Tables(0).Rows.Count > 0 Then
-            sReturnValue = Val(sDs.Tables(0).Rows(0).Item(0)) + 1
+            sReturnValue = Val(sDs.Tables(0).Rows(0).Item(0).ToString) + 1
         End If
         Return sReturnValue
     End Function
@@ -319,28 +319,31 @@ Module GlobalValues
         Dim sds As New DataSet
         Dim v As String
         v = ""
-        sda.SelectCommand = New SqlCommand("Select Nos from Paramtable where doc=@doc and countercode=@countercode ", con)
-        sda.SelectCommand.Parameters.AddWithValue("@doc", If(doc, ""))
-        sda.SelectCommand.Parameters.AddWithValue("@countercode", If(COUNTERCODE, ""))
-        sda.Fill(sds)
-        If sds.Tables(0).Rows.Count <> 0 Then
-            v = sds.Tables(0).Rows(0).Item(0).ToString()
-            v = Format(Int(v) + 1, "0000")
-            sqlcom = "update Paramtable set nos=@nos where doc=@doc and countercode=@countercode"
-            sda.InsertCommand = New SqlCommand(sqlcom, con)
-            sda.InsertCommand.Parameters.AddWithValue("@nos", v)
-            sda.InsertCommand.Parameters.AddWithValue("@doc", If(doc, ""))
-            sda.InsertCommand.Parameters.AddWithValue("@countercode", If(COUNTERCODE, ""))
-            sda.InsertCommand.ExecuteNonQuery()
-            sreturnvalue = COUNTERCODE & doc & v
-        Else
-            sqlcom = "insert into Paramtable (CounterCode,doc,nos) values (@countercode,@doc,'0001')"
-            sda.InsertCommand = New SqlCommand(sqlcom, con)
-            sda.InsertCommand.Parameters.AddWithValue("@countercode", If(COUNTERCODE, ""))
-            sda.InsertCommand.Parameters.AddWithValue("@doc", If(doc, ""))
-            sda.InsertCommand.ExecuteNonQuery()
-            sreturnvalue = COUNTERCODE & doc & "0001"
-        End If
+        Using tran As SqlTransaction = con.BeginTransaction()
+            sda.SelectCommand = New SqlCommand("Select Nos from Paramtable with (updlock, holdlock) where doc=@doc and countercode=@countercode ", con, tran)
+            sda.SelectCommand.Parameters.AddWithValue("@doc", If(doc, ""))
+            sda.SelectCommand.Parameters.AddWithValue("@countercode", If(COUNTERCODE, ""))
+            sda.Fill(sds)
+            If sds.Tables(0).Rows.Count <> 0 Then
+                v = sds.Tables(0).Rows(0).Item(0).ToString()
+                v = Format(Int(v) + 1, "0000")
+                sqlcom = "update Paramtable set nos=@nos where doc=@doc and countercode=@countercode"
+                sda.InsertCommand = New SqlCommand(sqlcom, con, tran)
+                sda.InsertCommand.Parameters.AddWithValue("@nos", v)
+                sda.InsertCommand.Parameters.AddWithValue("@doc", If(doc, ""))
+                sda.InsertCommand.Parameters.AddWithValue("@countercode", If(COUNTERCODE, ""))
+                sda.InsertCommand.ExecuteNonQuery()
+                sreturnvalue = COUNTERCODE & doc & v
+            Else
+                sqlcom = "insert into Paramtable (CounterCode,doc,nos) values (@countercode,@doc,'0001')"
+                sda.InsertCommand = New SqlCommand(sqlcom, con, tran)
+                sda.InsertCommand.Parameters.AddWithValue("@countercode", If(COUNTERCODE, ""))
+                sda.InsertCommand.Parameters.AddWithValue("@doc", If(doc, ""))
+                sda.InsertCommand.ExecuteNonQuery()
+                sreturnvalue = COUNTERCODE & doc & "0001"
+            End If
+            tran.Commit()
+        End Using
         Return sreturnvalue
     End Function
 #End Region
@@ -430,6 +433,9 @@ Module GlobalValues
         da.Fill(ds)
         n = CInt(Val(ds.Tables(0).Rows(0).Item(0).ToString))
         n = n + 1
+        Do While Not PP_Validate_Unique(tbl, col, s & n)
+            n = n + 1
+        Loop
         str = s & n
         Return str
     End Function
@@ -565,7 +571,7 @@ Module GlobalValues
         Try
             intReturnValue = sqlcmd.ExecuteNonQuery
         Catch Exception As Exception
-            intReturnValue = (Exception.ToString)
+            Throw
         End Try
         Return intReturnValue
     End Function
