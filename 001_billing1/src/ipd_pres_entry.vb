@@ -262,9 +262,6 @@ Public Class ipd_pres_entry
                 da.InsertCommand.Parameters.AddWithValue("@ipdid", txtid.Text)
                 Dim i As Object = da.InsertCommand.ExecuteScalar
                 headerid = i.ToString
-                ' With txtheaderid filled, later saves on this form take the update branch and
-                ' replace the lines.
-                txtheaderid.Text = headerid
             Else
                 Dim curtime As Date = DateTime.Now
                 ' The update stamps the current time rather than txtdate, and its parts are
@@ -322,6 +319,9 @@ Public Class ipd_pres_entry
             Next
 
             tran.Commit()
+            ' With txtheaderid filled, later saves on this form take the update branch and
+            ' replace the lines.
+            txtheaderid.Text = headerid
             MsgBox("Success ! " + vbNewLine + "Changes has been saved sucessfully.", MsgBoxStyle.Information)
 
         Catch ex As Exception
