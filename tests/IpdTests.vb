@@ -387,6 +387,7 @@ Public Class IpdTests
                 f.btnsaverec.PerformClick()
                 Assert.Empty(Ui.Messages)
                 Assert.Equal(950, Val(f.dgvreceipt.Rows(0).Cells("rhamt").Value))
+                Assert.Equal("Advance " & m.Tag, CStr(Scalar("select paymentdesc from tblreceipt_header where rh_id=" & rh)))
                 Forms.Print.Close()
                 ClickCell(f.dgvreceipt, 2, 0)
                 Assert.True(Forms.Print.Visible)

@@ -49,6 +49,7 @@ Public Class ipd_receipt
         dgvreceipt.RowCount = 0
 
         Dim total As Decimal
+        Label5.Text = total
 
         Dim datatable As New DataTable
         Dim datatable_payment As New DataTable
@@ -79,7 +80,7 @@ Public Class ipd_receipt
             Next
             GlobalValues.PP_DGVAutoResize_Global(dgvreceipt)
 
-            ' If there are no receipts, this loop does not run and Label5 keeps its earlier text.
+            ' If there are no receipts, this loop does not run and Label5 keeps the zero set above.
             For Each dr As DataGridViewRow In dgvreceipt.Rows
                 total = total + Val(dr.Cells("rhamt").Value)
                 Label5.Text = total
@@ -142,6 +143,7 @@ Public Class ipd_receipt
         ' The header and all payment mode rows commit together. Any failure rolls back both.
         Dim trans As SqlTransaction = GlobalValues.con.BeginTransaction
         Dim rh_id As String
+        Dim committed As Boolean = False
         Try
             If txtrhid.Text = "" Then
                 Dim sql As String
@@ -159,7 +161,6 @@ Public Class ipd_receipt
                 daH.InsertCommand.Parameters.AddWithValue("@paymentdesc", txtpaymentdesc.Text)
                 Dim ins As Object = daH.InsertCommand.ExecuteScalar()
                 rh_id = ins.ToString
-                txtrhid.Text = rh_id
             Else
                 'update
                 Dim sql As String = "update tblreceipt_header set entrydate=@entrydate,paymentdesc=@paymentdesc where rh_id=@rhid"
@@ -201,6 +202,8 @@ Public Class ipd_receipt
             Next
 
             trans.Commit()
+            committed = True
+            txtrhid.Text = rh_id
             ' Logging and printing must run before txtRec_SN and txtrhid are cleared below,
             ' because both read those boxes.
             GlobalValues.PP_log("IPD_REC_" & txtRec_SN.Text & "")
@@ -215,8 +218,12 @@ Public Class ipd_receipt
             Fill_payment()
 
         Catch ex As Exception
-            trans.Rollback()
-            MsgBox("Data Not Saved..," + Err.Description + "", MsgBoxStyle.Critical)
+            If committed Then
+                MsgBox(ex.Message, MsgBoxStyle.Critical)
+            Else
+                trans.Rollback()
+                MsgBox("Data Not Saved..," + Err.Description + "", MsgBoxStyle.Critical)
+            End If
         End Try
 
         ' This runs after a failed save too, so the list is always refreshed.
@@ -262,13 +269,14 @@ Public Class ipd_receipt
         Print.Show()
     End Sub
     Private Sub dgvreceipt_CellClick(sender As Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvreceipt.CellClick
+        If e.RowIndex < 0 Then Exit Sub
         If e.ColumnIndex = 0 Then
             ' Cells(4) is rhuser, the USER_ID saved from MDIParent1.Label1. Editing is allowed for
             ' the receipt's own user or an admin.
             If dgvreceipt.Rows(e.RowIndex).Cells(4).Value = MDIParent1.Label1.Text Or MDIParent1.Label4.Text.Contains("admin") Then
                 Dim datatable As New DataTable
                 Dim da As New SqlDataAdapter
-                Dim sql As String = "select a.Rec_SN,a.entrydate,b.* from tblreceipt_header a,tblreceipt_PaymentMode b where a.rh_id=b.rh_id and a.rh_id=@rhid"
+                Dim sql As String = "select a.Rec_SN,a.entrydate,a.paymentdesc,b.* from tblreceipt_header a,tblreceipt_PaymentMode b where a.rh_id=b.rh_id and a.rh_id=@rhid"
                 da.SelectCommand = New SqlCommand(sql, GlobalValues.con)
                 ' Cells(3) is rhid.
                 da.SelectCommand.Parameters.AddWithValue("@rhid", If(dgvreceipt.Rows(e.RowIndex).Cells(3).Value, ""))
@@ -292,6 +300,7 @@ Public Class ipd_receipt
                     txtrhid.Text = datatable.Rows(0)("rh_id").ToString
                     txtrecdate.Value = datatable.Rows(0)("entrydate")
                     txtRec_SN.Text = datatable.Rows(0)("Rec_SN").ToString
+                    txtpaymentdesc.Text = datatable.Rows(0)("paymentdesc").ToString
                 End If
 
             Else
