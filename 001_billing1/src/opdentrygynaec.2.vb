@@ -25,8 +25,8 @@ Partial Public Class opdentrygynaec
         Dim dt As DateTime = DateTime.Now
         Dim now1 As String = dt.ToString("dd-MM-yyyy")
         txtadate.Text = now1
-        ' "hh" is a 12-hour clock with no AM/PM marker, so 14:05 shows as 02:05.
-        txtatime.Text = String.Format("{0:hh:mm}", DateTime.Now)
+        ' "HH" is a 24-hour clock, so 14:05 shows as 14:05.
+        txtatime.Text = String.Format("{0:HH:mm}", DateTime.Now)
         txtnotes.Clear()
         txtcnotes.Clear()
         cmbbp.ResetText()
@@ -121,20 +121,20 @@ Partial Public Class opdentrygynaec
     End Sub
 
     Private Sub txtadate_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtadate.KeyPress
-        ' The same filter rejects "-", so a date can only be edited with digits and backspace.
-        e.Handled = Not (Char.IsDigit(e.KeyChar) Or Asc(e.KeyChar) = 8 Or ((e.KeyChar = "." Or e.KeyChar = ",") And (sender.Text.IndexOf(".") = -1 And sender.Text.IndexOf(",") = -1)))
+        ' The same filter, which also accepts "-", the separator of the date format.
+        e.Handled = Not (Char.IsDigit(e.KeyChar) Or Asc(e.KeyChar) = 8 Or e.KeyChar = "-" Or ((e.KeyChar = "." Or e.KeyChar = ",") And (sender.Text.IndexOf(".") = -1 And sender.Text.IndexOf(",") = -1)))
     End Sub
 
     Private Sub txtatime_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtatime.KeyPress
-        e.Handled = Not (Char.IsDigit(e.KeyChar) Or Asc(e.KeyChar) = 8 Or ((e.KeyChar = "." Or e.KeyChar = ",") And (sender.Text.IndexOf(".") = -1 And sender.Text.IndexOf(",") = -1)))
+        e.Handled = Not (Char.IsDigit(e.KeyChar) Or Asc(e.KeyChar) = 8 Or e.KeyChar = ":" Or ((e.KeyChar = "." Or e.KeyChar = ",") And (sender.Text.IndexOf(".") = -1 And sender.Text.IndexOf(",") = -1)))
     End Sub
     Private Sub txtamt_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtamt.KeyPress
         e.Handled = Not (Char.IsDigit(e.KeyChar) Or Asc(e.KeyChar) = 8 Or ((e.KeyChar = "." Or e.KeyChar = ",") And (sender.Text.IndexOf(".") = -1 And sender.Text.IndexOf(",") = -1)))
     End Sub
     Private Sub txtamt_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtamt.TextChanged
-        ' Only "0" and "0.00" count as zero. Empty text or "0.0" calls PP_InvNo and selects
+        ' Only empty text, "0" and "0.00" count as zero. "0.0" calls PP_InvNo and selects
         ' "Cash".
-        If txtamt.Text = "0" Or txtamt.Text = "0.00" Then
+        If txtamt.Text = "" Or txtamt.Text = "0" Or txtamt.Text = "0.00" Then
             cmbpayment.Text = ""
         Else
             ' Runs on every change. Typing 150 calls it three times: for 1, 15 and 150.
