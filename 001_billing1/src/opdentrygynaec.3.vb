@@ -95,7 +95,7 @@ Partial Public Class opdentrygynaec
                         .Items.Add(CStr(dt.Rows(i).Item("id")), 0)
                         .Items(.Items.Count - 1).SubItems.Add(UCase(dt.Rows(i).Item("pid")))
                         .Items(.Items.Count - 1).SubItems.Add(UCase(dt.Rows(i).Item("name")))
-                        .Items(.Items.Count - 1).SubItems.Add(UCase(dt.Rows(i).Item("age")))
+                        .Items(.Items.Count - 1).SubItems.Add(UCase(dt.Rows(i).Item("age").ToString))
 
                         .Items(.Items.Count - 1).SubItems.Add(UCase(dt.Rows(i).Item("mobile")))
                     Next i
@@ -133,11 +133,11 @@ Partial Public Class opdentrygynaec
                 With lstproduct
                     For i = 0 To dt.Rows.Count - 1
                         .Items.Add(CStr(dt.Rows(i).Item("id")), 0)
-                        .Items(.Items.Count - 1).SubItems.Add(UCase(dt.Rows(i).Item("pid")))
-                        .Items(.Items.Count - 1).SubItems.Add(UCase(dt.Rows(i).Item("name")))
-                        .Items(.Items.Count - 1).SubItems.Add(UCase(dt.Rows(i).Item("age")))
+                        .Items(.Items.Count - 1).SubItems.Add(UCase(dt.Rows(i).Item("pid").ToString))
+                        .Items(.Items.Count - 1).SubItems.Add(UCase(dt.Rows(i).Item("name").ToString))
+                        .Items(.Items.Count - 1).SubItems.Add(UCase(dt.Rows(i).Item("age").ToString))
 
-                        .Items(.Items.Count - 1).SubItems.Add(UCase(dt.Rows(i).Item("mobile")))
+                        .Items(.Items.Count - 1).SubItems.Add(UCase(dt.Rows(i).Item("mobile").ToString))
                     Next i
                 End With
                 lstproduct.Visible = True
