@@ -224,6 +224,7 @@ Partial Public Class opdentrygynaec
         Catch ex As Exception
             trans.Rollback()
             MsgBox("Data Not Saved..," & Err.Description, MsgBoxStyle.Critical)
+            Exit Sub
         End Try
 
 
@@ -274,6 +275,7 @@ Partial Public Class opdentrygynaec
                 MsgBox("Data Updated Successfully", MsgBoxStyle.Information)
         Catch ex As Exception
             MsgBox("Data Not Saved..," & Err.Description, MsgBoxStyle.Critical)
+            Exit Sub
         End Try
         Dim res As String
         Try
