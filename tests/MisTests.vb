@@ -312,8 +312,8 @@ Public Class MisTests
                   End Sub
         Dim text = OpdMis(day, day, all)
         Assert.Equal({"MOF-3"}, Column(RowsOf(text), "invno"))
-        ' Nothing matching: the viewer keeps what it showed.
-        Assert.Equal(text, OpdMis(day, day, Sub(m)
+        ' Nothing matching: the viewer is cleared.
+        Assert.Equal("", OpdMis(day, day, Sub(m)
                                                 all(m)
                                                 m.cmbstatus.Text = "FREE"
                                             End Sub))

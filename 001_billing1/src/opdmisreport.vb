@@ -95,12 +95,14 @@ Public Class opdmisreport
             myDataAdapter.SelectCommand.Parameters.AddWithValue("@pstatus", cmbstatus.Text)
         End If
         myDataAdapter.Fill(mydatatable)
-        ' With no rows the viewer keeps showing the previous result.
+        ' With no rows the viewer is cleared.
         If mydatatable.Rows.Count <> 0 Then
 
             receipt.SetDataSource(mydatatable)
             crv.ReportSource = receipt
             crv.Show()
+        Else
+            crv.ReportSource = Nothing
         End If
     End Sub
 
