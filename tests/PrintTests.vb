@@ -290,21 +290,21 @@ Public Class PrintTests
     Public Sub DayWiseAndProductWiseStockAndPrintButton()
         Db.Ready()
         Dim item = NewId("insert into tblinventory_items (itmname) values ('PrnStockGauze')")
-        Db.Query("insert into tblinventory_trans (proid,edate,itmin,itmout,remark) values (" & item & ",'2031-03-01',10,0,'PrnStock opening'); insert into tblinventory_trans (proid,edate,itmin,itmout,remark) values (" & item & ",'2031-03-07',5,2,'PrnStock day'); insert into tblinventory_trans (proid,edate,itmin,itmout,remark) values (" & item & ",'2031-03-09',0,4,'PrnStock later')")
+        Db.Query("insert into tblinventory_trans (proid,edate,itmin,itmout,remark) values (" & item & ",'2031-03-01',10,0,'PrnStock opening'); insert into tblinventory_trans (proid,edate,itmin,itmout,remark) values (" & item & ",'2031-03-07',5,2,'PrnStock day'); insert into tblinventory_trans (proid,edate,itmin,itmout,remark) values (" & item & ",'2031-03-07',3,1,'PrnStock day 2'); insert into tblinventory_trans (proid,edate,itmin,itmout,remark) values (" & item & ",'2031-03-09',0,4,'PrnStock later')")
 
-        ' Day-wise: opening stock before the day, in and out on the day; "lab" is the date text given.
+        ' Day-wise: opening stock before the day, in and out summed over the day's two rows; "lab" is the date text given.
         Dim day = New Date(2031, 3, 7).ToShortDateString()
         Dim page = Shown(Sub(p) p.pp_daywisestockreport(day))
         Assert.StartsWith("daywisestockreport" & vbCrLf, page)
         Has(page, "  lab: " & day & vbCrLf)
         Dim line = page.Split({vbCrLf}, StringSplitOptions.None).Single(Function(l) l.Contains("PrnStockGauze"))
-        Assert.Equal({item, "PrnStockGauze", "10", "5", "2"}, line.Split({" "c}, StringSplitOptions.RemoveEmptyEntries))
+        Assert.Equal({item, "PrnStockGauze", "10", "8", "3"}, line.Split({" "c}, StringSplitOptions.RemoveEmptyEntries))
 
         ' Product-wise: every transaction of the product.
         Db.Query(String.Join("; ", Enumerable.Range(1, 90).Select(Function(i) "insert into tblinventory_trans (proid,edate,itmin,itmout,remark) values (" & item & ",'2031-03-10',1,0,'PrnStock r" & i & "')")))
         page = Shown(Sub(p) p.pp_prowisestockreport(item))
         Assert.StartsWith("prowisestockreport" & vbCrLf, page)
-        Has(page, "Table Table1: 93 rows", "PrnStock opening", "PrnStock day", "PrnStock later", "PrnStock r90")
+        Has(page, "Table Table1: 94 rows", "PrnStock opening", "PrnStock day", "PrnStock later", "PrnStock r90")
 
         ' Print button: the page shown goes to the default printer (CUPS PDF): a new PDF holding all of that page
         ' over more than one sheet, its long lines wrapped.

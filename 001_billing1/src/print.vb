@@ -461,20 +461,19 @@ Public Class Print
         ' text in a format that culture accepts.
         b = id
         ' The date is rebuilt as month/day/year with no zero padding. Month 3, day 7 becomes
-        ' "3/7/" followed by the four-digit year, and SQL Server parses that text when comparing
-        ' against edate.
+        ' "3/7/" followed by the four-digit year. The query receives the date value itself, not
+        ' this text, when comparing against edate.
         str = b.Month.ToString + "/" + b.Day.ToString + "/" + b.Year.ToString
         Dim dt As DataTable
         dt = New DataTable
         Dim da As New SqlClient.SqlDataAdapter
         ' Stock is the running balance of itmin minus itmout from all rows strictly before the
         ' day, so it is the opening stock for that day. It is NULL for an item with no earlier
-        ' rows. IN and out are single-value subqueries, so each item may have at most one
-        ' transaction row on that exact edate, or the query raises an error. Every item in
+        ' rows. IN and out are the totals of all transaction rows on that exact edate. Every item in
         ' tblinventory_items gets a row, so the result is empty only when there are no items.
-        Dim str1 As String = "SELECT itmid,itmname,(SELECT sum([itmin]-[itmout]) FROM tblinventory_trans a where a.proid=b.itmid and a.edate < @d) as 'Stock',(SELECT [itmin] FROM tblinventory_trans a where a.proid=b.itmid and a.edate = @d) as 'IN',(SELECT [itmout] FROM tblinventory_trans a where a.proid=b.itmid and a.edate = @d) as 'out','' as 'Remarks' FROM tblinventory_items b order by itmname asc"
+        Dim str1 As String = "SELECT itmid,itmname,(SELECT sum([itmin]-[itmout]) FROM tblinventory_trans a where a.proid=b.itmid and a.edate < @d) as 'Stock',(SELECT sum([itmin]) FROM tblinventory_trans a where a.proid=b.itmid and a.edate = @d) as 'IN',(SELECT sum([itmout]) FROM tblinventory_trans a where a.proid=b.itmid and a.edate = @d) as 'out','' as 'Remarks' FROM tblinventory_items b order by itmname asc"
         da.SelectCommand = New SqlClient.SqlCommand(str1, con)
-        da.SelectCommand.Parameters.AddWithValue("@d", str)
+        da.SelectCommand.Parameters.AddWithValue("@d", b.Date)
         da.Fill(dt)
         If dt.Rows.Count <> 0 Then
             daywise.SetDataSource(dt)
