@@ -80,11 +80,14 @@ Public Class testmisreport
         cmd.Connection = con
         da.SelectCommand = cmd
         da.Fill(dt)
-        ' An empty result leaves the previous report in the viewer and shows no message.
+        ' An empty result clears the viewer and shows a message.
         If dt.Rows.Count <> 0 Then
             receipt.SetDataSource(dt)
             crv.ReportSource = receipt
             crv.Show()
+        Else
+            crv.ReportSource = Nothing
+            MsgBox("No Data Found.")
         End If
     End Sub
 
