@@ -148,6 +148,7 @@ Public Class frmtparatetest
                     ' The id is read again for the log before Fill_dgvbilling clears and rebuilds
                     ' the rows.
                     GlobalValues.PP_log("tbltparate_test_DELETE_" & dgv1.Rows(e.RowIndex).Cells(2).Value & "")
+                    If txtheaderid.Text = CStr(dgv1.Rows(e.RowIndex).Cells(2).Value) Then txtheaderid.Clear()
                     MsgBox("Data Deleted Successfully")
                     Fill_dgvbilling()
                 Catch ex As Exception
