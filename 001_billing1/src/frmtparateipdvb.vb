@@ -99,7 +99,9 @@ Public Class frmtparateipdvb
                              "tbltparate_ipd a,tbltpacompany b,tblipdhead c where a.tpaid=b.tpaid " & _
                              "and a.itestid=c.ihid and b.tpaid=@tpaid order by c.ihname asc"
         da.SelectCommand = New SqlClient.SqlCommand(Query, con)
-        ' With no payer selected this throws, and nothing here catches it.
+        If cmbtpa.SelectedValue Is Nothing Then
+            Exit Sub
+        End If
         da.SelectCommand.Parameters.AddWithValue("@tpaid", cmbtpa.SelectedValue.ToString)
         da.Fill(dt)
         If dt.Rows.Count <> 0 Then
