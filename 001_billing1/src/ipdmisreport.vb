@@ -99,12 +99,14 @@ Public Class ipdmisreport
         da.SelectCommand = New SqlCommand(strsql, con)
         da.SelectCommand.Parameters.AddRange(prms.ToArray())
         da.Fill(dt)
-        ' With no rows the viewer is not updated and keeps showing the last report.
+        ' With no rows the viewer is cleared.
         If dt.Rows.Count <> 0 Then
             receipt.SetDataSource(dt)
             crv.ReportSource = receipt
             crv.Show()
             
+        Else
+            crv.ReportSource = Nothing
         End If
     End Sub
     ''' <summary>
@@ -175,6 +177,8 @@ Public Class ipdmisreport
             crv.ReportSource = receipt1
             crv.Show()
 
+        Else
+            crv.ReportSource = Nothing
         End If
     End Sub
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
@@ -248,6 +252,8 @@ Public Class ipdmisreport
             receipt2.SetDataSource(dt)
             crv.ReportSource = receipt2
             crv.Show()
+        Else
+            crv.ReportSource = Nothing
         End If
     End Sub
     ''' <summary>
@@ -310,6 +316,8 @@ Public Class ipdmisreport
             refundid.SetDataSource(dt)
             crv.ReportSource = refundid
             crv.Show()
+        Else
+            crv.ReportSource = Nothing
         End If
     End Sub
 
