@@ -632,19 +632,18 @@ Public Class MisTests
                                               End Sub))
 
         ' Payment Receipt: the invoice's doctor and TPA, the receipt's user; a range with no receipts says so
-        ' and leaves the viewer as it was.
-        Dim text = ""
+        ' and clears the viewer.
         Dim receipts = TestMis(day, till, Function(m)
                                               pick(m.cbdoctor, m.cmbdoctor, r.DocA)
                                               pick(m.cbtpa, m.cmbtpa, r.TpaA)
                                               pick(m.cbuser, m.cmbuser, r.Adm)
                                               Return m.Button2
-                                          End Function, text)
+                                          End Function)
         Assert.Equal({"MTF-1"}, Column(receipts, "invno"))
         Dim after = ""
         TestMis(day.AddDays(5), day.AddDays(6), Function(m) m.Button2, after)
         Assert.Equal({"No Data Found."}, Ui.Messages)
-        Assert.Equal(text, after)
+        Assert.Equal("", after)
         Ui.Run(Sub() billing1.My.MyProject.Forms.testmisreport.Close())
     End Sub
 

@@ -145,6 +145,9 @@ Public Class testmisreport
             receipt2.SetDataSource(dt)
             crv.ReportSource = receipt2
             crv.Show()
+        Else
+            crv.ReportSource = Nothing
+            MsgBox("No Data Found.")
         End If
 
     End Sub
@@ -209,6 +212,7 @@ Public Class testmisreport
             crv.ReportSource = refdetail
             crv.Show()
         Else
+            crv.ReportSource = Nothing
             MsgBox("No Data Found.")
         End If
     End Sub
