@@ -200,6 +200,7 @@ Public Class OTBillingEntry
         ' Every command on this connection must carry this transaction until it commits or rolls
         ' back, which is why PP_delete is passed it. The connection must already be open here.
         Dim tran As SqlTransaction = con.BeginTransaction
+        Dim committed As Boolean = False
         Dim DaSave As New SqlDataAdapter
         Dim itemname As String
         Dim Amount As String
@@ -291,6 +292,7 @@ Public Class OTBillingEntry
             ' The receipt is printed only after the commit, so it reads saved rows. PP_clearALL
             ' then fetches the next bill number.
             tran.Commit()
+            committed = True
 
             Dim printreceipt As String
             printreceipt = MsgBox("Do you want print receipt ?", MsgBoxStyle.YesNo)
@@ -303,8 +305,12 @@ Public Class OTBillingEntry
         Catch ex As Exception
             ' Any failure undoes the header and all detail lines together, so a bill is never left
             ' with only part of its lines.
-            tran.Rollback()
-            MsgBox("Data Not Saved..," & Err.Description.ToCharArray & "", MsgBoxStyle.Critical)
+            If committed Then
+                MsgBox(ex.Message, MsgBoxStyle.Critical)
+            Else
+                tran.Rollback()
+                MsgBox("Data Not Saved..," & Err.Description.ToCharArray & "", MsgBoxStyle.Critical)
+            End If
 
         End Try
     End Sub
