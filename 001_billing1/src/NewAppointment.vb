@@ -455,7 +455,7 @@ Public Class NewAppointment
     ''' non-zero.
     ''' </summary>
     Private Sub txtamt_TextChanged(sender As Object, e As EventArgs) Handles txtamt.TextChanged
-        If txtamt.Text = "0" Or txtamt.Text = "0.00" Then
+        If txtamt.Text = "" Or txtamt.Text = "0" Or txtamt.Text = "0.00" Then
             cmbpayment.Text = ""
         Else
             PP_InvNo()
