@@ -46,7 +46,7 @@ Partial Public Class AddPrescription
 
             ' Fields are joined before matching, so a term can also match across a field boundary,
             ' for example the end of the mobile plus the start of the name.
-            cri = "where mobile + name + pid  LIKE '%' + @name + '%'"
+            cri = "where ISNULL(mobile, '') + ISNULL(name, '') + ISNULL(pid, '')  LIKE '%' + @name + '%'"
 
             sql = "Select top 20 id,pid,name,age,mobile from tblpatient  " & cri & "  order by ID"
 
@@ -65,10 +65,10 @@ Partial Public Class AddPrescription
                         ' The item text is the internal id. The subitems after it hold pid, name,
                         ' age and mobile, upper-cased for display.
                         .Items.Add(dt.Rows(i)("id"), 0)
-                        .Items(.Items.Count - 1).SubItems.Add(UCase(dt.Rows(i)("pid")))
-                        .Items(.Items.Count - 1).SubItems.Add(UCase(dt.Rows(i)("name")))
-                        .Items(.Items.Count - 1).SubItems.Add(UCase(dt.Rows(i)("age")))
-                        .Items(.Items.Count - 1).SubItems.Add(UCase(dt.Rows(i)("mobile")))
+                        .Items(.Items.Count - 1).SubItems.Add(UCase(dt.Rows(i)("pid").ToString))
+                        .Items(.Items.Count - 1).SubItems.Add(UCase(dt.Rows(i)("name").ToString))
+                        .Items(.Items.Count - 1).SubItems.Add(UCase(dt.Rows(i)("age").ToString))
+                        .Items(.Items.Count - 1).SubItems.Add(UCase(dt.Rows(i)("mobile").ToString))
 
                     Next
 
@@ -94,10 +94,10 @@ Partial Public Class AddPrescription
 
 
                         .Items.Add(dt.Rows(i)("id"), 0)
-                        .Items(.Items.Count - 1).SubItems.Add(UCase(dt.Rows(i)("pid")))
-                        .Items(.Items.Count - 1).SubItems.Add(UCase(dt.Rows(i)("name")))
-                        .Items(.Items.Count - 1).SubItems.Add(UCase(dt.Rows(i)("age")))
-                        .Items(.Items.Count - 1).SubItems.Add(UCase(dt.Rows(i)("mobile")))
+                        .Items(.Items.Count - 1).SubItems.Add(UCase(dt.Rows(i)("pid").ToString))
+                        .Items(.Items.Count - 1).SubItems.Add(UCase(dt.Rows(i)("name").ToString))
+                        .Items(.Items.Count - 1).SubItems.Add(UCase(dt.Rows(i)("age").ToString))
+                        .Items(.Items.Count - 1).SubItems.Add(UCase(dt.Rows(i)("mobile").ToString))
 
                     Next
 
