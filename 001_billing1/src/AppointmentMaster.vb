@@ -265,7 +265,7 @@ Public Class AppointmentMaster
             Dim s As String
             ' The three fields are joined before matching, so a term can also match across their
             ' boundaries.
-            s = "where mobile + name + pid  LIKE @search"
+            s = "where ISNULL(mobile, '') + ISNULL(name, '') + ISNULL(pid, '')  LIKE @search"
             Dim str As String = "Select top 20 id,pid,name,age,mobile from tblpatient  " & s & "  order by ID"
             daH.SelectCommand = New SqlClient.SqlCommand(str, con)
             daH.SelectCommand.Parameters.AddWithValue("@search", "%" & txtname.Text.Trim & "%")
@@ -275,10 +275,10 @@ Public Class AppointmentMaster
                     Dim i As Integer
                     For i = 0 To dt.Rows.Count - 1
                         .Items.Add(dt.Rows(i).Item("id"), 0)
-                        .Items(.Items.Count - 1).SubItems.Add(UCase(dt.Rows(i).Item("pid")))
-                        .Items(.Items.Count - 1).SubItems.Add(UCase(dt.Rows(i).Item("name")))
-                        .Items(.Items.Count - 1).SubItems.Add(UCase(dt.Rows(i).Item("age")))
-                        .Items(.Items.Count - 1).SubItems.Add(UCase(dt.Rows(i).Item("mobile")))
+                        .Items(.Items.Count - 1).SubItems.Add(UCase(dt.Rows(i).Item("pid").ToString))
+                        .Items(.Items.Count - 1).SubItems.Add(UCase(dt.Rows(i).Item("name").ToString))
+                        .Items(.Items.Count - 1).SubItems.Add(UCase(dt.Rows(i).Item("age").ToString))
+                        .Items(.Items.Count - 1).SubItems.Add(UCase(dt.Rows(i).Item("mobile").ToString))
                     Next
                 End With
                 lstproduct.Visible = True
@@ -297,10 +297,10 @@ Public Class AppointmentMaster
                     Dim i As Integer
                     For i = 0 To dt.Rows.Count - 1
                         .Items.Add(dt.Rows(i).Item("id"), 0)
-                        .Items(.Items.Count - 1).SubItems.Add(UCase(dt.Rows(i).Item("pid")))
-                        .Items(.Items.Count - 1).SubItems.Add(UCase(dt.Rows(i).Item("name")))
-                        .Items(.Items.Count - 1).SubItems.Add(UCase(dt.Rows(i).Item("age")))
-                        .Items(.Items.Count - 1).SubItems.Add(UCase(dt.Rows(i).Item("mobile")))
+                        .Items(.Items.Count - 1).SubItems.Add(UCase(dt.Rows(i).Item("pid").ToString))
+                        .Items(.Items.Count - 1).SubItems.Add(UCase(dt.Rows(i).Item("name").ToString))
+                        .Items(.Items.Count - 1).SubItems.Add(UCase(dt.Rows(i).Item("age").ToString))
+                        .Items(.Items.Count - 1).SubItems.Add(UCase(dt.Rows(i).Item("mobile").ToString))
                     Next
                 End With
                 lstproduct.Visible = True
