@@ -486,10 +486,10 @@ Public Class NewAppointment
                         ' Item text is the patient id, shown in the zero-width "id" column.
                         ' Sub-items follow the visible column order: UPID, name, age, mobile.
                         .Items.Add(dt.Rows(i)("id"), 0)
-                        .Items(.Items.Count - 1).SubItems.Add(UCase(dt.Rows(i)("pid")))
-                        .Items(.Items.Count - 1).SubItems.Add(UCase(dt.Rows(i)("name")))
-                        .Items(.Items.Count - 1).SubItems.Add(UCase(dt.Rows(i)("age")))
-                        .Items(.Items.Count - 1).SubItems.Add(UCase(dt.Rows(i)("mobile")))
+                        .Items(.Items.Count - 1).SubItems.Add(UCase(dt.Rows(i)("pid").ToString))
+                        .Items(.Items.Count - 1).SubItems.Add(UCase(dt.Rows(i)("name").ToString))
+                        .Items(.Items.Count - 1).SubItems.Add(UCase(dt.Rows(i)("age").ToString))
+                        .Items(.Items.Count - 1).SubItems.Add(UCase(dt.Rows(i)("mobile").ToString))
                     Next
                 End With
                 lstproduct.Visible = True
@@ -510,10 +510,10 @@ Public Class NewAppointment
                 With lstproduct
                     For i As Integer = 0 To dt.Rows.Count - 1
                         .Items.Add(dt.Rows(i)("id"), 0)
-                        .Items(.Items.Count - 1).SubItems.Add(UCase(dt.Rows(i)("pid")))
-                        .Items(.Items.Count - 1).SubItems.Add(UCase(dt.Rows(i)("name")))
-                        .Items(.Items.Count - 1).SubItems.Add(UCase(dt.Rows(i)("age")))
-                        .Items(.Items.Count - 1).SubItems.Add(UCase(dt.Rows(i)("mobile")))
+                        .Items(.Items.Count - 1).SubItems.Add(UCase(dt.Rows(i)("pid").ToString))
+                        .Items(.Items.Count - 1).SubItems.Add(UCase(dt.Rows(i)("name").ToString))
+                        .Items(.Items.Count - 1).SubItems.Add(UCase(dt.Rows(i)("age").ToString))
+                        .Items(.Items.Count - 1).SubItems.Add(UCase(dt.Rows(i)("mobile").ToString))
                     Next
                 End With
                 lstproduct.Visible = True
@@ -628,7 +628,7 @@ Public Class NewAppointment
             ' Matches the search text anywhere in mobile, name and pid joined together. For
             ' example, a mobile number fragment or part of a UPID both find the patient. Input is
             ' upper-cased by the box.
-            cmdstr = "where mobile + name + pid  LIKE '%' + @p0 + '%'"
+            cmdstr = "where ISNULL(mobile, '') + ISNULL(name, '') + ISNULL(pid, '')  LIKE '%' + @p0 + '%'"
             sqlcmd = "Select top 20 id,pid,name,age,mobile from tblpatient  " & cmdstr & " order by ID"
             daH.SelectCommand = New SqlClient.SqlCommand(sqlcmd, con)
             PP_AddParams(daH.SelectCommand, TextBox2.Text.Trim)
@@ -637,10 +637,10 @@ Public Class NewAppointment
                 With lstproduct
                     For i As Integer = 0 To dt.Rows.Count - 1
                         .Items.Add(dt.Rows(i)("id"), 0)
-                        .Items(.Items.Count - 1).SubItems.Add(UCase(dt.Rows(i)("pid")))
-                        .Items(.Items.Count - 1).SubItems.Add(UCase(dt.Rows(i)("name")))
-                        .Items(.Items.Count - 1).SubItems.Add(UCase(dt.Rows(i)("age")))
-                        .Items(.Items.Count - 1).SubItems.Add(UCase(dt.Rows(i)("mobile")))
+                        .Items(.Items.Count - 1).SubItems.Add(UCase(dt.Rows(i)("pid").ToString))
+                        .Items(.Items.Count - 1).SubItems.Add(UCase(dt.Rows(i)("name").ToString))
+                        .Items(.Items.Count - 1).SubItems.Add(UCase(dt.Rows(i)("age").ToString))
+                        .Items(.Items.Count - 1).SubItems.Add(UCase(dt.Rows(i)("mobile").ToString))
                     Next
                 End With
                 lstproduct.Visible = True
@@ -658,10 +658,10 @@ Public Class NewAppointment
                 With lstproduct
                     For i As Integer = 0 To dt.Rows.Count - 1
                         .Items.Add(dt.Rows(i)("id"), 0)
-                        .Items(.Items.Count - 1).SubItems.Add(UCase(dt.Rows(i)("pid")))
-                        .Items(.Items.Count - 1).SubItems.Add(UCase(dt.Rows(i)("name")))
-                        .Items(.Items.Count - 1).SubItems.Add(UCase(dt.Rows(i)("age")))
-                        .Items(.Items.Count - 1).SubItems.Add(UCase(dt.Rows(i)("mobile")))
+                        .Items(.Items.Count - 1).SubItems.Add(UCase(dt.Rows(i)("pid").ToString))
+                        .Items(.Items.Count - 1).SubItems.Add(UCase(dt.Rows(i)("name").ToString))
+                        .Items(.Items.Count - 1).SubItems.Add(UCase(dt.Rows(i)("age").ToString))
+                        .Items(.Items.Count - 1).SubItems.Add(UCase(dt.Rows(i)("mobile").ToString))
                     Next
                 End With
                 lstproduct.Visible = True
