@@ -398,10 +398,10 @@ Public Class addnewipd
                     Dim i As Integer
                     For i = 0 To dsproducts.Rows.Count - 1
                         .Items.Add(dsproducts.Rows(i).Item("id"), 0)
-                        .Items(.Items.Count - 1).SubItems.Add(UCase(dsproducts.Rows(i).Item("pid")))
-                        .Items(.Items.Count - 1).SubItems.Add(UCase(dsproducts.Rows(i).Item("name")))
-                        .Items(.Items.Count - 1).SubItems.Add(UCase(dsproducts.Rows(i).Item("age")))
-                        .Items(.Items.Count - 1).SubItems.Add(UCase(dsproducts.Rows(i).Item("mobile")))
+                        .Items(.Items.Count - 1).SubItems.Add(UCase(dsproducts.Rows(i).Item("pid").ToString))
+                        .Items(.Items.Count - 1).SubItems.Add(UCase(dsproducts.Rows(i).Item("name").ToString))
+                        .Items(.Items.Count - 1).SubItems.Add(UCase(dsproducts.Rows(i).Item("age").ToString))
+                        .Items(.Items.Count - 1).SubItems.Add(UCase(dsproducts.Rows(i).Item("mobile").ToString))
 
                     Next
                 End With
@@ -431,10 +431,10 @@ Public Class addnewipd
                     Dim i As Integer
                     For i = 0 To dsproducts.Rows.Count - 1
                         .Items.Add(dsproducts.Rows(i).Item("id"), 0)
-                        .Items(.Items.Count - 1).SubItems.Add(UCase(dsproducts.Rows(i).Item("pid")))
-                        .Items(.Items.Count - 1).SubItems.Add(UCase(dsproducts.Rows(i).Item("name")))
-                        .Items(.Items.Count - 1).SubItems.Add(UCase(dsproducts.Rows(i).Item("age")))
-                        .Items(.Items.Count - 1).SubItems.Add(UCase(dsproducts.Rows(i).Item("mobile")))
+                        .Items(.Items.Count - 1).SubItems.Add(UCase(dsproducts.Rows(i).Item("pid").ToString))
+                        .Items(.Items.Count - 1).SubItems.Add(UCase(dsproducts.Rows(i).Item("name").ToString))
+                        .Items(.Items.Count - 1).SubItems.Add(UCase(dsproducts.Rows(i).Item("age").ToString))
+                        .Items(.Items.Count - 1).SubItems.Add(UCase(dsproducts.Rows(i).Item("mobile").ToString))
 
                     Next
 
@@ -542,9 +542,9 @@ Public Class addnewipd
         Dim s As String
         If TextBox2.Text <> "" And TextBox2.Text <> "--Select--" Then
             ' The concatenation is matched as one string, so a search can span the boundary
-            ' between mobile and name. A row with a NULL in any of the three columns yields NULL
-            ' and never matches.
-            s = "where mobile + name + pid  LIKE @search"
+            ' between mobile and name. A NULL in any of the three columns is treated as empty
+            ' text, so that row can still match.
+            s = "where ISNULL(mobile, '') + ISNULL(name, '') + ISNULL(pid, '')  LIKE @search"
 
             Dim cmd = "Select top 20 id,pid,name,age,mobile from tblpatient  " & s & "  order by ID"
             daH.SelectCommand = New SqlCommand(cmd, con)
@@ -559,10 +559,10 @@ Public Class addnewipd
                         ' SubItems 1 to 4 hold pid, name, age and mobile, in the order the pick
                         ' handlers read them.
                         .Items.Add(dsproducts.Rows(i).Item("id"), 0)
-                        .Items(.Items.Count - 1).SubItems.Add(UCase(dsproducts.Rows(i).Item("pid")))
-                        .Items(.Items.Count - 1).SubItems.Add(UCase(dsproducts.Rows(i).Item("name")))
-                        .Items(.Items.Count - 1).SubItems.Add(UCase(dsproducts.Rows(i).Item("age")))
-                        .Items(.Items.Count - 1).SubItems.Add(UCase(dsproducts.Rows(i).Item("mobile")))
+                        .Items(.Items.Count - 1).SubItems.Add(UCase(dsproducts.Rows(i).Item("pid").ToString))
+                        .Items(.Items.Count - 1).SubItems.Add(UCase(dsproducts.Rows(i).Item("name").ToString))
+                        .Items(.Items.Count - 1).SubItems.Add(UCase(dsproducts.Rows(i).Item("age").ToString))
+                        .Items(.Items.Count - 1).SubItems.Add(UCase(dsproducts.Rows(i).Item("mobile").ToString))
 
                     Next
                 End With
@@ -597,10 +597,10 @@ Public Class addnewipd
                     Dim i As Integer
                     For i = 0 To dsproducts.Rows.Count - 1
                         .Items.Add(dsproducts.Rows(i).Item("id"), 0)
-                        .Items(.Items.Count - 1).SubItems.Add(UCase(dsproducts.Rows(i).Item("pid")))
-                        .Items(.Items.Count - 1).SubItems.Add(UCase(dsproducts.Rows(i).Item("name")))
-                        .Items(.Items.Count - 1).SubItems.Add(UCase(dsproducts.Rows(i).Item("age")))
-                        .Items(.Items.Count - 1).SubItems.Add(UCase(dsproducts.Rows(i).Item("mobile")))
+                        .Items(.Items.Count - 1).SubItems.Add(UCase(dsproducts.Rows(i).Item("pid").ToString))
+                        .Items(.Items.Count - 1).SubItems.Add(UCase(dsproducts.Rows(i).Item("name").ToString))
+                        .Items(.Items.Count - 1).SubItems.Add(UCase(dsproducts.Rows(i).Item("age").ToString))
+                        .Items(.Items.Count - 1).SubItems.Add(UCase(dsproducts.Rows(i).Item("mobile").ToString))
 
                     Next
 
