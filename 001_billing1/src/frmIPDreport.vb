@@ -522,9 +522,9 @@ Public Class frmIPDreport
         Dim tbl As New DataTable
         If txtname.Text <> "" And txtname.Text <> "--Select--" Then
             ' The term is matched against mobile, name and pid joined with no separator, so it can
-            ' also match across the join. Under SQL Server's default, a NULL in any of the three
-            ' makes the whole string NULL, and that patient never matches.
-            strand = "where mobile + name + pid  LIKE '%' + @name + '%'"
+            ' also match across the join. A NULL in any of the three is treated as empty text, so
+            ' that patient can still match.
+            strand = "where ISNULL(mobile, '') + ISNULL(name, '') + ISNULL(pid, '')  LIKE '%' + @name + '%'"
             Dim str As String = "Select top 20 id,pid,name,age,mobile from tblpatient  " & strand & "  order by ID"
             daH.SelectCommand = New SqlCommand(str, con)
             daH.SelectCommand.Parameters.AddWithValue("@name", txtname.Text.Trim)
@@ -535,10 +535,10 @@ Public Class frmIPDreport
                         ' The hidden first column (width 0) holds tblpatient.id as the item text.
                         ' Sub-items 1 and 2 are pid and name, read back on selection.
                         lstproduct.Items.Add(tbl.Rows(i)("id"), 0)
-                        lstproduct.Items(lstproduct.Items.Count - 1).SubItems.Add(UCase(tbl.Rows(i)("pid")))
-                        lstproduct.Items(lstproduct.Items.Count - 1).SubItems.Add(UCase(tbl.Rows(i)("name")))
-                        lstproduct.Items(lstproduct.Items.Count - 1).SubItems.Add(UCase(tbl.Rows(i)("age")))
-                        lstproduct.Items(lstproduct.Items.Count - 1).SubItems.Add(UCase(tbl.Rows(i)("mobile")))
+                        lstproduct.Items(lstproduct.Items.Count - 1).SubItems.Add(UCase(tbl.Rows(i)("pid").ToString))
+                        lstproduct.Items(lstproduct.Items.Count - 1).SubItems.Add(UCase(tbl.Rows(i)("name").ToString))
+                        lstproduct.Items(lstproduct.Items.Count - 1).SubItems.Add(UCase(tbl.Rows(i)("age").ToString))
+                        lstproduct.Items(lstproduct.Items.Count - 1).SubItems.Add(UCase(tbl.Rows(i)("mobile").ToString))
                     Next
                 End With
                 lstproduct.Visible = True
@@ -556,10 +556,10 @@ Public Class frmIPDreport
                 With lstproduct
                     For i = 0 To tbl.Rows.Count - 1
                         lstproduct.Items.Add(tbl.Rows(i)("id"), 0)
-                        lstproduct.Items(lstproduct.Items.Count - 1).SubItems.Add(UCase(tbl.Rows(i)("pid")))
-                        lstproduct.Items(lstproduct.Items.Count - 1).SubItems.Add(UCase(tbl.Rows(i)("name")))
-                        lstproduct.Items(lstproduct.Items.Count - 1).SubItems.Add(UCase(tbl.Rows(i)("age")))
-                        lstproduct.Items(lstproduct.Items.Count - 1).SubItems.Add(UCase(tbl.Rows(i)("mobile")))
+                        lstproduct.Items(lstproduct.Items.Count - 1).SubItems.Add(UCase(tbl.Rows(i)("pid").ToString))
+                        lstproduct.Items(lstproduct.Items.Count - 1).SubItems.Add(UCase(tbl.Rows(i)("name").ToString))
+                        lstproduct.Items(lstproduct.Items.Count - 1).SubItems.Add(UCase(tbl.Rows(i)("age").ToString))
+                        lstproduct.Items(lstproduct.Items.Count - 1).SubItems.Add(UCase(tbl.Rows(i)("mobile").ToString))
                     Next
                 End With
                 lstproduct.Visible = True
