@@ -34,10 +34,10 @@ Partial Public Class frmSalesInvoiceEntry
                         ' The item text holds the patient id, and sub-items 1 to 4 hold pid, name,
                         ' age and mobile. The pick handlers read them by these indices.
                         .Items.Add(dt.Rows(i).Item("id"), 0)
-                        .Items(.Items.Count - 1).SubItems.Add(UCase(dt.Rows(i).Item("pid")))
-                        .Items(.Items.Count - 1).SubItems.Add(UCase(dt.Rows(i).Item("name")))
-                        .Items(.Items.Count - 1).SubItems.Add(UCase(dt.Rows(i).Item("age")))
-                        .Items(.Items.Count - 1).SubItems.Add(UCase(dt.Rows(i).Item("mobile")))
+                        .Items(.Items.Count - 1).SubItems.Add(UCase(dt.Rows(i).Item("pid").ToString))
+                        .Items(.Items.Count - 1).SubItems.Add(UCase(dt.Rows(i).Item("name").ToString))
+                        .Items(.Items.Count - 1).SubItems.Add(UCase(dt.Rows(i).Item("age").ToString))
+                        .Items(.Items.Count - 1).SubItems.Add(UCase(dt.Rows(i).Item("mobile").ToString))
                     Next
                 End With
 
@@ -64,10 +64,10 @@ Partial Public Class frmSalesInvoiceEntry
                     For i = 0 To dt.Rows.Count - 1
 
                         .Items.Add(dt.Rows(i).Item("id"), 0)
-                        .Items(.Items.Count - 1).SubItems.Add(UCase(dt.Rows(i).Item("pid")))
-                        .Items(.Items.Count - 1).SubItems.Add(UCase(dt.Rows(i).Item("name")))
-                        .Items(.Items.Count - 1).SubItems.Add(UCase(dt.Rows(i).Item("age")))
-                        .Items(.Items.Count - 1).SubItems.Add(UCase(dt.Rows(i).Item("mobile")))
+                        .Items(.Items.Count - 1).SubItems.Add(UCase(dt.Rows(i).Item("pid").ToString))
+                        .Items(.Items.Count - 1).SubItems.Add(UCase(dt.Rows(i).Item("name").ToString))
+                        .Items(.Items.Count - 1).SubItems.Add(UCase(dt.Rows(i).Item("age").ToString))
+                        .Items(.Items.Count - 1).SubItems.Add(UCase(dt.Rows(i).Item("mobile").ToString))
                     Next
                 End With
 
