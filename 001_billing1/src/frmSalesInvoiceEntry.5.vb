@@ -14,9 +14,9 @@ Partial Public Class frmSalesInvoiceEntry
         If TextBox2.Text <> "" And TextBox2.Text <> "--Select--" Then
             ' The three columns are joined into one string before matching, so a search can match
             ' across a field boundary. A mobile ending in "12" followed by a name starting "AB"
-            ' matches "12AB". With SQL Server's default null handling, a NULL in any of the three
-            ' makes the whole string NULL, so that row never matches.
-            where = "where mobile + name + pid  LIKE '%' + @search + '%'"
+            ' matches "12AB". A NULL in any of the three is treated as empty text, so that row can
+            ' still match.
+            where = "where ISNULL(mobile, '') + ISNULL(name, '') + ISNULL(pid, '')  LIKE '%' + @search + '%'"
             ' At most 20 patients are listed for each keystroke.
             sql = "Select top 20 id,pid,name,age,mobile from tblpatient  " & where & "  order by ID"
             daH.SelectCommand = New SqlClient.SqlCommand(sql, con)
@@ -29,10 +29,10 @@ Partial Public Class frmSalesInvoiceEntry
                         ' and mobile. The Enter and double-click handlers read them back by these
                         ' positions.
                         .Items.Add(dtP.Rows(i).Item("id"), 0)
-                        .Items(.Items.Count - 1).SubItems.Add(UCase(dtP.Rows(i).Item("pid")))
-                        .Items(.Items.Count - 1).SubItems.Add(UCase(dtP.Rows(i).Item("name")))
-                        .Items(.Items.Count - 1).SubItems.Add(UCase(dtP.Rows(i).Item("age")))
-                        .Items(.Items.Count - 1).SubItems.Add(UCase(dtP.Rows(i).Item("mobile")))
+                        .Items(.Items.Count - 1).SubItems.Add(UCase(dtP.Rows(i).Item("pid").ToString))
+                        .Items(.Items.Count - 1).SubItems.Add(UCase(dtP.Rows(i).Item("name").ToString))
+                        .Items(.Items.Count - 1).SubItems.Add(UCase(dtP.Rows(i).Item("age").ToString))
+                        .Items(.Items.Count - 1).SubItems.Add(UCase(dtP.Rows(i).Item("mobile").ToString))
                     Next
                 End With
                 lstproduct.Visible = True
@@ -46,10 +46,10 @@ Partial Public Class frmSalesInvoiceEntry
                 With (lstproduct)
                     For i As Integer = 0 To dtP.Rows.Count - 1
                         .Items.Add(dtP.Rows(i).Item("id"), 0)
-                        .Items(.Items.Count - 1).SubItems.Add(UCase(dtP.Rows(i).Item("pid")))
-                        .Items(.Items.Count - 1).SubItems.Add(UCase(dtP.Rows(i).Item("name")))
-                        .Items(.Items.Count - 1).SubItems.Add(UCase(dtP.Rows(i).Item("age")))
-                        .Items(.Items.Count - 1).SubItems.Add(UCase(dtP.Rows(i).Item("mobile")))
+                        .Items(.Items.Count - 1).SubItems.Add(UCase(dtP.Rows(i).Item("pid").ToString))
+                        .Items(.Items.Count - 1).SubItems.Add(UCase(dtP.Rows(i).Item("name").ToString))
+                        .Items(.Items.Count - 1).SubItems.Add(UCase(dtP.Rows(i).Item("age").ToString))
+                        .Items(.Items.Count - 1).SubItems.Add(UCase(dtP.Rows(i).Item("mobile").ToString))
                     Next
                 End With
                 lstproduct.Visible = True
