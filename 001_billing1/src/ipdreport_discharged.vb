@@ -416,9 +416,9 @@ Public Class ipdreport_discharged
         Dim dt As New DataTable
         If txtname.Text <> "" And txtname.Text <> "--Select--" Then
             ' Joining mobile, name and pid lets one LIKE match any of them, and also text that
-            ' spans two of them. If any of the three is NULL, the whole expression is NULL and
-            ' that patient is never found.
-            str = "where mobile + name + pid  LIKE @search"
+            ' spans two of them. A NULL in any of the three is treated as empty text, so that
+            ' patient can still be found.
+            str = "where ISNULL(mobile, '') + ISNULL(name, '') + ISNULL(pid, '')  LIKE @search"
             Dim Str1 As String = "Select top 20 id,pid,name,age,mobile from tblpatient  " & str & "  order by ID"
             daH.SelectCommand = New SqlClient.SqlCommand(Str1, con)
             daH.SelectCommand.Parameters.AddWithValue("@search", "%" + txtname.Text.Trim + "%")
@@ -429,10 +429,10 @@ Public Class ipdreport_discharged
                         ' The item text is the patient id, shown in the zero-width id column.
                         ' Picking a patient copies it into txtpatientid for the patient filter.
                         .Items.Add(dt.Rows(i)("id"), 0)
-                        .Items(.Items.Count - 1).SubItems.Add(UCase(dt.Rows(i)("pid")))
-                        .Items(.Items.Count - 1).SubItems.Add(UCase(dt.Rows(i)("name")))
-                        .Items(.Items.Count - 1).SubItems.Add(UCase(dt.Rows(i)("age")))
-                        .Items(.Items.Count - 1).SubItems.Add(UCase(dt.Rows(i)("mobile")))
+                        .Items(.Items.Count - 1).SubItems.Add(UCase(dt.Rows(i)("pid").ToString))
+                        .Items(.Items.Count - 1).SubItems.Add(UCase(dt.Rows(i)("name").ToString))
+                        .Items(.Items.Count - 1).SubItems.Add(UCase(dt.Rows(i)("age").ToString))
+                        .Items(.Items.Count - 1).SubItems.Add(UCase(dt.Rows(i)("mobile").ToString))
                     Next
                 End With
                 lstproduct.Visible = True
@@ -449,10 +449,10 @@ Public Class ipdreport_discharged
                 With lstproduct
                     For i As Integer = 0 To dt.Rows.Count - 1
                         .Items.Add(dt.Rows(i)("id"), 0)
-                        .Items(.Items.Count - 1).SubItems.Add(UCase(dt.Rows(i)("pid")))
-                        .Items(.Items.Count - 1).SubItems.Add(UCase(dt.Rows(i)("name")))
-                        .Items(.Items.Count - 1).SubItems.Add(UCase(dt.Rows(i)("age")))
-                        .Items(.Items.Count - 1).SubItems.Add(UCase(dt.Rows(i)("mobile")))
+                        .Items(.Items.Count - 1).SubItems.Add(UCase(dt.Rows(i)("pid").ToString))
+                        .Items(.Items.Count - 1).SubItems.Add(UCase(dt.Rows(i)("name").ToString))
+                        .Items(.Items.Count - 1).SubItems.Add(UCase(dt.Rows(i)("age").ToString))
+                        .Items(.Items.Count - 1).SubItems.Add(UCase(dt.Rows(i)("mobile").ToString))
                     Next
                 End With
                 lstproduct.Visible = True
