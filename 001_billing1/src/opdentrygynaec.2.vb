@@ -163,10 +163,10 @@ Partial Public Class opdentrygynaec
                 With lstproduct
                     For i As Integer = 0 To d.Rows.Count - 1
                         .Items.Add(d.Rows(i)("id"), 0)
-                        .Items(.Items.Count - 1).SubItems.Add(UCase(d.Rows(i)("pid")))
-                        .Items(.Items.Count - 1).SubItems.Add(UCase(d.Rows(i)("name")))
-                        .Items(.Items.Count - 1).SubItems.Add(UCase(d.Rows(i)("age")))
-                        .Items(.Items.Count - 1).SubItems.Add(UCase(d.Rows(i)("mobile")))
+                        .Items(.Items.Count - 1).SubItems.Add(UCase(d.Rows(i)("pid").ToString))
+                        .Items(.Items.Count - 1).SubItems.Add(UCase(d.Rows(i)("name").ToString))
+                        .Items(.Items.Count - 1).SubItems.Add(UCase(d.Rows(i)("age").ToString))
+                        .Items(.Items.Count - 1).SubItems.Add(UCase(d.Rows(i)("mobile").ToString))
                     Next
                 End With
                 lstproduct.Visible = True
@@ -198,10 +198,10 @@ Partial Public Class opdentrygynaec
                 With lstproduct
                     For i As Integer = 0 To d.Rows.Count - 1
                         .Items.Add(d.Rows(i)("id"), 0)
-                        .Items(.Items.Count - 1).SubItems.Add(UCase(d.Rows(i)("pid")))
-                        .Items(.Items.Count - 1).SubItems.Add(UCase(d.Rows(i)("name")))
-                        .Items(.Items.Count - 1).SubItems.Add(UCase(d.Rows(i)("age")))
-                        .Items(.Items.Count - 1).SubItems.Add(UCase(d.Rows(i)("mobile")))
+                        .Items(.Items.Count - 1).SubItems.Add(UCase(d.Rows(i)("pid").ToString))
+                        .Items(.Items.Count - 1).SubItems.Add(UCase(d.Rows(i)("name").ToString))
+                        .Items(.Items.Count - 1).SubItems.Add(UCase(d.Rows(i)("age").ToString))
+                        .Items(.Items.Count - 1).SubItems.Add(UCase(d.Rows(i)("mobile").ToString))
                     Next
                 End With
                 lstproduct.Visible = True
