@@ -75,10 +75,9 @@ Partial Public Class opdentrygynaec
         If TextBox2.Text <> "" And TextBox2.Text <> "--Select--" Then
 
             ' The three columns are joined before matching, so a term can span them. For example,
-            ' mobile "98", name "ANU" and pid "P1" give "98ANUP1", which "8AN" matches. Under SQL
-            ' Server's default null handling, a NULL in any of these columns makes the joined
-            ' value NULL, and that row never matches.
-            str = "where mobile + name + pid  LIKE @search"
+            ' mobile "98", name "ANU" and pid "P1" give "98ANUP1", which "8AN" matches. A NULL in
+            ' any of these columns is treated as empty text, so that row can still match.
+            str = "where ISNULL(mobile, '') + ISNULL(name, '') + ISNULL(pid, '')  LIKE @search"
             Dim strSQL As String = "Select top 20 id,pid,name,age,mobile from tblpatient  " + str + "  order by ID"
             daH.SelectCommand = New SqlCommand(strSQL, con)
             ' The term is trimmed here but not in the emptiness check above. A box holding only
@@ -93,11 +92,11 @@ Partial Public Class opdentrygynaec
                         ' Subitems go in the order pid, name, age, mobile and must follow the
                         ' list's column headers.
                         .Items.Add(CStr(dt.Rows(i).Item("id")), 0)
-                        .Items(.Items.Count - 1).SubItems.Add(UCase(dt.Rows(i).Item("pid")))
-                        .Items(.Items.Count - 1).SubItems.Add(UCase(dt.Rows(i).Item("name")))
+                        .Items(.Items.Count - 1).SubItems.Add(UCase(dt.Rows(i).Item("pid").ToString))
+                        .Items(.Items.Count - 1).SubItems.Add(UCase(dt.Rows(i).Item("name").ToString))
                         .Items(.Items.Count - 1).SubItems.Add(UCase(dt.Rows(i).Item("age").ToString))
 
-                        .Items(.Items.Count - 1).SubItems.Add(UCase(dt.Rows(i).Item("mobile")))
+                        .Items(.Items.Count - 1).SubItems.Add(UCase(dt.Rows(i).Item("mobile").ToString))
                     Next i
                 End With
                 lstproduct.Visible = True
