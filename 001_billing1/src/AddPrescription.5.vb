@@ -117,6 +117,7 @@ Partial Public Class AddPrescription
     End Sub
 
     Private Sub dgv_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgv.CellClick
+        If e.RowIndex < 0 Then Exit Sub
         ' A click in column 0 removes that medicine row.
         If e.ColumnIndex = 0 Then
             Me.dgv.Rows.Remove(dgv.Rows(e.RowIndex))
@@ -246,6 +247,7 @@ Partial Public Class AddPrescription
     End Sub
 
     Private Sub dgvhistory_CellClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvhistory.CellClick
+        If e.RowIndex < 0 Then Exit Sub
         ' The first pick goes in without a separator. Later picks are appended after a comma and
         ' two spaces, for example "fever,  cough".
         If txt1.Text = "" Then
@@ -264,6 +266,7 @@ Partial Public Class AddPrescription
     End Sub
 
     Private Sub dgvcomplaint_CellClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvcomplaint.CellClick
+        If e.RowIndex < 0 Then Exit Sub
         If txt5.Text = "" Then
             txt5.Text = dgvcomplaint.Rows(e.RowIndex).Cells(5).Value
         Else
@@ -276,6 +279,7 @@ Partial Public Class AddPrescription
     End Sub
 
     Private Sub dgvexam_CellClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvexam.CellClick
+        If e.RowIndex < 0 Then Exit Sub
         If txt2.Text = "" Then
             txt2.Text = dgvexam.Rows(e.RowIndex).Cells(5).Value
         Else
@@ -317,6 +321,7 @@ Partial Public Class AddPrescription
     End Sub
 
     Private Sub dgvdiagnosis_CellClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvdiagnosis.CellClick
+        If e.RowIndex < 0 Then Exit Sub
         If txt6.Text = "" Then
             txt6.Text = dgvdiagnosis.Rows(e.RowIndex).Cells(5).Value
         Else
@@ -329,6 +334,7 @@ Partial Public Class AddPrescription
     End Sub
 
     Private Sub dgvinvestigation_CellClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvinvestigation.CellClick
+        If e.RowIndex < 0 Then Exit Sub
         If txt3.Text = "" Then
             txt3.Text = dgvinvestigation.Rows(e.RowIndex).Cells(5).Value
         Else
@@ -341,6 +347,7 @@ Partial Public Class AddPrescription
     End Sub
 
     Private Sub dgvadvice_CellClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvadvice.CellClick
+        If e.RowIndex < 0 Then Exit Sub
         If txt4.Text = "" Then
             txt4.Text = dgvadvice.Rows(e.RowIndex).Cells(5).Value
         Else
