@@ -75,6 +75,7 @@ Public Class ipd_refund
     ''' refundmode. Reordering the columns breaks this handler and the print call.
     ''' </summary>
     Private Sub dgvrefund_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles dgvrefund.CellClick
+        If e.RowIndex < 0 Then Exit Sub
         If e.ColumnIndex = 0 Then
             txtrefundid.Text = dgvrefund.Rows(e.RowIndex).Cells(2).Value
             txtrefundno.Text = dgvrefund.Rows(e.RowIndex).Cells(5).Value
