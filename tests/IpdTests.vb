@@ -1,7 +1,7 @@
 Imports billing1
 
 ''' <summary>
-''' IPD (issue 10): admissions (addnewipd, the hub ipdupdate, docmaster), the two IPD lists, charges with TPA
+''' IPD: admissions (addnewipd, the hub ipdupdate, docmaster), the two IPD lists, charges with TPA
 ''' rates, receipts, refunds, medication orders, the discharge ticket and summary, ipdupdate's prints and the
 ''' IPD TPA rate master. The screens' date pickers show dd-MM-yyyy and the code reads them back with CDate, as
 ''' on the Indian machines the program is written for, so each step runs under the en-IN culture.

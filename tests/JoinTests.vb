@@ -1,7 +1,7 @@
 Imports billing1
 
 ''' <summary>
-''' The joins of issue 7: MDIParent1's menus and frmBG's buttons, the patient entry handing a patient
+''' The joins: MDIParent1's menus and frmBG's buttons, the patient entry handing a patient
 ''' back, the IPD hub ipdupdate, the small masters, the user master with login, and backup now.
 ''' </summary>
 Public Class JoinTests

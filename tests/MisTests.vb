@@ -2,7 +2,7 @@ Imports System.IO
 Imports billing1
 
 ''' <summary>
-''' MIS reports, stock reports and settings (issue 12): cashbookreport, opdmisreport, ipdmisreport, testmisreport,
+''' MIS reports, stock reports and settings: cashbookreport, opdmisreport, ipdmisreport, testmisreport,
 ''' Print's day-wise and product-wise stock reports and database_setup, opened from MDIParent1's menus, on OPD, test,
 ''' IPD, refund and voucher rows inserted here.
 ''' </summary>

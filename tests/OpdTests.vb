@@ -1,7 +1,7 @@
 Imports billing1
 
 ''' <summary>
-''' OPD jobs (issue 8): NewAppointment and AppointmentMaster, opened from MDIParent1's OPD menu, on doctors,
+''' OPD jobs: NewAppointment and AppointmentMaster, opened from MDIParent1's OPD menu, on doctors,
 ''' TPA companies, rates and patients inserted here.
 ''' </summary>
 Public Class OpdTests

@@ -1,7 +1,7 @@
 Imports billing1
 
 ''' <summary>
-''' Prescription jobs (issue 9): AddPrescription, PrescriptionEntry (eye), frmMedicineAdd, and the suggestion
+''' Prescription jobs: AddPrescription, PrescriptionEntry (eye), frmMedicineAdd, and the suggestion
 ''' master and patient entry reached from AddPrescription.
 ''' </summary>
 Public Class PrescriptionTests
