@@ -455,15 +455,10 @@ Public Class Print
 
     End Sub
     Public Sub pp_daywisestockreport(ByVal id As String)
-        Dim str As String
         Dim b As Date
         ' Assigning the string to a Date parses it with the current culture, so id must be date
         ' text in a format that culture accepts.
         b = id
-        ' The date is rebuilt as month/day/year with no zero padding. Month 3, day 7 becomes
-        ' "3/7/" followed by the four-digit year. The query receives the date value itself, not
-        ' this text, when comparing against edate.
-        str = b.Month.ToString + "/" + b.Day.ToString + "/" + b.Year.ToString
         Dim dt As DataTable
         dt = New DataTable
         Dim da As New SqlClient.SqlDataAdapter
