@@ -465,7 +465,7 @@ Partial Public Class PrescriptionEntry
     End Sub
     Private Sub PrescriptionEntry_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
         ' Ctrl+S saves.
-        If e.Control = True And e.KeyCode = 83 Then
+        If e.Control = True And e.KeyCode = Keys.S Then
             Try
                 Call PP_SaveHeader_And_Details()
             Catch ex As Exception
@@ -473,10 +473,10 @@ Partial Public Class PrescriptionEntry
         End If
 
         ' Ctrl+N clears the form.
-        If e.Control = True And e.KeyCode = 78 Then Call PP_ClearAll()
+        If e.Control = True And e.KeyCode = Keys.N Then Call PP_ClearAll()
 
         ' Ctrl+P saves, then fills the full prescription for printing.
-        If e.Control = True And e.KeyCode = 80 Then
+        If e.Control = True And e.KeyCode = Keys.P Then
             Try
                 Call PP_SaveHeader_And_Details()
             Catch ex As Exception
@@ -496,7 +496,7 @@ Partial Public Class PrescriptionEntry
         End If
 
         ' Ctrl+M saves, then fills only the medicine list for printing.
-        If e.Control = True And e.KeyCode = 77 Then
+        If e.Control = True And e.KeyCode = Keys.M Then
             Try
                 Call PP_SaveHeader_And_Details()
             Catch ex As Exception

@@ -89,7 +89,7 @@ Partial Public Class frmSalesInvoiceEntry
     End Sub
 
     Private Sub lststudent_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles lststudent.KeyDown
-        If e.KeyCode = 13 Then
+        If e.KeyCode = Keys.Enter Then
             ' Setting the id here triggers txtproductid_TextChanged, which loads the unit,
             ' category and price. Setting txtproduct on the next line re-runs the search, and the
             ' list is hidden right after that.
@@ -313,7 +313,7 @@ Partial Public Class frmSalesInvoiceEntry
     End Sub
 
     Private Sub lstproduct_KeyDown_1(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
-        If e.KeyCode = 13 Then
+        If e.KeyCode = Keys.Enter Then
             If (lstproduct.SelectedItems.Count = 0) Then Exit Sub
             With lstproduct.SelectedItems(0)
                 txtpatientid.Text = .Text

@@ -94,7 +94,7 @@ Partial Public Class frmSalesInvoiceEntry
     End Sub
     Private Sub lstproduct_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
         ' Key code 13 is Enter.
-        If e.KeyCode = 13 Then
+        If e.KeyCode = Keys.Enter Then
             If lstproduct.SelectedItems.Count = 0 Then
                 Exit Sub
             End If
