@@ -96,14 +96,14 @@ Public Class addnewipd
         End If
     End Sub
     Private Sub PP_Save()
-        Dim cmd As SqlTransaction
+        Dim tran As SqlTransaction
         If PP_Validation() = False Then
             Exit Sub
         End If
 
         ' The transaction begins only after validation passes, so a rejected form leaves no open
         ' transaction on con.
-        cmd = con.BeginTransaction
+        tran = con.BeginTransaction
         Dim da As New SqlDataAdapter
         Dim currenttime As DateTime = Date.Now
         Dim entrytime As String = currenttime.ToString("yyyy-MM-dd HH:mm:ss")
@@ -123,7 +123,7 @@ Public Class addnewipd
             ' SCOPE_IDENTITY in the same batch returns the identity created by this insert.
             ' ExecuteScalar reads it because the insert itself returns no result set.
             sqlexec = sqlexec & " select scope_identity()"
-            da.InsertCommand = New SqlCommand(sqlexec, con, cmd)
+            da.InsertCommand = New SqlCommand(sqlexec, con, tran)
             With da.InsertCommand.Parameters
                 .AddWithValue("@user", MDIParent1.Label1.Text)
                 .AddWithValue("@entrytime", entrytime)
@@ -150,7 +150,7 @@ Public Class addnewipd
             Dim nextIndex As String = scopeidstring.ToString
 
             txtid.Text = nextIndex
-            cmd.Commit()
+            tran.Commit()
 
             PP_log("IPD_ENTRY_" & txtchallan.Text & "")
             ' The new IPD_ID opens the record in ipdupdate, and this form closes.
@@ -159,7 +159,7 @@ Public Class addnewipd
             Me.Close()
         Catch ex As Exception
             ' Any failure before the commit discards the inserted header, so no serial is used up.
-            cmd.Rollback()
+            tran.Rollback()
             MsgBox("Data Not Saved..," & New String(Err.Description) & "", MsgBoxStyle.Critical)
         End Try
     End Sub
