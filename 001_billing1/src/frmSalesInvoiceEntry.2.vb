@@ -344,7 +344,7 @@ Partial Public Class frmSalesInvoiceEntry
     End Sub
     Private Sub txtproduct_Enter(sender As Object, e As System.EventArgs) Handles txtproduct.Enter
         lststudent.Visible = True
-        PP_FillStudentName_Search()
+        PP_FillItemName_Search()
     End Sub
 
 End Class

@@ -11,7 +11,7 @@ Partial Public Class frmSalesInvoiceEntry
         Next
     End Sub
 
-    Private Sub PP_FillStudentName_Search()
+    Private Sub PP_FillItemName_Search()
         lststudent.Visible = True
         lststudent.Items.Clear()
         Dim dt As New DataTable

@@ -22,9 +22,9 @@ Public Class ipd_charges
     End Sub
     Private Sub txtproduct_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtproduct.Enter
         GroupBox2.Visible = True
-        PP_FillStudentName_Search()
+        PP_FillItemName_Search()
     End Sub
-    Private Sub PP_FillStudentName_Search()
+    Private Sub PP_FillItemName_Search()
 
         lststudent.Visible = True
         lststudent.Items.Clear()
