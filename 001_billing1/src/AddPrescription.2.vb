@@ -1,4 +1,0 @@
-Partial Public Class AddPrescription
-    Inherits System.Windows.Forms.Form
-
-End Class
