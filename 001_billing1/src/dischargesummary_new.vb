@@ -479,7 +479,7 @@ Public Class dischargesummary_new
         repo.SetParameterValue("address", MDIParent1.Address.Text)
         ' The logo is read from logo.jpg in the application's folder.
         repo.SetParameterValue("logopath", appPath & "\logo.jpg")
-        PP_ReleaseReport(repo)
+        Print.PP_ReleaseOutsideReport(repo)
         Print.crv.ReportSource = repo
         Print.crv.Show()
 
@@ -742,19 +742,6 @@ Public Class dischargesummary_new
     Private Sub TabPage1_Click(sender As Object, e As EventArgs) Handles TabPage1.Click
     End Sub
 
-    Dim shownReport As ReportDocument
-    ''' <summary>
-    ''' Closes the summary this form last gave Print before the next one takes its place. Print's
-    ''' own reports are not touched, because Print reuses them until it closes.
-    ''' </summary>
-    Private Sub PP_ReleaseReport(ByVal repo As ReportDocument)
-        If shownReport IsNot Nothing Then
-            shownReport.Close()
-            shownReport.Dispose()
-        End If
-        shownReport = repo
-    End Sub
-
     Private Sub dgvds_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles dgvds.CellClick
         If e.RowIndex < 0 Then Exit Sub
         ' Indexes follow the designer order: 0 Edit, 1 Delete, 2 dshid (holding dsnid), 3 sno, 4
@@ -845,7 +832,7 @@ Public Class dischargesummary_new
         repo.SetParameterValue("lab", MDIParent1.Hospital.Text)
         repo.SetParameterValue("address", MDIParent1.Address.Text)
         repo.SetParameterValue("logopath", appPath & "\logo.jpg")
-        PP_ReleaseReport(repo)
+        Print.PP_ReleaseOutsideReport(repo)
         Print.crv.ReportSource = repo
         Print.crv.Show()
 

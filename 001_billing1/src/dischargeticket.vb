@@ -698,24 +698,11 @@ Public Class dischargeticket
         ' The logo is read from logo.jpg in the application folder.
         oReport.SetParameterValue("logopath", appPath & "\logo.jpg")
 
-        PP_ReleaseReport(oReport)
+        Print.PP_ReleaseOutsideReport(oReport)
         Print.crv.ReportSource = oReport
         Print.crv.Show()
         Print.Show()
 
-    End Sub
-
-    Dim shownReport As dischargesummary
-    ''' <summary>
-    ''' Closes the summary this form last gave Print before the next one takes its place, as in
-    ''' dischargesummary_new. Print's own reports are not touched.
-    ''' </summary>
-    Private Sub PP_ReleaseReport(ByVal repo As dischargesummary)
-        If shownReport IsNot Nothing Then
-            shownReport.Close()
-            shownReport.Dispose()
-        End If
-        shownReport = repo
     End Sub
 
     ''' <summary>

@@ -36,6 +36,19 @@ Public Class Print
     ''' The logo parameter is built as logo.jpg in the folder the executable runs from.
     ''' </summary>
     Dim appPath As String = My.Application.Info.DirectoryPath
+    ''' <summary>
+    ''' The last report another form made for this viewer (the discharge summaries of
+    ''' dischargesummary_new and dischargeticket). It is closed when the next one takes its place.
+    ''' The reports above are not touched: they are reused until the form closes.
+    ''' </summary>
+    Shared outsideReport As CrystalDecisions.CrystalReports.Engine.ReportDocument
+    Public Shared Sub PP_ReleaseOutsideReport(ByVal repo As CrystalDecisions.CrystalReports.Engine.ReportDocument)
+        If outsideReport IsNot Nothing Then
+            outsideReport.Close()
+            outsideReport.Dispose()
+        End If
+        outsideReport = repo
+    End Sub
 
 
     Private Sub Print_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
