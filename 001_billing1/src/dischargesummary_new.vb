@@ -739,9 +739,6 @@ Public Class dischargesummary_new
         Me.Close()
     End Sub
 
-    Private Sub TabPage1_Click(sender As Object, e As EventArgs) Handles TabPage1.Click
-    End Sub
-
     Private Sub dgvds_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles dgvds.CellClick
         If e.RowIndex < 0 Then Exit Sub
         ' Indexes follow the designer order: 0 Edit, 1 Delete, 2 dshid (holding dsnid), 3 sno, 4
