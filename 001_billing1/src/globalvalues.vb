@@ -217,7 +217,7 @@ Module GlobalValues
         Dim sds As New DataSet
         Dim v As String
         v = ""
-        sda.SelectCommand = New SqlCommand("Select Nos from Paramtable where doc=@doc and countercode=@countercode ", con, tran)
+        sda.SelectCommand = New SqlCommand("Select Nos from Paramtable with (updlock, holdlock) where doc=@doc and countercode=@countercode ", con, tran)
         sda.SelectCommand.Parameters.AddWithValue("@doc", If(doc, ""))
         sda.SelectCommand.Parameters.AddWithValue("@countercode", If(COUNTERCODE, ""))
         sda.Fill(sds)
@@ -312,36 +312,9 @@ Module GlobalValues
 #End Region
 #Region "s= Get_Param(Me.txtCounterCode.Text, Docname)"
     Public Function Get_Param(ByVal COUNTERCODE As String, ByVal doc As String) As String
-        Dim scb As New SqlCommandBuilder
-        Dim sqlcom As String
-        Dim sreturnvalue As String = ""
-        Dim sda As New SqlDataAdapter
-        Dim sds As New DataSet
-        Dim v As String
-        v = ""
+        Dim sreturnvalue As String
         Using tran As SqlTransaction = con.BeginTransaction()
-            sda.SelectCommand = New SqlCommand("Select Nos from Paramtable with (updlock, holdlock) where doc=@doc and countercode=@countercode ", con, tran)
-            sda.SelectCommand.Parameters.AddWithValue("@doc", If(doc, ""))
-            sda.SelectCommand.Parameters.AddWithValue("@countercode", If(COUNTERCODE, ""))
-            sda.Fill(sds)
-            If sds.Tables(0).Rows.Count <> 0 Then
-                v = sds.Tables(0).Rows(0).Item(0).ToString()
-                v = Format(Int(v) + 1, "0000")
-                sqlcom = "update Paramtable set nos=@nos where doc=@doc and countercode=@countercode"
-                sda.InsertCommand = New SqlCommand(sqlcom, con, tran)
-                sda.InsertCommand.Parameters.AddWithValue("@nos", v)
-                sda.InsertCommand.Parameters.AddWithValue("@doc", If(doc, ""))
-                sda.InsertCommand.Parameters.AddWithValue("@countercode", If(COUNTERCODE, ""))
-                sda.InsertCommand.ExecuteNonQuery()
-                sreturnvalue = COUNTERCODE & doc & v
-            Else
-                sqlcom = "insert into Paramtable (CounterCode,doc,nos) values (@countercode,@doc,'0001')"
-                sda.InsertCommand = New SqlCommand(sqlcom, con, tran)
-                sda.InsertCommand.Parameters.AddWithValue("@countercode", If(COUNTERCODE, ""))
-                sda.InsertCommand.Parameters.AddWithValue("@doc", If(doc, ""))
-                sda.InsertCommand.ExecuteNonQuery()
-                sreturnvalue = COUNTERCODE & doc & "0001"
-            End If
+            sreturnvalue = Get_Param(COUNTERCODE, doc, tran)
             tran.Commit()
         End Using
         Return sreturnvalue
